@@ -1,0 +1,47 @@
+Imports System.Collections.Specialized
+Imports System.Web
+
+Namespace NCollectors
+Public Class HttpForm
+
+    Public Shared Function mGet(iDelegate As Http.ValueToString) As String
+
+        Try
+            Dim tContext As HttpContext = HttpContext.Current
+            If tContext Is Nothing Then
+                Return Nothing
+            End If
+
+            Dim tRequest As System.Web.HttpRequest = tContext.Request
+            If tRequest Is Nothing Then
+                Return Nothing
+            End If
+
+            Dim tForm As NameValueCollection = tRequest.Form
+            If tForm Is Nothing Then
+                Return Nothing
+            End If
+
+            Dim tList As New List(Of String)()
+
+            For Each tKey As [String] In tForm.AllKeys
+                If Not System.String.IsNullOrEmpty(tKey) Then
+                    Dim tValue As String = iDelegate(tForm(tKey))
+                    tList.Add(String.Format("{0}:{1}", tKey, tValue))
+                End If
+            Next
+
+            Return "[" + String.Join(", ", tList.ToArray()) + "]"
+
+        Catch tException As Exception
+
+            ' Sorry I caused you this useless exception.
+
+        End Try
+
+        Return Nothing
+
+    End Function
+
+End Class
+End Namespace

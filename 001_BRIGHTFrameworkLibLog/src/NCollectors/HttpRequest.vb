@@ -1,0 +1,36 @@
+Imports System.Web
+
+Namespace NCollectors
+Public Class HttpRequest
+
+    Public Shared Function mGet(iDelegate As Http.ValueToString) As String
+
+        Try
+            Dim tContext As HttpContext = HttpContext.Current
+            If tContext Is Nothing Then
+                Return Nothing
+            End If
+
+            Dim tList As New List(Of String)()
+
+            For Each tKey As Object In tContext.Items.Keys
+                If tKey IsNot Nothing Then
+                    Dim tValue As String = iDelegate(tContext.Items(tKey))
+                    tList.Add(String.Format("{0}:{1}", tKey, tValue))
+                End If
+            Next
+
+            Return "[" + String.Join(", ", tList.ToArray()) + "]"
+
+        Catch tException As Exception
+
+            ' Sorry I caused you this useless exception.
+
+        End Try
+
+        Return Nothing
+
+    End Function
+
+End Class
+End Namespace

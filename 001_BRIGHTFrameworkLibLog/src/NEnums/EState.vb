@@ -1,0 +1,12 @@
+Namespace NEnums
+    ''' <summary>
+    ''' State of a Log Item
+    ''' </summary>
+    ''' <remarks></remarks>
+    Public Enum EState As Integer
+        NOTSET = 0
+        OK = 1
+        FAILED = 2
+        WARNING = 3
+    End Enum
+End Namespace

@@ -1,0 +1,132 @@
+Imports BRIGHT_Framework_Lib_Log
+Imports BRIGHT_Framework_Lib_Log.NEnums
+
+Imports BrireTix.NServices.NCommon.NEnums
+Imports BrireTix.NServices.NVki.NEnums
+Imports BrireTix.NServices.NVki.NModels
+Imports BrireTix.NHelpers.Enum
+
+Namespace NServices.NVki
+    ''' <summary>
+    ''' Client for the infoschaap web service; every status it returns carries source code 30 from
+    ''' mGetCode.
+    ''' </summary>
+    Public Class InfoSchaap
+        Inherits SkvInfo(Of ref.nl.skv.infoschaap.infoschaapWebservice)
+
+#Region "Public"
+
+        Public Overrides Function mGetVki(ByVal iAnimalTagCountry As ECountry, ByVal iAnimalTagNumber As String) As VkiStatus
+            Dim lVkiStatus As VkiStatus = Nothing
+
+            Dim lService As ref.nl.skv.infoschaap.infoschaapWebservice = Me.mGetConnection
+            Dim lNumbers(1) As ref.nl.skv.infoschaap.Levensnummer
+            lNumbers(0) = New ref.nl.skv.infoschaap.Levensnummer
+            lNumbers(0).Dierlandcode = mGetName(Of ECountry)(iAnimalTagCountry)
+            lNumbers(0).Dierlevensnummer = iAnimalTagNumber
+            Dim lResponse As ref.nl.skv.infoschaap.VKI() = lService.GetVKI(lNumbers)
+
+            ' Only the first VKI entry is read. Enumerable.Count throws ArgumentNullException if
+            ' the service returns Nothing.
+            If Linq.Enumerable.Count(Of ref.nl.skv.infoschaap.VKI)(lResponse) > 0 Then
+                lVkiStatus = mProcessResult(lResponse(0))
+            End If
+
+            ' An empty reply yields state FAILED, source 30 and pErrorItems left Nothing, so the
+            ' method never returns Nothing unless it throws.
+            If Linq.Enumerable.Count(Of ref.nl.skv.infoschaap.VKI)(lResponse) = 0 Then
+                ' Set default response state
+                lVkiStatus = New VkiStatus()
+                lVkiStatus.pSource = mGetCode(Of EVkiSource)(30)
+                lVkiStatus.pState = New NCommon.NModels.Codelist(Of EResponseState)(Nothing, EResponseState.FAILED)
+            End If
+
+            Return lVkiStatus
+        End Function
+
+        ''' <summary>
+        '''     Check if service is available
+        ''' </summary>
+        Public Overrides Function mIsAvailable() As Boolean
+            ' The result is True only when the probe's state is OK. A service-reported error, an
+            ' empty reply or any exception gives False.
+            Dim lIsAvailable As Boolean = False
+
+            Try
+                Dim lResponse As VkiStatus = mGetVki(ECountry.NL, "123456782")
+                If lResponse Is Nothing OrElse lResponse.pState.pEnum <> EResponseState.OK Then
+                    Throw New Exception("Service response invalid")
+                End If
+
+                lIsAvailable = True
+            Catch ex As Exception
+
+            End Try
+
+            Return lIsAvailable
+        End Function
+
+#End Region
+
+#Region "Protected"
+
+        Protected Overrides Function mGetConnection() As ref.nl.skv.infoschaap.infoschaapWebservice
+            ' Credentials go into a fresh AuthHeader on the client from the base on every call.
+            Dim lClient As ref.nl.skv.infoschaap.infoschaapWebservice = MyBase.mGetConnection()
+            lClient.AuthHeaderValue = New ref.nl.skv.infoschaap.AuthHeader
+            lClient.AuthHeaderValue.Username = Me.pUsername
+            lClient.AuthHeaderValue.Password = Me.pPassword
+            Return lClient
+        End Function
+
+#End Region
+
+#Region "Private"
+
+        Private Function mProcessResult(ByVal iVki As ref.nl.skv.infoschaap.VKI) As VkiStatus
+            Dim lVkiStatus As VkiStatus = New VkiStatus()
+            lVkiStatus.pSource = mGetCode(Of EVkiSource)(30)
+
+            'errors
+            lVkiStatus.pErrorItems = New List(Of ErrorItem)
+            ' For Each throws NullReferenceException if the reply's ErrorItems is Nothing.
+            For Each lError As ref.nl.skv.infoschaap.ErrorItem In iVki.ErrorItems()
+                Dim lErrorItem As New NModels.ErrorItem
+                lErrorItem.pErrorCode = lError.Errorcode
+                ' The text is left Nothing, so each logged entry reads "code: (itemdata)".
+                lErrorItem.pErrorText = Nothing
+                lErrorItem.pItemdata = lError.Itemdata
+                lVkiStatus.pErrorItems.Add(lErrorItem)
+            Next
+            ' The state follows the service's HasErrors flag, not the number of error items.
+            lVkiStatus.pHasErrorsYN = iVki.HasErrors
+            If lVkiStatus.pHasErrorsYN Then
+                ' Setting the state here keeps the OK default below from overwriting it.
+                lVkiStatus.pState = mGetCode(Of EResponseState)(30)
+                Log.mWrite(EState.ERROR, String.Join(",", lVkiStatus.pErrorItems.Select(Function(q) q.pErrorCode & ": " & q.pErrorText & "(" & q.pItemdata & ")").ToArray))
+            End If
+
+            lVkiStatus.pIsKnownYN = iVki.Value
+            ' A non-empty value here is returned by pStringValue instead of its "JA"/"NEE"
+            ' fallback.
+            lVkiStatus.pStringValue = iVki.StringValue
+            lVkiStatus.pWaitingTimeYN = iVki.Wachttijd
+            ' An empty string makes pWaitingTimeString fall back to "JA"/"NEE".
+            lVkiStatus.pWaitingTimeString = iVki.WachttijdString
+            ' The raw code is stored; the pExportWorth getter maps "1", "2" and "3" to text.
+            lVkiStatus.pExportWorth = iVki.Exportwaardigheid
+            ' A missing date or DateTime.MinValue is stored as Nothing.
+            lVkiStatus.pDateSignature = If(iVki.DatumOndertekening.HasValue, If(DateTime.Compare(iVki.DatumOndertekening.Value, DateTime.MinValue) > 0, iVki.DatumOndertekening, Nothing), Nothing)
+
+            'default is OK !
+            If lVkiStatus.pState Is Nothing Then
+                lVkiStatus.pState = mGetCode(Of EResponseState)(10)
+            End If
+
+            Return lVkiStatus
+        End Function
+
+#End Region
+
+    End Class
+End Namespace

@@ -1,0 +1,120 @@
+Imports System.ComponentModel
+Imports System.Xml.Serialization
+
+
+Namespace ref.be.sanitrace.sanitel
+
+    ''' <summary>
+    ''' Root request type for the party overview export. The XmlType namespace must match the schema
+    ''' text exactly, because the Party child elements are qualified with it.
+    ''' </summary>
+    <DebuggerStepThrough(), DesignerCategory("code"), XmlType(Namespace:="http://Sanitel.EAI/SanitelRepository/SanitelServices/PartyOverviewExportRequestSchema")>
+    Public Class PartyOverviewExportRequest
+
+        Private partyField() As PartyOverviewExportRequestParty
+        Private userField As String
+        Private securityTokenField As String
+        Private resultIndexField As Integer
+        Private resultIndexFieldSpecified As Boolean
+        Private onBehalfRoleField As String
+        Private onBehalfEntityField As String
+        Private userLanguageField As String
+
+        ''' <summary>
+        ''' Each array entry becomes a separate Party element under the root, with no wrapper
+        ''' element. If the array is Nothing or empty, no filter elements are written.
+        ''' </summary>
+        <XmlElement("Party")>
+        Public Property Party As PartyOverviewExportRequestParty()
+            Get
+                Return Me.partyField
+            End Get
+            Set(value As PartyOverviewExportRequestParty())
+                Me.partyField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Attributes whose string is Nothing are omitted.
+        ''' </summary>
+        <XmlAttribute()>
+        Public Property User As String
+            Get
+                Return Me.userField
+            End Get
+            Set(value As String)
+                Me.userField = value
+            End Set
+        End Property
+
+        <XmlAttribute()>
+        Public Property SecurityToken As String
+            Get
+                Return Me.securityTokenField
+            End Get
+            Set(value As String)
+                Me.securityTokenField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' The ResultIndex attribute is emitted only when ResultIndexSpecified is True. Otherwise
+        ''' the value is ignored.
+        ''' </summary>
+        <XmlAttribute()>
+        Public Property ResultIndex As Integer
+            Get
+                Return Me.resultIndexField
+            End Get
+            Set(value As Integer)
+                Me.resultIndexField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' XmlIgnore keeps this flag out of the XML. The serializer sets it to True on reading when
+        ''' ResultIndex is present.
+        ''' </summary>
+        <XmlIgnore()>
+        Public Property ResultIndexSpecified As Boolean
+            Get
+                Return Me.resultIndexFieldSpecified
+            End Get
+            Set(value As Boolean)
+                Me.resultIndexFieldSpecified = value
+            End Set
+        End Property
+
+        <XmlAttribute()>
+        Public Property OnBehalfRole As String
+            Get
+                Return Me.onBehalfRoleField
+            End Get
+            Set(value As String)
+                Me.onBehalfRoleField = value
+            End Set
+        End Property
+
+        <XmlAttribute()>
+        Public Property OnBehalfEntity As String
+            Get
+                Return Me.onBehalfEntityField
+            End Get
+            Set(value As String)
+                Me.onBehalfEntityField = value
+            End Set
+        End Property
+
+        <XmlAttribute()>
+        Public Property UserLanguage As String
+            Get
+                Return Me.userLanguageField
+            End Get
+            Set(value As String)
+                Me.userLanguageField = value
+            End Set
+        End Property
+
+    End Class
+
+End Namespace

@@ -1,0 +1,120 @@
+Imports System.ComponentModel
+Imports System.Xml.Serialization
+
+Namespace ref.be.sanitrace.sanitel
+
+    ''' <summary>
+    ''' Root request type for the production unit overview export. The XmlType namespace must match
+    ''' the schema text exactly, because the serializer uses it to qualify the ProductionUnit child
+    ''' elements.
+    ''' </summary>
+    <DebuggerStepThrough(), DesignerCategory("code"), XmlType(Namespace:="http://Sanitel.EAI/SanitelRepository/SanitelServices/ProductionUnitOverviewExportRequestSchema")>
+    Public Class ProductionUnitOverviewExportRequest
+
+        Private productionUnitField() As ProductionUnitOverviewExportRequestProductionUnit
+        Private userField As String
+        Private securityTokenField As String
+        Private resultIndexField As Integer
+        Private resultIndexFieldSpecified As Boolean
+        Private onBehalfRoleField As String
+        Private onBehalfEntityField As String
+        Private userLanguageField As String
+
+        ''' <summary>
+        ''' Each array entry becomes its own ProductionUnit element directly under the root, with no
+        ''' wrapper element. If the array is Nothing or empty, no filter elements are written.
+        ''' </summary>
+        <XmlElement("ProductionUnit")>
+        Public Property ProductionUnit As ProductionUnitOverviewExportRequestProductionUnit()
+            Get
+                Return Me.productionUnitField
+            End Get
+            Set(value As ProductionUnitOverviewExportRequestProductionUnit())
+                Me.productionUnitField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' String attributes that are Nothing are omitted from the output.
+        ''' </summary>
+        <XmlAttribute()>
+        Public Property User As String
+            Get
+                Return Me.userField
+            End Get
+            Set(value As String)
+                Me.userField = value
+            End Set
+        End Property
+
+        <XmlAttribute()>
+        Public Property SecurityToken As String
+            Get
+                Return Me.securityTokenField
+            End Get
+            Set(value As String)
+                Me.securityTokenField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' The ResultIndex attribute is written only when ResultIndexSpecified is True. Otherwise
+        ''' it is left out, even if the value is non-zero.
+        ''' </summary>
+        <XmlAttribute()>
+        Public Property ResultIndex As Integer
+            Get
+                Return Me.resultIndexField
+            End Get
+            Set(value As Integer)
+                Me.resultIndexField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' XmlIgnore keeps this flag out of the XML. On deserialization the serializer sets it to
+        ''' True when the ResultIndex attribute is present.
+        ''' </summary>
+        <XmlIgnore()>
+        Public Property ResultIndexSpecified As Boolean
+            Get
+                Return Me.resultIndexFieldSpecified
+            End Get
+            Set(value As Boolean)
+                Me.resultIndexFieldSpecified = value
+            End Set
+        End Property
+
+        <XmlAttribute()>
+        Public Property OnBehalfRole As String
+            Get
+                Return Me.onBehalfRoleField
+            End Get
+            Set(value As String)
+                Me.onBehalfRoleField = value
+            End Set
+        End Property
+
+        <XmlAttribute()>
+        Public Property OnBehalfEntity As String
+            Get
+                Return Me.onBehalfEntityField
+            End Get
+            Set(value As String)
+                Me.onBehalfEntityField = value
+            End Set
+        End Property
+
+        <XmlAttribute()>
+        Public Property UserLanguage As String
+            Get
+                Return Me.userLanguageField
+            End Get
+            Set(value As String)
+                Me.userLanguageField = value
+            End Set
+        End Property
+
+    End Class
+
+End Namespace

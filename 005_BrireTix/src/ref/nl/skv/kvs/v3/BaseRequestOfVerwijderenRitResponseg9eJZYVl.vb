@@ -1,0 +1,45 @@
+Imports System.Runtime.Serialization
+Imports System.ComponentModel
+
+Namespace ref.nl.skv.kvs.v3
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.SerializableAttribute(),  _
+ System.Runtime.Serialization.DataContractAttribute(Name:="BaseRequestOfVerwijderenRitResponseg9eJZYVl", [Namespace]:="http://schemas.datacontract.org/2004/07/Skv.Kvs.Webservice.DataContracts.General"),  _
+ System.Runtime.Serialization.KnownTypeAttribute(GetType(VerwijderenRitRequest))>  _
+Partial Public Class BaseRequestOfVerwijderenRitResponseg9eJZYVl
+    Inherits Object
+    Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
+    
+    ''' <summary>
+    ''' KnownType on this base lets the serializer accept a VerwijderenRitRequest wherever the base
+    ''' type is declared.
+    ''' </summary>
+    <System.NonSerializedAttribute()>  _
+    Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
+    
+    ''' <summary>
+    ''' Elements this class does not know are stored here and written out again when the object is
+    ''' serialized.
+    ''' </summary>
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
+        Get
+            Return Me.extensionDataField
+        End Get
+        Set
+            Me.extensionDataField = value
+        End Set
+    End Property
+    
+    'Event, that is called when properties are changed
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    'Raise the PropertyChanged event
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        ' With no handlers attached, RaiseEvent does nothing, so every setter can call this
+        ' unconditionally.
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+End Namespace
