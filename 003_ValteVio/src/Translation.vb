@@ -35,7 +35,7 @@ Public Class Translation
         End If
 
         If iLanguage <> ELanguage.DEFAULT Then
-            Dim mCulture As CultureInfo = Language.mGetGlobalization(iLanguage)
+            Dim mCulture As CultureInfo = NControllers.Language.mGetGlobalization(iLanguage)
             ' A Nothing culture from an unmapped language also resolves against CurrentUICulture.
             mMessageString = _manager.GetString(iTranslation.ToString, mCulture)
         End If
