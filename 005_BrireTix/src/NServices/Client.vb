@@ -5,7 +5,7 @@ Namespace NServices
   ''' Creates one TService on first use and returns that same instance afterwards.
   ''' </summary>
   Public Class Client(Of TService As {NCommon.NInterfaces.IService, New})
-    Implements NInterfaces.IClient(Of TService)
+    Implements NCommon.NInterfaces.IClient(Of TService)
 
 #Region "enum"
 
@@ -32,7 +32,7 @@ Namespace NServices
 #End Region
 
 #Region "methods"
-    Public Function mGetService() As TService Implements NInterfaces.IClient(Of TService).mGetService
+    Public Function mGetService() As TService Implements NCommon.NInterfaces.IClient(Of TService).mGetService
       ' Only the first call creates the service; later calls reuse it.
       If (_service Is Nothing) Then
         _service = New TService

@@ -149,9 +149,9 @@ Namespace NServices.NCommon
 
 #Region " <IService Implementation> "
 #Region " Functions / Methods "
-        Public MustOverride Function mIsAvailable() As Boolean
+        Public MustOverride Function mIsAvailable() As Boolean Implements IService.mIsAvailable
 
-        Public Overridable Sub mSetUrl(iUrl As String) Implements IService.mSetUrl
+        Public Overridable Sub mSetUrl(iUrl As String)
             ' Setters disconnect only when a value really changes, so the next mGetConnection
             ' rebuilds the client with the new settings. Nothing compares equal to Nothing.
             If Not String.Equals(iUrl, _settingsUrl) Then
@@ -161,7 +161,7 @@ Namespace NServices.NCommon
             End If
         End Sub
 
-        Public Overridable Sub mSetTimeout(iTimeoutOpen As Integer, iTimeoutSend As Integer, iTimeoutReceive As Integer, iTimeoutClose As Integer) Implements IService.mSetTimeout
+        Public Overridable Sub mSetTimeout(iTimeoutOpen As Integer, iTimeoutSend As Integer, iTimeoutReceive As Integer, iTimeoutClose As Integer)
             If iTimeoutOpen <> _settingsTimeoutOpen OrElse iTimeoutSend <> _settingsTimeoutSend OrElse iTimeoutReceive <> _settingsTimeoutReceive OrElse iTimeoutClose <> _settingsTimeoutClose Then
                 Me._settingsTimeoutOpen = iTimeoutOpen
                 Me._settingsTimeoutSend = iTimeoutSend
@@ -178,7 +178,7 @@ Namespace NServices.NCommon
             End If
         End Sub
 
-        Public Sub mSetProxy(iHost As String, iPort As Integer?) Implements IService.mSetProxy
+        Public Sub mSetProxy(iHost As String, iPort As Integer?)
             ' Object.Equals compares the nullable ports by value, so two unset ports count as
             ' equal.
             If Not String.Equals(iHost, _settingsProxyHost) OrElse Not Object.Equals(iPort, _settingsProxyPort) Then
@@ -199,7 +199,7 @@ Namespace NServices.NCommon
 #End Region
 
 #Region " Functions / Methods "
-        Public Overridable Function mGetCode(Of TEnum As Structure)(iCode As String) As ICodelist(Of TEnum) Implements IService.mGetCode
+        Public Overridable Function mGetCode(Of TEnum As Structure)(iCode As String) As ICodelist(Of TEnum)
             Dim vReturn As ICodelist(Of TEnum) = Nothing
 
             If Me._codelistLoader IsNot Nothing Then

@@ -32,7 +32,7 @@ Namespace NServices.NCommon
 
 #Region "Functions"
 
-        Public MustOverride Function mIsAvailable() As Boolean
+        Public MustOverride Function mIsAvailable() As Boolean Implements IService.mIsAvailable
 
 
         Protected Sub New()
@@ -56,7 +56,7 @@ Namespace NServices.NCommon
             End If
         End Sub
 
-        Public Overridable Sub mInit()
+        Public Overridable Sub mInit() Implements IService.mInit
             If (_codelistLoader Is Nothing) Then
                 _codelistLoader = New CodelistLoader
             End If
@@ -77,7 +77,7 @@ Namespace NServices.NCommon
             End If
         End Sub
 
-        Public Overridable Sub mSetAuthentication(iUsername As String, iPassword As String)
+        Public Overridable Sub mSetAuthentication(iUsername As String, iPassword As String) Implements IService.mSetAuthentication
             If (Not String.Equals(iUsername, _settingsUsername)) OrElse (Not String.Equals(iPassword, _settingsPassword)) Then
                 _settingsUsername = iUsername
                 _settingsPassword = iPassword

@@ -84,7 +84,7 @@ Namespace NServices.NCommon.NModels
 
         'Haal kvp op, gebaseerd op de waarde
         Dim kvp = (From item In NHelpers.Enum.mGetItems(Of TEnum)()
-                    Where CInt(item.Value) = CInt(iCode)
+                    Where CInt(CObj(item.Value)) = CInt(iCode)
                     Select item).FirstOrDefault
 
         'Enum opzoeken op de waarde
@@ -109,7 +109,7 @@ Namespace NServices.NCommon.NModels
       End If
     End Sub
     Private Sub mSetCode(ByVal iValue As Nullable(Of Int32))
-      If iValue IsNot Nothing Then _code = NHelpers.Enum.mGetName(Of TEnum)(CType(iValue.Value, TEnum))
+      If iValue IsNot Nothing Then _code = NHelpers.Enum.mGetName(Of TEnum)(CType(CObj(iValue.Value), TEnum))
       mSetCode(_code)
     End Sub
 
