@@ -22,7 +22,7 @@ Namespace NServices.NSanitrace
         Dim _user As String
         Dim _securityToken As String
         Dim _facilityCode As String
-        Dim _animalGroup As EAnimalGroup
+        Dim _animalGroup As NEnums.EAnimalGroup
         ''' <summary>
         ''' Number of notifications checked so far; this is the first number of the "checked/total"
         ''' progress text.
@@ -64,7 +64,7 @@ Namespace NServices.NSanitrace
         ''' </summary>
         ''' <param name="iAnimalGroup"></param>
         ''' <remarks></remarks>
-        Public Overridable Sub mSetAnimalGroup(iAnimalGroup As EAnimalGroup)
+        Public Overridable Sub mSetAnimalGroup(iAnimalGroup As NEnums.EAnimalGroup)
             _animalGroup = iAnimalGroup
         End Sub
 
@@ -76,7 +76,7 @@ Namespace NServices.NSanitrace
         ''' <param name="iAnimalNumber"></param>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Overridable Function mGetExportAnimal(iAnimalGroup As EAnimalGroup, iAnimalNumber As String) As AnimalDetails
+        Public Overridable Function mGetExportAnimal(iAnimalGroup As NEnums.EAnimalGroup, iAnimalNumber As String) As AnimalDetails
             Dim xRtn As AnimalDetails = New AnimalDetails
             Try
                 Dim xAnimalExportAnimal As Ref.be.sanitrace.sanitel.AnimalExportRequestAnimal = New Ref.be.sanitrace.sanitel.AnimalExportRequestAnimal()
@@ -116,7 +116,7 @@ Namespace NServices.NSanitrace
         ''' <param name="iAnimalNumber"></param>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Overridable Function mGetExportAnimalRisks(iAnimalGroup As EAnimalGroup, iAnimalNumber As String) As AnimalRisks
+        Public Overridable Function mGetExportAnimalRisks(iAnimalGroup As NEnums.EAnimalGroup, iAnimalNumber As String) As AnimalRisks
             Dim xAnimalRisks As AnimalRisks = New AnimalRisks
             Try
                 Dim xAnimalRiskExportRequestAnimal As Ref.be.sanitrace.sanitel.AnimalRiskExportRequestAnimal = New Ref.be.sanitrace.sanitel.AnimalRiskExportRequestAnimal()
@@ -160,7 +160,7 @@ Namespace NServices.NSanitrace
         ''' <param name="iAnimalNumbers"></param>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Overridable Function mGetExportAnimals(iAnimalGroup As EAnimalGroup, iAnimalNumbers As String()) As IList(Of AnimalDetails)
+        Public Overridable Function mGetExportAnimals(iAnimalGroup As NEnums.EAnimalGroup, iAnimalNumbers As String()) As IList(Of AnimalDetails)
             ' Unlike the single lookup, errors are logged and rethrown. Only the animals the
             ' service returned are in the list. Each gets its own ProcessingResult, holding the
             ' return code and message of the whole response.
@@ -294,7 +294,7 @@ Namespace NServices.NSanitrace
                 ' Availability probe: a fixed BOV tag lookup must come back OK. An exception, a
                 ' NOK (no animal returned) or a FAILED result all count as unavailable. The lookup
                 ' uses the credentials set by mSetUser.
-                Dim xDetails As AnimalDetails = mGetExportAnimal(EAnimalGroup.BOV, "BE111115528")
+                Dim xDetails As AnimalDetails = mGetExportAnimal(NEnums.EAnimalGroup.BOV, "BE111115528")
                 If xDetails Is Nothing OrElse xDetails.pState.pEnum.Value <> EResponseState.OK Then
                     Throw New Exception("Service response invalid")
                 End If
@@ -337,7 +337,7 @@ Namespace NServices.NSanitrace
         Private Function mProcessExportAnimalResponse(iAnimal As Ref.be.sanitrace.sanitel.AnimalExportAnimal) As AnimalDetails
             Dim xRtn As AnimalDetails = New AnimalDetails
             xRtn.pAnimalTagNumber = iAnimal.CDE
-            xRtn.pAnimalGroup = mGetCode(Of EAnimalGroup)(iAnimal.ANTP_CDE)
+            xRtn.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(iAnimal.ANTP_CDE)
             xRtn.pMarkingCountryCode = iAnimal.MACT_CDE
             xRtn.pMarkingCheckDigit = iAnimal.MRK_CDG
             xRtn.pMarkingNumber = iAnimal.MRK_NBR
@@ -484,7 +484,7 @@ Namespace NServices.NSanitrace
             xRtn.pNotificationType = mGetCode(Of ENotificationType)(iMovementNotificationMovementResponse.NOTP_CDE)
             xRtn.pNotificationStatus = mGetCode(Of ENotificationStatus)(iMovementNotificationMovementResponse.NOST_CDE)
             If iMovementNotificationMovementResponse.RCV_DTESpecified Then xRtn.pReceiveDate = iMovementNotificationMovementResponse.RCV_DTE
-            xRtn.pAnimalGroup = mGetCode(Of EAnimalGroup)(iMovementNotificationMovementResponse.ANTP_CDE)
+            xRtn.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(iMovementNotificationMovementResponse.ANTP_CDE)
             xRtn.pAnimalSubGroup = mGetCode(Of EAnimalSubGroup)(iMovementNotificationMovementResponse.ANSB_CDE)
             xRtn.pAnimalCondition = mGetCode(Of EAnimalCondition)(iMovementNotificationMovementResponse.ANCO_CDE)
             If iMovementNotificationMovementResponse.ANM_CNTSpecified Then xRtn.pNumberOfAnimals = iMovementNotificationMovementResponse.ANM_CNT
@@ -962,6 +962,7 @@ Namespace NServices.NSanitrace
                 ' kept on the result and not rethrown, so the retry check below still runs.
                 mLog(xException, $"iNotificationType: {iNotificationType}", $"iStartDate: {iStartDate:dd-MM-yyyy HH:mm:ss}", $"iEndDate: {iEndDate:dd-MM-yyyy HH:mm:ss}", $"iSyncStartDate: {iSyncStartDate:dd-MM-yyyy HH:mm:ss}", $"iSyncEndDate: {iSyncEndDate:dd-MM-yyyy HH:mm:ss}", $"iMaxTries: {iMaxTries:0}")
                 xRtn.pException = xException
+                xRtn.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
             End Try
             ' A FAILED overview is retried by calling this method again with the same arguments.
             ' The attempt count lives in _triesMovementNotificationOverview on the instance, not
@@ -1006,7 +1007,7 @@ Namespace NServices.NSanitrace
                         xCacheAnimal.pAnimalRace = mGetCode(Of EAnimalRace)(xAnimalNotification.ANRC_CDE)
                         xCacheAnimal.pAnimalRaceType = mGetCode(Of EAnimalRaceType)(xAnimalNotification.ANRT_CDE)
                         xCacheAnimal.pAnimalBirthDate = xAnimalNotification.BTH_DTE
-                        xCacheAnimal.pAnimalGroup = mGetCode(Of EAnimalGroup)(xAnimalNotification.ANTP_CDE)
+                        xCacheAnimal.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(xAnimalNotification.ANTP_CDE)
                         xCacheAnimal.pAnimalSubGroup = mGetCode(Of EAnimalSubGroup)(xAnimalNotification.ANSB_CDE)
 
                         xCacheAnimal.pNotificationType = mGetCode(Of ENotificationType)(xAnimalNotification.NOTP_CDE)

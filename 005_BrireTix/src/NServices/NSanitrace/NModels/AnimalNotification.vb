@@ -45,7 +45,7 @@ Namespace NServices.NSanitrace.NModels
 
             Dim mFacility As AnimalMovementFacility = Nothing
 
-            If (Me.pSyncType = ESyncType.DEFAULT OrElse Me.pSyncType = ESyncType.IMPORT OrElse Me.pSyncType = ESyncType.BIRTH) Then
+            If (Me.pSyncType = ESyncType.ARRIVAL OrElse Me.pSyncType = ESyncType.IMPORT OrElse Me.pSyncType = ESyncType.BIRTH) Then
                 mFacility = Me.pFacilitySource
             End If
 
@@ -59,7 +59,7 @@ Namespace NServices.NSanitrace.NModels
 
         ''' <summary>
         ''' Works out the counterpart farm for this notice from the animal history. Inbound types
-        ''' (DEFAULT, BIRTH) look back before the movement date, IMPORT uses the import country, and
+        ''' (ARRIVAL, BIRTH) look back before the movement date, IMPORT uses the import country, and
         ''' outbound types look forward. With no details or history, and for any other sync type, it
         ''' returns Nothing.
         ''' </summary>
@@ -70,7 +70,7 @@ Namespace NServices.NSanitrace.NModels
             Try
                 If (Me.pAnimalDetails IsNot Nothing AndAlso Me.pAnimalDetails.pAnimalHistory IsNot Nothing) Then
                     If (Me.pFacilityCodeDestination IsNot Nothing) Then
-                        If (Me.pSyncType = ESyncType.DEFAULT OrElse Me.pSyncType = ESyncType.BIRTH) Then
+                        If (Me.pSyncType = ESyncType.ARRIVAL OrElse Me.pSyncType = ESyncType.BIRTH) Then
                             ' Sorting by passport version before date means the highest version
                             ' wins, not the latest date. Example: (v1, Jan, A), (v2, Mar, B), (v2,
                             ' Feb, C) sorts to A, C, B, so the result is B.
@@ -134,7 +134,7 @@ Namespace NServices.NSanitrace.NModels
             End Get
         End Property
 
-        Public ReadOnly Property pFacility() As AnimalMovementFacility Implements IAnimalNotification.pFacility
+        Public ReadOnly Property pFacility() As AnimalMovementFacility
             Get
                 Return Me.mGetFacility()
             End Get
