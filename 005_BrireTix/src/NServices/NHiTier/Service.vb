@@ -36,7 +36,7 @@ Partial Public Class Service
     ''' Sets the animal group
     ''' </summary>
     ''' <param name="iAnimalGroup">Animal group</param>
-    Public Overridable Sub mSetAnimalGroup(iAnimalGroup As EAnimalGroup)
+    Public Overridable Sub mSetAnimalGroup(iAnimalGroup As NEnums.EAnimalGroup)
         _animalGroup = iAnimalGroup
     End Sub
 
@@ -54,8 +54,8 @@ Partial Public Class Service
     Public Overrides Function mIsAvailable() As Boolean
         Dim mRet As Boolean = False
         Try
-            Dim tService As NHiTier.NServices.Service = Nothing
-            If Nothing Is tService Then
+            Dim tBetrieb As RelationAddress = mGetBetrieb()
+            If tBetrieb.pState.pEnum.Value <> EResponseState.SUCCESS Then
                 Throw New Exception("No data returned")
             Else
                 mRet = True
@@ -107,7 +107,7 @@ Partial Public Class Service
             End If
 
             If mHitComResponse.pIsSuccessful AndAlso (mHitComResponse.pNumberOfRows > 0) Then
-                Dim tHitComZeil As HitComZeil = mHitComResponse("BTR_D", Nothing, Nothing).First
+                Dim tHitComZeil As HitComZeil = mHitComResponse.pHitComZeilen("BTR_D", Nothing, Nothing).First
                 mRet.pBetriebsnummer = tHitComZeil.pValueLong("BNR15")
                 mRet.pName = tHitComZeil("NAME")
                 mRet.pName2 = tHitComZeil("NAME2")
@@ -517,11 +517,11 @@ Partial Public Class Service
 
         ' ToString("F") yields the enum name, for example ZUGANG, which selects that message's
         ' block of rows.
-        For Each tHitComZeil As HitComZeil In iHitComResponse(tMeldung, Nothing, Nothing)
+        For Each tHitComZeil As HitComZeil In iHitComResponse.pHitComZeilen(tMeldung, Nothing, Nothing)
             Dim tTnimalNotification As TAnimalNotification = Activator.CreateInstance(Of TAnimalNotification)()
             tTnimalNotification.pMeldung = mGetCode(Of EMeldung)(iMeldung)
             ' Every notification is tagged RIND here, whatever group was set with mSetAnimalGroup.
-            tTnimalNotification.pAnimalGroup = mGetCode(Of EAnimalGroup)(EAnimalGroup.RIND)
+            tTnimalNotification.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(NEnums.EAnimalGroup.RIND)
             tTnimalNotification.pOhrmarke = tHitComZeil.pValueLong("LOM")
             tTnimalNotification.pOhrmarkeAlpha = tHitComZeil("LOM_X")
             ' Movement date and notification date both come from the message type's date field.
@@ -570,10 +570,10 @@ Partial Public Class Service
 
     Private Function mConvertToAnimalDetails(ByVal iHitComResponse As HitComResponse, ByVal iLom As String) As AnimalDetails
         Dim tRet As AnimalDetails = Nothing
-        Dim tCount = iHitComResponse("#TIERSTAM", "LOM", iLom).Count()
+        Dim tCount = iHitComResponse.pHitComZeilen("#TIERSTAM", "LOM", iLom).Count()
         ' Only the first #TIERSTAM row for the ear tag is used. When there is none, the details
         ' are Nothing.
-        Dim tHitComZeil As HitComZeil = iHitComResponse("#TIERSTAM", "LOM", iLom).FirstOrDefault()
+        Dim tHitComZeil As HitComZeil = iHitComResponse.pHitComZeilen("#TIERSTAM", "LOM", iLom).FirstOrDefault()
 
         If tHitComZeil IsNot Nothing Then
             tRet = New AnimalDetails()
@@ -615,7 +615,7 @@ Partial Public Class Service
     End Sub
 
     Private _notifyAnimalChecked As Integer = 0
-    Private _animalGroup As EAnimalGroup
+    Private _animalGroup As NEnums.EAnimalGroup
     Private _betriebnummer As String
 
     ''' <summary>

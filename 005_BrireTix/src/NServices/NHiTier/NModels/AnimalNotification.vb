@@ -163,7 +163,7 @@ Namespace NServices.NHiTier.NModels
         End Property
 
 
-        Public ReadOnly Property pFacility() As AnimalMovementFacility Implements IAnimalNotification.pFacility
+        Public ReadOnly Property pFacility() As AnimalMovementFacility
             Get
                 ' A new facility is built on every read, even when pVorbesizerBetrieb is Nothing.
                 Return New AnimalMovementFacility(pVorbesizerBetrieb)
@@ -344,7 +344,7 @@ Namespace NServices.NHiTier.NModels
         Public Property pNotificationDate() As Date
         Public Property pSource() As String
         Public Property pRevoked() As Boolean
-        Public Property pSourceRelation() As Relation Implements IAnimalNotificationGroup.pSourceRelation
+        Public Property pSourceRelation() As Relation
 
 
         'interface properties

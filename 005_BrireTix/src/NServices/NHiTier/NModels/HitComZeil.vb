@@ -775,7 +775,7 @@ strAntwortParseText_exit:
         ''' </summary>
         ''' <param name="iField">Case sensitive name of the field. E.g. "AWZ1"</param>
         ''' <returns>The field value as string.</returns>
-        Public ReadOnly Property pValue(ByVal iField As String) As String
+        Default Public ReadOnly Property pValue(ByVal iField As String) As String
 
             Get
 
