@@ -46,24 +46,23 @@ Namespace NServices.NCommon.NExtensions
       ' The inner formatter builds the message first, and only then is it logged.
       Dim lMessage As Message = _formatter.SerializeRequest(iMessageVersion, iParameters)
 
-      mSave(lMessage, "RQ")
-
-      Return lMessage
+      Return mSave(lMessage, "RQ")
     End Function
     Public Function DeserializeReply(iMessage As Message, iParameters() As Object) As Object Implements IClientMessageFormatter.DeserializeReply
-      ' The reply is deserialized before it is logged, so the logged text comes from the message
-      ' after the inner formatter has read it.
-      Dim lParmeters As Object = _formatter.DeserializeReply(iMessage, iParameters)
-
-      mSave(iMessage, "RS")
-
-      Return lParmeters
+      ' The reply is logged first: the inner formatter consumes the message it reads.
+      Return _formatter.DeserializeReply(mSave(iMessage, "RS"), iParameters)
     End Function
 
 
-    Private Sub mSave(iMessage As Message, iType As String)
+    ''' <summary>
+    ''' A message can be read once, so while logging is on it is buffered: one copy is written and
+    ''' another is returned in its place.
+    ''' </summary>
+    Private Function mSave(iMessage As Message, iType As String) As Message
       If (Settings.pSoapLogEnabled) Then
-        Dim lContent As String = iMessage.ToString
+        Dim lBuffer As MessageBuffer = iMessage.CreateBufferedCopy(Integer.MaxValue)
+        iMessage = lBuffer.CreateMessage()
+        Dim lContent As String = lBuffer.CreateMessage().ToString
         ' The name holds a timestamp to seven fractional digits, the operation name and RQ or RS.
         Dim lFileName As String = String.Format("{0:yyyyMMdd-HHmmss-fffffff}", DateTime.Now) + " - " + _operation.Name + "-" + iType + ".xml"
         Dim lFilePath As String = IO.Path.Combine(Settings.pSoapLogFolder, lFileName)
@@ -73,7 +72,8 @@ Namespace NServices.NCommon.NExtensions
           mSaveTxt(lFilePath, lContent)
         End If
       End If
-    End Sub
+      Return iMessage
+    End Function
     ''' <summary>
     ''' Returns False after logging any parse or write error, and the caller then falls back to
     ''' plain text.
