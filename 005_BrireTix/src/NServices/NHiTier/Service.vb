@@ -359,14 +359,13 @@ Partial Public Class Service
         ElseIf iSyncObject.pFromDate IsNot Nothing Then
             ' Without a sync period, only movement dates are paged, in one-month windows. The loop
             ' runs while the start is not after the end, so the last window may cover a single
-            ' day. Revoked entries are not queried in this mode, since False is always passed,
-            ' whatever iRevokedYN says.
+            ' day.
             Dim tMoveEndDate As Date = If(iSyncObject.pUntilDate Is Nothing, Date.Now.Date, CDate(iSyncObject.pUntilDate))
             Dim tDateMove As Date = CDate(iSyncObject.pFromDate)
             While tDateMove <= tMoveEndDate
                 Dim tMoveUntilDate As Date = If((tDateMove.AddMonths(1) < tMoveEndDate), tDateMove.AddMonths(1), tMoveEndDate)
                 For Each tMoveType As EMeldung In tMoveOptions
-                    Dim tMovements = mMovementNotificationOverview(Of AnimalNotification)(tMoveType, iSyncType, tDateMove, tMoveUntilDate, iSyncObject.pSyncFromDate, iSyncObject.pSyncUntilDate, False, 5)
+                    Dim tMovements = mMovementNotificationOverview(Of AnimalNotification)(tMoveType, iSyncType, tDateMove, tMoveUntilDate, iSyncObject.pSyncFromDate, iSyncObject.pSyncUntilDate, iRevokedYN, 5)
                     If tMovements.pState IsNot Nothing AndAlso (tMovements.pState.pEnum = EResponseState.SUCCESS AndAlso tMovements.pNotifications IsNot Nothing) Then
                         If tMovements.pNotifications IsNot Nothing Then
                             For Each tMovement In tMovements.pNotifications
