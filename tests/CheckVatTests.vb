@@ -2,8 +2,14 @@ Imports BrireTix.NServices
 Imports StandIns
 Imports Xunit
 
+<Collection("Framework")>
 Public Class CheckVatTests
     Private Shared ReadOnly _host As Host = Host.mStart()
+    Friend Shared ReadOnly Property pHost As Host
+        Get
+            Return _host
+        End Get
+    End Property
 
     Friend Shared Function mService() As NCheckVat.Service
         Dim vService As New NCheckVat.Service()

@@ -25,7 +25,7 @@ Namespace NServices.NBSSupport.NServices
     ''' </summary>
     Protected Overrides Function GetWebRequest(iUri As Uri) As WebRequest
       Dim lWebRequest As HttpWebRequest = DirectCast(MyBase.GetWebRequest(iUri), HttpWebRequest)
-      Dim lCredential As System.Net.NetworkCredential = lWebRequest.Credentials.GetCredential(iUri, "Basic")
+      Dim lCredential As System.Net.NetworkCredential = lWebRequest.Credentials?.GetCredential(iUri, "Basic")
 
       If (lCredential IsNot Nothing) Then
 

@@ -95,7 +95,7 @@ Namespace NServices.NCommon.NModels
       If Not IsNumeric(iCode) Then
 
         'Bepaal de enumwaarde. Plaats een C_ voor de code indien de eerste tekenreeks een cijfer is (Als enumwaarde)
-        If iCode IsNot Nothing AndAlso IsNumeric(iCode.First) Then iCode = "C_" & iCode
+        If Not String.IsNullOrEmpty(iCode) AndAlso IsNumeric(iCode.First) Then iCode = "C_" & iCode
         If iCode IsNot Nothing Then iCode = iCode.Replace("-", "_")
         If iCode IsNot Nothing Then iCode = iCode.Replace(" ", "_")
 

@@ -30,7 +30,7 @@ Namespace NServices.NCommon.NModels
 
     Public Function mGetExpectedTime() As TimeSpan
       Dim result As New TimeSpan
-      Dim bytesLeft As ULong = _bytesTotal - _bytesFinished
+      Dim bytesLeft As ULong = If(_bytesTotal > _bytesFinished, _bytesTotal - _bytesFinished, 0UL)
       Dim bytesPerSecond As ULong = mGetBytesPerSecond()
 
       If bytesPerSecond > 0 Then result = New TimeSpan(0, 0, CInt(bytesLeft / bytesPerSecond))
