@@ -17,6 +17,7 @@ Public Class Assembly
                 ' List all the assemblies that are in the same folder as this one.
                 Dim tAssemblies As New List(Of String)()
                 For Each tItem In AppDomain.CurrentDomain.GetAssemblies()
+                    If tItem.IsDynamic Then Continue For
                     Dim tName As AssemblyName = tItem.GetName()
                     Dim tCodeBase As New Uri(tName.CodeBase)
                     If (tCodeBase.LocalPath.ToLower().StartsWith(tPath.ToLower())) Then

@@ -64,7 +64,7 @@ Public Class Http
                 tValue = String.Format("{{{0}}}", System.String.Join(", ", tArray.ToArray()))
             End If
 
-            If tValue Is Nothing AndAlso GetType(IIdentifiable).IsAssignableFrom(iValue.GetType()) Then
+            If GetType(IIdentifiable).IsAssignableFrom(iValue.GetType()) Then
                 tValue = DirectCast(iValue, IIdentifiable).pId
             End If
 

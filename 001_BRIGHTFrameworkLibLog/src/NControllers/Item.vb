@@ -70,7 +70,7 @@ Namespace NControllers
 
             Try
                 'Prepara el stacktrace inicial
-                If iException IsNot Nothing Then vStack = iException.StackTrace
+                If iException IsNot Nothing AndAlso iException.StackTrace IsNot Nothing Then vStack = iException.StackTrace
 
                 'Prepara el stacktrace propio
                 vStackTrace = New StackTrace(True)

@@ -8,5 +8,9 @@ Namespace NEnums
         OK = 1
         FAILED = 2
         WARNING = 3
+        Exception = 4
+        Logging = 5
+        [Error] = 6
+        INFO = 7
     End Enum
 End Namespace

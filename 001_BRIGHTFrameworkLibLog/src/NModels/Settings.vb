@@ -22,7 +22,7 @@ Namespace NModels
             Dim vResult As DirectoryInfo = Nothing
 
             vFolder = Me._folder
-            If vFolder Is Nothing Then vFolder = System.IO.Path.GetDirectoryName(Assembly.GetExecutingAssembly().GetName().CodeBase) & "\Log"
+            If vFolder Is Nothing Then vFolder = System.IO.Path.GetDirectoryName(New Uri(Assembly.GetExecutingAssembly().GetName().CodeBase).LocalPath) & "\Log"
 
             If vFolder.StartsWith("file:\") Then
                 vFolder = vFolder.Substring(6)
