@@ -92,7 +92,9 @@ Public Class Ftp
                 vYear = vLine.Substring(6, 4)
                 vMonth = vLine.Substring(0, 2)
                 vDay = vLine.Substring(3, 2)
-                vHour = vLine.Substring(12, 2)
+                ' The listing gives 12-hour times with AM or PM at 17: 12:05AM is 0:05, 10:42PM is 22:42.
+                vHour = vLine.Substring(12, 2) Mod 12
+                If vLine.Substring(17, 2) = "PM" Then vHour += 12
                 vMinute = vLine.Substring(15, 2)
                 vSecond = 0
 
@@ -388,7 +390,7 @@ Public Class Ftp
                         End If
                     End While
 
-                    If iMethod = EMethod.UPLOAD Then RaiseEvent eUploadStateChange(100, vStateAverage, vUrl, False)
+                    If iMethod = EMethod.UPLOAD Then RaiseEvent eUploadStateChange(100, vStateAverage, vUrl, True)
                 End Using
             End If
 
@@ -440,7 +442,7 @@ Public Class Ftp
                         End If
                     End While
 
-                    If iMethod = EMethod.DOWNLOAD Then RaiseEvent eDownloadStateChange(100, vStateAverage, vUrl, False)
+                    If iMethod = EMethod.DOWNLOAD Then RaiseEvent eDownloadStateChange(100, vStateAverage, vUrl, True)
 
                     ' The whole response body is held in memory; LIST results come back through
                     ' this same path.
