@@ -6,6 +6,7 @@ Imports BRIGHT_Framework_Lib_Log.NEnums
 Imports BRIGHT_Framework_Lib_Log.NModels
 Imports Xunit
 
+<Collection("Web request")>
 Public Class LogTests
     Private Class Animal
         Implements IIdentifiable

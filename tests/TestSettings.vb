@@ -1,0 +1,16 @@
+Imports Xunit
+Imports Xunit.Abstractions
+
+' The log's settings and the SOAP log switch are process-wide, so tests run one after another, and
+' the tests inside a web request run last: from then on Mono's System.Web reads web configuration,
+' which doesn't list the program's SOAP extensions.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: TestCollectionOrderer("Tests.ByName", "Tests")>
+
+Public Class ByName
+    Implements ITestCollectionOrderer
+
+    Public Function OrderTestCollections(iCollections As IEnumerable(Of ITestCollection)) As IEnumerable(Of ITestCollection) Implements ITestCollectionOrderer.OrderTestCollections
+        Return iCollections.OrderBy(Function(c) c.DisplayName, StringComparer.Ordinal)
+    End Function
+End Class
