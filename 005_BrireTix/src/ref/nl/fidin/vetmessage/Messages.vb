@@ -1,0 +1,232 @@
+Namespace ref.nl.fidin.vetmessage
+    
+    ''' <summary>
+    ''' The product is asked for by EAN.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.fidin.nl/bct/getProductInfoRequest")>  _
+    Public Class getProductInfoRequest
+        
+        Private credentialsField As CredentialsType
+        
+        Private eancodeField As String
+        
+        Public Property Credentials() As CredentialsType
+            Get
+                Return Me.credentialsField
+            End Get
+            Set
+                Me.credentialsField = value
+            End Set
+        End Property
+        
+        Public Property eancode() As String
+            Get
+                Return Me.eancodeField
+            End Get
+            Set
+                Me.eancodeField = value
+            End Set
+        End Property
+        
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.fidin.nl/bct/getProductInfoResponse")>  _
+    Public Class getProductInfoResponse
+        
+        Private completeProductField As completeProductType
+        
+        Private producentField As leverancierInfoType
+        
+        <System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.fidin.nl/bct/Types")>  _
+        Public Property completeProduct() As completeProductType
+            Get
+                Return Me.completeProductField
+            End Get
+            Set
+                Me.completeProductField = value
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.fidin.nl/bct/Types")>  _
+        Public Property producent() As leverancierInfoType
+            Get
+                Return Me.producentField
+            End Get
+            Set
+                Me.producentField = value
+            End Set
+        End Property
+        
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.fidin.nl/bct/getAllProductEANVersionsRequest")>  _
+    Public Class getAllProductEANVersionsRequest
+        
+        Private credentialsField As CredentialsType
+        
+        Private leverancierIdField As String
+        
+        Public Property Credentials() As CredentialsType
+            Get
+                Return Me.credentialsField
+            End Get
+            Set
+                Me.credentialsField = value
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="integer")>  _
+        Public Property leverancierId() As String
+            Get
+                Return Me.leverancierIdField
+            End Get
+            Set
+                Me.leverancierIdField = value
+            End Set
+        End Property
+        
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.fidin.nl/bct/getLeveranciersRequest")>  _
+    Public Class getLeveranciersRequest
+        
+        Private credentialsField As CredentialsType
+        
+        Public Property Credentials() As CredentialsType
+            Get
+                Return Me.credentialsField
+            End Get
+            Set
+                Me.credentialsField = value
+            End Set
+        End Property
+        
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.fidin.nl/bct/getLeveranciersResponse")>  _
+    Public Class getLeveranciersResponse
+        
+        Private leverancierField As leverancierInfoType()
+        
+        <System.Xml.Serialization.XmlElementAttribute("leverancier", [Namespace]:="http://www.fidin.nl/bct/Types")>  _
+        Public Property leverancier() As leverancierInfoType()
+            Get
+                Return Me.leverancierField
+            End Get
+            Set
+                Me.leverancierField = value
+            End Set
+        End Property
+        
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.fidin.nl/bct/getAllActualPrijsInfoRequest")>  _
+    Public Class getAllActualPrijsInfoRequest
+        
+        Private credentialsField As CredentialsType
+        
+        Private leverancierIdField As String
+        
+        Public Property Credentials() As CredentialsType
+            Get
+                Return Me.credentialsField
+            End Get
+            Set
+                Me.credentialsField = value
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="integer")>  _
+        Public Property leverancierId() As String
+            Get
+                Return Me.leverancierIdField
+            End Get
+            Set
+                Me.leverancierIdField = value
+            End Set
+        End Property
+        
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.fidin.nl/bct/getUpdatePrijsStaffelsRequest")>  _
+    Public Class getUpdatePrijsStaffelsRequest
+        
+        Private credentialsField As CredentialsType
+        
+        Private dateField As Date
+        
+        Private leverancierIdField As String
+        
+        Public Property Credentials() As CredentialsType
+            Get
+                Return Me.credentialsField
+            End Get
+            Set
+                Me.credentialsField = value
+            End Set
+        End Property
+        
+        Public Property [date]() As Date
+            Get
+                Return Me.dateField
+            End Get
+            Set
+                Me.dateField = value
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="integer", IsNullable:=true)>  _
+        Public Property leverancierId() As String
+            Get
+                Return Me.leverancierIdField
+            End Get
+            Set
+                Me.leverancierIdField = value
+            End Set
+        End Property
+        
+    End Class
+    
+    ''' <summary>
+    ''' No member of this reply is read here.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.fidin.nl/bct/getAfzetResponse")>  _
+    Public Class getAfzetResponse
+        
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.fidin.nl/bct/Types")>  _
+    Public Class leveranciersType
+        
+        Private leverancierField As leverancierInfoType
+        
+        Public Property leverancier() As leverancierInfoType
+            Get
+                Return Me.leverancierField
+            End Get
+            Set
+                Me.leverancierField = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Namespace
