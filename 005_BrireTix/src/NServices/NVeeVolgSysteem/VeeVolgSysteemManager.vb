@@ -4,7 +4,7 @@ Namespace NServices.NVeeVolgSysteem
 	''' instead of throwing.
 	''' </summary>
 	Public Class VeeVolgSysteemManager
-		Inherits NServices.NCommon.ServiceReference(Of NServices.NVeeVolgSysteem.NServices.VeeVolgSysteemClient)
+		Inherits BrireTix.NServices.NCommon.ServiceReference(Of BrireTix.NServices.NVeeVolgSysteem.NServices.VeeVolgSysteemClient)
 
 #Region "Callable methods"
 		Public Overridable Function mDownloadAnimaldata(iProccessedAnimalsYN As Boolean, iDeletedAnimalsYN As Boolean) As NModels.DownloadAnimaldataResponse
@@ -26,13 +26,13 @@ Namespace NServices.NVeeVolgSysteem
 				' Items must not be Nothing here; ToList on Nothing throws, and the call then
 				' reports ERROR.
 				qResult.pItems = mProcessDownloadItems(qResponse.Items)
-				qResult.pState = mGetCode(NCommon.NEnums.EResponseState.SUCCESS)
+				qResult.pState = mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.SUCCESS)
 
 			Catch ex As Exception
 				'Something went whrong. Log and return error
 				mLog(ex)
 				qResult.pException = ex
-				qResult.pState = mGetCode(NCommon.NEnums.EResponseState.ERROR)
+				qResult.pState = mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.ERROR)
 			End Try
 
 			'Return result
@@ -65,17 +65,17 @@ Namespace NServices.NVeeVolgSysteem
 					'Check response
 					If Not qResponse.Succes Then Throw New NExceptions.VeeVolgSysteemException(qResponse)
 
-					qResult.pState = mGetCode(NCommon.NEnums.EResponseState.SUCCESS)
+					qResult.pState = mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.SUCCESS)
 				Else
 					'niks te doen, maar alles is gelukt
-					qResult.pState = mGetCode(NCommon.NEnums.EResponseState.NOT_NEEDED)
+					qResult.pState = mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.NOT_NEEDED)
 				End If
 
 			Catch ex As Exception
 				'Something went whrong. Log and return error
 				mLog(ex)
 				qResult.pException = ex
-				qResult.pState = mGetCode(NCommon.NEnums.EResponseState.ERROR)
+				qResult.pState = mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.ERROR)
 			End Try
 
 			'Return result
@@ -100,13 +100,13 @@ Namespace NServices.NVeeVolgSysteem
 				If Not qResponse.Succes Then Throw New NExceptions.VeeVolgSysteemException(qResponse)
 
 				qResult.pItems = mProcessUploadItems(qResponse.Items)
-				qResult.pState = mGetCode(NCommon.NEnums.EResponseState.SUCCESS)
+				qResult.pState = mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.SUCCESS)
 
 			Catch ex As Exception
 				'Something went whrong. Log and return error
 				mLog(ex)
 				qResult.pException = ex
-				qResult.pState = mGetCode(NCommon.NEnums.EResponseState.ERROR)
+				qResult.pState = mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.ERROR)
 			End Try
 
 			'Return result
@@ -131,13 +131,13 @@ Namespace NServices.NVeeVolgSysteem
 				If Not qResponse.Succes Then Throw New NExceptions.VeeVolgSysteemException(qResponse)
 
 				qResult.pItems = mProcessUploadItems(qResponse.Items)
-				qResult.pState = mGetCode(NCommon.NEnums.EResponseState.SUCCESS)
+				qResult.pState = mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.SUCCESS)
 
 			Catch ex As Exception
 				'Something went whrong. Log and return error
 				mLog(ex)
 				qResult.pException = ex
-				qResult.pState = mGetCode(NCommon.NEnums.EResponseState.ERROR)
+				qResult.pState = mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.ERROR)
 			End Try
 
 			'Return result

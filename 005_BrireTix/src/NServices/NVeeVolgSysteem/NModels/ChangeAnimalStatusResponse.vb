@@ -3,6 +3,6 @@ Namespace NServices.NVeeVolgSysteem.NModels
 	''' Carries only the state and any exception; NOT_NEEDED means no ids were given.
 	''' </summary>
 	Public Class ChangeAnimalStatusResponse
-		Inherits NServices.NCommon.Response
+		Inherits BrireTix.NServices.NCommon.Response
 	End Class
 End Namespace

@@ -3,7 +3,7 @@ Namespace NServices.NVeeVolgSysteem.NModels
 	''' pItems stays Nothing unless the download reported success.
 	''' </summary>
 	Public Class DownloadAnimaldataResponse
-		Inherits NServices.NCommon.Response
+		Inherits BrireTix.NServices.NCommon.Response
 
 		Public Property pItems As IList(Of ref.nl.calvador.veevolgsysteem.DownloadItem)
 	End Class

@@ -3,7 +3,7 @@ Namespace NServices.NVeeVolgSysteem.NModels
 	''' pItems is set only on success and is then never Nothing.
 	''' </summary>
 	Public Class UploadResponse
-		Inherits NServices.NCommon.Response
+		Inherits BrireTix.NServices.NCommon.Response
 
 		Public Property pItems As IList(Of UploadItemResponse)
 	End Class

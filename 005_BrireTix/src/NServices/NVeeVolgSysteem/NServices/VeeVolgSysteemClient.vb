@@ -4,7 +4,7 @@ Namespace NServices.NVeeVolgSysteem.NServices
 	''' </summary>
 	Public Class VeeVolgSysteemClient
 		Inherits ref.nl.calvador.veevolgsysteem.VeeVolgSysteemSoapClient
-		Implements NServices.NCommon.NInterfaces.IServiceReference
+		Implements BrireTix.NServices.NCommon.NInterfaces.IServiceReference
 
 		Public Sub New(iBinding As ServiceModel.Channels.Binding, iRemoteAddress As ServiceModel.EndpointAddress)
 			MyBase.New(iBinding, iRemoteAddress)
