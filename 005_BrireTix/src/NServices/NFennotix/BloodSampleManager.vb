@@ -3,7 +3,7 @@ Imports System.ServiceModel.Channels
 
 Namespace NServices.NFennotix
     Public Class BloodSampleManager
-        Inherits NServices.NCommon.ServiceReference(Of NServices.NFennotix.NServices.BloodSampleManagerClient)
+        Inherits BrireTix.NServices.NCommon.ServiceReference(Of BrireTix.NServices.NFennotix.NServices.BloodSampleManagerClient)
 
         ''' <summary>
         ''' Unlike the other managers, nothing is caught here and exceptions reach the caller.
@@ -29,8 +29,8 @@ Namespace NServices.NFennotix
             Return qBinding
         End Function
 
-        Protected Overrides Function mGetConnection() As NServices.NFennotix.NServices.BloodSampleManagerClient
-            Dim qClient As NServices.NFennotix.NServices.BloodSampleManagerClient = MyBase.mGetConnection()
+        Protected Overrides Function mGetConnection() As BrireTix.NServices.NFennotix.NServices.BloodSampleManagerClient
+            Dim qClient As BrireTix.NServices.NFennotix.NServices.BloodSampleManagerClient = MyBase.mGetConnection()
             Dim qBindingElements As BindingElementCollection = qClient.Endpoint.Binding.CreateBindingElements()
             ' Lets the client accept replies without a security header. The flag lives on the
             ' binding element, so the binding is rebuilt as a CustomBinding.

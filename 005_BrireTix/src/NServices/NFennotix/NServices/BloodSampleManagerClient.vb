@@ -6,7 +6,7 @@ Namespace NServices.NFennotix.NServices
     ''' </summary>
     Public Class BloodSampleManagerClient
         Inherits ref.de.fennotix.bloodsamplemanager.BloodSampleManagerClient
-        Implements NServices.NCommon.NInterfaces.IServiceReference
+        Implements BrireTix.NServices.NCommon.NInterfaces.IServiceReference
 
         Public Sub New(iBinding As Binding, iRemoteAddress As System.ServiceModel.EndpointAddress)
             MyBase.New(iBinding, iRemoteAddress)
