@@ -57,6 +57,16 @@ Namespace NServices.NSchippers.NServices
 
 			Return lOverview
 		End Function
+		Public Function mGetData(iRequest As DataRequest) As DataResponse
+			Dim lData = New DataResponse()
+			Dim lResponse = mDownload(mGetUrl(iRequest))
+
+			If Not String.IsNullOrEmpty(lResponse) Then
+				lData = JsonConvert.DeserializeObject(Of DataResponse)(lResponse)
+			End If
+
+			Return lData
+		End Function
 		Private Function mGetUrl(iRequest As OverviewRequest) As String
 			Dim lUrl = _remoteAddress.Uri.AbsoluteUri
 			lUrl = lUrl.Replace("\", "/")
