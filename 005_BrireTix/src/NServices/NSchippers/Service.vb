@@ -1,7 +1,7 @@
 Namespace NServices.NSchippers
 
 	Public Class Service
-		Inherits NCommon.ServiceReference(Of BrireTix.NServices.NSchippers.NServices.Service)
+		Inherits NCommon.ServiceReference(Of NServices.Service)
 
 		' STATIC
 
@@ -39,7 +39,7 @@ Namespace NServices.NSchippers
 		End Function
 
 		' OVERRIDES
-		Protected Overrides Function mGetConnection() As BrireTix.NServices.NSchippers.NServices.Service
+		Protected Overrides Function mGetConnection() As NServices.Service
 			Dim lService = MyBase.mGetConnection()
 			' Set on every call so the REST client can read the current username and password for
 			' Basic authentication.
