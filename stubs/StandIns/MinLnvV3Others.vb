@@ -1,0 +1,196 @@
+' Stand-in for the V3 services of the Dutch livestock registry: authorisations (MachtigingenV3), tag
+' types (MerkenV3), reference codes (ReferentieV3), information products (InfoverstrekkingV3) and
+' mutation orders (MutatiesV3). Not the real services: replies are computed from the request, from
+' the holdings, tag types and codes held in data/minlnv-v3.xml and from what earlier requests stored.
+Imports System.Xml.Linq
+
+''' <summary>Data the V3 stand-ins hold, read once from data/minlnv-v3.xml.</summary>
+Public Module MinLnvV3Data
+    Public ReadOnly pData As XElement = XElement.Load(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(MinLnvV3Data).Assembly.Location), "data", "minlnv-v3.xml"))
+End Module
+
+''' <summary>Holdings by UBN and authorisations: listed, added and ended.</summary>
+Public Class MinLnvV3MachtigingenHandler
+    Inherits MinLnvV3Handler
+
+    ''' <summary>Authorisations: holder, authorised, type, begin, end.</summary>
+    Public ReadOnly pMachtigingen As New List(Of String())
+
+    Protected Overrides ReadOnly Property pName As String
+        Get
+            Return "machtigingen"
+        End Get
+    End Property
+
+    Protected Overrides Function mAnswer(iOperation As String, iRequest As XElement, ByRef oMember As String) As Object
+        Select Case iOperation
+            Case "rdplgnMEUBNWaarvoorGemachtigd"
+                oMember = "rdplnMEUBNWaarvoorGemachtigdResponse"
+                Dim vUnit = F(iRequest, "selMeldingeenheid")
+                Dim vHoldings = MinLnvV3Data.pData.Elements("holding").Where(Function(h) vUnit Is Nothing OrElse h.@ubn = vUnit).ToList()
+                If vHoldings.Count = 0 Then Return {mResult("IRD-00212", "Meldingeenheid niet gevonden")}
+                Return {mResult()}.Concat(vHoldings.Select(Function(h) New XElement(pNs + "meldingeenheidgegevens", E("MEnummer", h.@ubn),
+                    E("adresOmsME", h.@address), E("postcodeME", h.@zip), E("plaatsnaamME", h.@city), E("typeBedrijfsvestiging", h.@type),
+                    E("relatienummerHouder", h.@relation), E("naamHouder", h.@name))))
+            Case "rdplnMachtigingen"
+                oMember = "rdplnMachtigingenResponse"
+                Dim vRelation = F(iRequest, "relatienummer")
+                Dim vFound = pMachtigingen.Where(Function(m) m(0) = vRelation OrElse m(1) = vRelation).Where(Function(m) F(iRequest, "historieIndicator") = "J" OrElse mDate(m(4)) >= Date.Today).ToList()
+                If vFound.Count = 0 Then Return {mResult("IRD-00212", "Geen machtigingen")}
+                Return {mResult()}.Concat(vFound.Select(Function(m)
+                                                            Dim vHolding = MinLnvV3Data.pData.Elements("holding").FirstOrDefault(Function(h) h.@relation = m(0))
+                                                            Return New XElement(pNs + "machtiginggegevens", E("relatienummerHouder", m(0)), E("relatienummerGemachtigde", m(1)),
+                                                                E("naam", vHolding?.@name), E("adresOms", vHolding?.@address), E("postcodeOms", vHolding?.@zip), E("plaatsnaam", vHolding?.@city),
+                                                                E("typeMachtiging", m(2)), E("beginDatum", m(3)), E("eindDatum", m(4)))
+                                                        End Function))
+            Case "vastleggenMachtigingen", "beeindigenMachtigingen"
+                Dim vAdd = iOperation = "vastleggenMachtigingen"
+                oMember = iOperation & "Response"
+                Dim vLines = iRequest.Elements().Where(Function(e) e.Name.LocalName = If(vAdd, "machtiging", "machtigingEinde")).ToList()
+                Return {E("requestID", F(iRequest, "requestID"))}.Concat(vLines.Select(Function(l)
+                    Dim vLine = {F(l, "relatienummerHouder"), F(l, "relatienummerGemachtigde"), F(l, "typeMachtiging"), F(l, "datumIngang"), F(l, "datumEinde")}
+                    Dim vError As String = Nothing
+                    Dim vExisting = pMachtigingen.FirstOrDefault(Function(m) m(0) = vLine(0) AndAlso m(1) = vLine(1) AndAlso m(2) = vLine(2))
+                    If Not MinLnvV3Data.pData.Elements("holding").Any(Function(h) h.@relation = vLine(0)) Then
+                        vError = "IRD-10362"
+                    ElseIf vAdd AndAlso vExisting Is Nothing Then
+                        pMachtigingen.Add(vLine)
+                    ElseIf vAdd Then
+                        vError = "IRD-10400"
+                    ElseIf vExisting Is Nothing Then
+                        vError = "IRD-10401"
+                    Else
+                        vExisting(4) = vLine(4)
+                    End If
+                    Return New XElement(pNs + If(vAdd, "machtigingenResponse", "machtigingEindeResponse"), E("relatienummerHouder", vLine(0)),
+                        E("relatienummerGemachtigde", vLine(1)), E("datumIngang", vLine(3)), E("datumEinde", vLine(4)), E("typeMachtiging", vLine(2)),
+                        E("codeOvereenkomst", "1414"), mResult(vError, If(vError Is Nothing, Nothing, "Machtiging niet verwerkt")), E("korteOmschrijvingOvereenkomst", "Machtiging " & vLine(2)))
+                End Function))
+        End Select
+        Throw New NotSupportedException(iOperation)
+    End Function
+End Class
+
+''' <summary>Tag types held, filtered on order type and species.</summary>
+Public Class MinLnvV3MerkenHandler
+    Inherits MinLnvV3Handler
+
+    Protected Overrides ReadOnly Property pName As String
+        Get
+            Return "merken"
+        End Get
+    End Property
+
+    Protected Overrides Function mAnswer(iOperation As String, iRequest As XElement, ByRef oMember As String) As Object
+        If iOperation <> "raadplegenMerktypen" Then Throw New NotSupportedException(iOperation)
+        oMember = "merktypenResponse"
+        Dim vTypes = MinLnvV3Data.pData.Elements("tagtype").Where(Function(t) t.@order = F(iRequest, "selTypeBestelling") AndAlso (F(iRequest, "selDierSoort") Is Nothing OrElse t.@species = F(iRequest, "selDierSoort"))).ToList()
+        Return {mResult(If(vTypes.Count = 0, "IRD-00300", Nothing), If(vTypes.Count = 0, "Geen merktypen", Nothing))}.Concat(vTypes.Select(Function(t) New XElement(pNs + "merkentype",
+            E("aantalLos", t.@loose), E("aantalPerCollo", t.@perpack), E("code", t.@code), E("dierSoort", t.@species), E("codeFabrikant", t.@factory),
+            E("codeLeverancier", t.@supplier), E("naamLeverancier", t.@suppliername), E("codeSoortMerk", t.@kind), E("codeVormOormerk", t.@shape), E("omschrijvingMerktype", t.@description))))
+    End Function
+End Class
+
+''' <summary>Reference code lists held per domain, plus species, EU countries and hair colours.</summary>
+Public Class MinLnvV3ReferentieHandler
+    Inherits MinLnvV3Handler
+
+    Protected Overrides ReadOnly Property pName As String
+        Get
+            Return "referentie"
+        End Get
+    End Property
+
+    Protected Overrides Function mAnswer(iOperation As String, iRequest As XElement, ByRef oMember As String) As Object
+        Dim vList = {"raadplegenDomeinen", "domein", "domeinen", F(iRequest, "selDomeincode"), "omschrijving",
+                     "raadplegenDiersoorten", "diersoorten", "diersoorten", "DIERSOORT", "naam",
+                     "raadplegenEULanden", "euLand", "EUlanden", "EULAND", "naam",
+                     "raadplegenHaarkleuren", "haarkleur", "haarkleuren", "HAARKLEUR", "omschrijving"}
+        Dim vIndex = Array.IndexOf(vList, iOperation)
+        If vIndex < 0 Then Throw New NotSupportedException(iOperation)
+        oMember = vList(vIndex + 2) & "Response"
+        Dim vCodes = MinLnvV3Data.pData.Elements("domain").Where(Function(d) d.@name = vList(vIndex + 3)).Elements("code").ToList()
+        Return {E("requestID", F(iRequest, "requestID"))}.Concat(vCodes.Select(Function(c) New XElement(pNs + vList(vIndex + 1),
+            E("code", c.@value), E(vList(vIndex + 4), c.@description), E("datumIngang", "01-01-2000")))).Concat({mResult()})
+    End Function
+End Class
+
+''' <summary>Delivery addresses and information products held; orders stored and listed.</summary>
+Public Class MinLnvV3InfoverstrekkingHandler
+    Inherits MinLnvV3Handler
+
+    Public Class Order
+        Public pNumber As Long, pRelation, pProduct, pMail, pFrom, pUntil As String, pCreated As Date
+    End Class
+
+    Public ReadOnly pOrders As New List(Of Order)
+    Private _next As Long = 5000
+
+    Protected Overrides ReadOnly Property pName As String
+        Get
+            Return "infoverstrekking"
+        End Get
+    End Property
+
+    Protected Overrides ReadOnly Property pBare As Boolean
+        Get
+            Return True
+        End Get
+    End Property
+
+    Protected Overrides Function mAnswer(iOperation As String, iRequest As XElement, ByRef oMember As String) As Object
+        Select Case iOperation
+            Case "raadplegenOntvangstadressen"
+                Dim vHolding = MinLnvV3Data.pData.Elements("holding").FirstOrDefault(Function(h) h.@relation = F(iRequest, "selRelatienummerHouder"))
+                If vHolding Is Nothing Then Return {mResult("IRD-00212", "Relatie niet gevonden")}
+                Return {New XElement(pNs + "ontvangstAdres", E("relatienummer", vHolding.@relation), E("adresOmschrijving", vHolding.@address),
+                    E("postCode", vHolding.@zip), E("woonplaats", vHolding.@city), E("adresType", "FO")), mResult()}
+            Case "raadplegenInformatieproduct"
+                Return MinLnvV3Data.pData.Elements("product").Select(Function(p) New XElement(pNs + "raadpInfoProd", E("codeProduct", p.@code),
+                    E("productOmschrijving", p.@description), E("codeMedium", p.@medium), E("codeWijzeVerzending", p.@shipping), E("voorgeschrevenFrequentie", p.@frequency))).Concat({mResult()})
+            Case "vastleggenAanvraagInformatieproduct"
+                Dim vProduct = MinLnvV3Data.pData.Elements("product").FirstOrDefault(Function(p) p.@code = F(iRequest, "codeProduct"))
+                If vProduct Is Nothing OrElse F(iRequest, "relatienummerHouder") Is Nothing Then Return {mResult("IRD-00400", "Product of relatie onbekend")}
+                Dim vOrder As New Order With {.pNumber = Threading.Interlocked.Increment(_next), .pRelation = F(iRequest, "relatienummerHouder"),
+                    .pProduct = vProduct.@code, .pMail = F(iRequest, "emailAdres"), .pFrom = F(iRequest, "datumIngang"), .pUntil = F(iRequest, "datumEinde"), .pCreated = Date.Now}
+                pOrders.Add(vOrder)
+                Return {E("aanvraagnummer", vOrder.pNumber), E("orderVolgnummer", 1), mResult()}
+            Case "raadplegenAanvraagInformatieproduct"
+                Dim vFound = pOrders.Where(Function(o) o.pRelation = F(iRequest, "relatienummerHouder") AndAlso
+                    (F(iRequest, "selInformatieproductCode") Is Nothing OrElse o.pProduct = F(iRequest, "selInformatieproductCode")) AndAlso
+                    (F(iRequest, "selDatumIngangAanvInfoProd") Is Nothing OrElse mDate(o.pFrom) >= mDate(F(iRequest, "selDatumIngangAanvInfoProd")))).ToList()
+                Return vFound.Select(Function(o) New XElement(pNs + "raadpAanvInfoProd", E("aanvraagnummer", o.pNumber), E("informatieproductCode", o.pProduct),
+                    E("datumAanvraag", mText(o.pCreated)), E("datumIngangAanvInfoProd", o.pFrom), E("datumEindeAanvInfoProd", o.pUntil), E("emailAdres", o.pMail), E("codeStatus", "A"))).Concat({mResult()})
+        End Select
+        Throw New NotSupportedException(iOperation)
+    End Function
+End Class
+
+''' <summary>Mutation orders: the information-product orders made in the asked period.</summary>
+Public Class MinLnvV3MutatiesHandler
+    Inherits MinLnvV3Handler
+
+    Protected Overrides ReadOnly Property pName As String
+        Get
+            Return "mutaties"
+        End Get
+    End Property
+
+    Protected Overrides ReadOnly Property pBare As Boolean
+        Get
+            Return True
+        End Get
+    End Property
+
+    Protected Overrides Function mAnswer(iOperation As String, iRequest As XElement, ByRef oMember As String) As Object
+        If iOperation <> "raadplegenMutatieOrders" Then Throw New NotSupportedException(iOperation)
+        Dim vFormat = "dd-MM-yyyy HH:mm:ss"
+        Dim vFrom = Date.ParseExact(F(iRequest, "datumTijdBegin"), vFormat, Globalization.CultureInfo.InvariantCulture)
+        Dim vUntil = Date.ParseExact(F(iRequest, "datumTijdEinde"), vFormat, Globalization.CultureInfo.InvariantCulture)
+        Dim vStore = _host.mGet(Of MinLnvV3InfoverstrekkingHandler)()
+        SyncLock vStore
+            Return vStore.pOrders.Where(Function(o) o.pCreated >= vFrom AndAlso o.pCreated <= vUntil).Select(Function(o) New XElement(pNs + "mutatieOrder",
+                E("infoProdCode", o.pProduct), E("aanvraagnummer", o.pNumber), E("orderVolgnummer", 1), E("aanmaakDatumTijd", o.pCreated.ToString(vFormat)))).ToList().Concat({mResult()}).ToList()
+        End SyncLock
+    End Function
+End Class
