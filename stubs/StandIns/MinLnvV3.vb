@@ -124,7 +124,7 @@ Public Class MinLnvV3MeldingenHandler
                 Dim vWithdrawn = pMeldingen.FirstOrDefault(Function(m) m.pNumber.ToString() = F(iRequest, "meldingnummer") AndAlso m.pUnit = F(iRequest, "meldingeenheid"))
                 If vWithdrawn Is Nothing OrElse vWithdrawn.pStatus = "IT" Then Return {mResult("IRD-00050", "Melding niet gevonden of al ingetrokken")}
                 vWithdrawn.pStatus = "IT"
-                Return {mResult(), E("meldingnummer", vWithdrawn.pNumber)}
+                Return {E("meldingnummer", vWithdrawn.pNumber), mResult()}
         End Select
         ' vastleggen<Type>Melding: the response list element and the date field per type
         Dim vTypes As New Dictionary(Of String, String()) From {
@@ -214,7 +214,7 @@ Public Class MinLnvV3DierenHandler
         Dim vBirth = vMeldingen.FirstOrDefault(Function(m) m.pType = "GER")
         vStays.Reverse()
         Return vSelection.Concat({mResult(),
-            New XElement(pNs + "dierDetails", E("dierSoort", vFirst.pSpecies), E("dierLandcode", vFirst.pCountry), E("dierLevensnummer", vAnimal),
+            New XElement(pNs + "dierDetails", E("dierLandcode", vFirst.pCountry), E("dierLevensnummer", vAnimal), E("dierSoort", vFirst.pSpecies),
                 E("geboorteDatum", mText(If(vBirth?.pDate, vMeldingen.FirstOrDefault(Function(m) m.pBirthDate.HasValue)?.pBirthDate))),
                 E("importDatum", mText(vMeldingen.FirstOrDefault(Function(m) m.pType = "IMP")?.pDate)),
                 E("dierEinddatum", mText(vEnd?.pDate)), E("dierRedenEinde", If(vEnd?.pType = "EXP", "EX", Nothing)))}).Concat(

@@ -38,6 +38,7 @@ Namespace ref.nl.minlnv.infoverstrekking.v3
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.ienr.org/schemas/types/infoverstrekking_v3_0"),  _
      System.Xml.Serialization.XmlIncludeAttribute(GetType(wijzigenStatusAanvraagInfoprodResponseType))>  _
     Public Class wijzigenStatusAanvraagInfoprodRequestType
+        Implements System.ComponentModel.INotifyPropertyChanged
         
         ''' <summary>
         ''' wijzigenStatusAanvraagInfoprodResponseType inherits these members. A response object
@@ -108,6 +109,11 @@ Namespace ref.nl.minlnv.infoverstrekking.v3
                 Me.codeStatusField = value
             End Set
         End Property
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
     End Class
 
     ''' <summary>

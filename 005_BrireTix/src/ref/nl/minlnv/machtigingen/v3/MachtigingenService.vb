@@ -70,8 +70,8 @@ Namespace ref.nl.minlnv.machtigingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="rdplnMachtigingen", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class rdplnMachtigingenRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="rdplnMachtigingenRequest", [Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="rdplnMachtigingenRequest", [Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0")>  _
         Public rdplnMachtigingenRequest1 As rdplnMachtigingenRequestType
         
         Public Sub New()
@@ -90,8 +90,8 @@ Namespace ref.nl.minlnv.machtigingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="rdplnMachtigingenResponse", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class rdplnMachtigingenResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="rdplnMachtigingenResponse", [Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="rdplnMachtigingenResponse", [Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0")>  _
         Public rdplnMachtigingenResponse1 As rdplnMachtigingenResponseType
         
         Public Sub New()
@@ -110,8 +110,8 @@ Namespace ref.nl.minlnv.machtigingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenMachtigingen", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenMachtigingenRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenMachtigingenRequest", [Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenMachtigingenRequest", [Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0")>  _
         Public vastleggenMachtigingenRequest1 As vastleggenMachtigingenRequestType
         
         Public Sub New()
@@ -130,8 +130,8 @@ Namespace ref.nl.minlnv.machtigingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenMachtigingenResponse", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenMachtigingenResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenMachtigingenResponse", [Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenMachtigingenResponse", [Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0")>  _
         Public vastleggenMachtigingenResponse1 As vastleggenMachtigingenResponseType
         
         Public Sub New()
@@ -150,8 +150,8 @@ Namespace ref.nl.minlnv.machtigingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="beeindigenMachtigingen", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class beeindigenMachtigingenRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="beeindigenMachtigingenRequest", [Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="beeindigenMachtigingenRequest", [Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0")>  _
         Public beeindigenMachtigingenRequest1 As beeindigenMachtigingenRequestType
         
         Public Sub New()
@@ -170,8 +170,8 @@ Namespace ref.nl.minlnv.machtigingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="beeindigenMachtigingenResponse", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class beeindigenMachtigingenResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="beeindigenMachtigingenResponse", [Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="beeindigenMachtigingenResponse", [Namespace]:="http://www.ienr.org/schemas/types/machtigingen_v3_0")>  _
         Public beeindigenMachtigingenResponse1 As beeindigenMachtigingenResponseType
         
         Public Sub New()

@@ -86,8 +86,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenGeboorteMelding", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenGeboorteMeldingRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenGeboorteMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenGeboorteMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public vastleggenGeboorteMeldingRequest1 As vastleggenGeboorteMeldingRequestType
         
         Public Sub New()
@@ -106,8 +106,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenGeboorteMeldingResponse", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenGeboorteMeldingResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenGeboorteMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenGeboorteMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public vastleggenGeboorteMeldingResponse1 As vastleggenGeboorteMeldingResponseType
         
         Public Sub New()
@@ -126,8 +126,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenAanvoerMelding", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenAanvoerMeldingRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenAanvoerMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenAanvoerMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public vastleggenAanvoerMeldingRequest1 As vastleggenAanvoerMeldingRequestType
         
         Public Sub New()
@@ -146,8 +146,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenAanvoerMeldingResponse", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenAanvoerMeldingResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenAanvoerMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenAanvoerMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public vastleggenAanvoerMeldingResponse1 As vastleggenAanvoerMeldingResponseType
         
         Public Sub New()
@@ -166,8 +166,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenImportMelding", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenImportMeldingRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenImportMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenImportMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public vastleggenImportMeldingRequest1 As vastleggenImportMeldingRequestType
         
         Public Sub New()
@@ -186,8 +186,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenImportMeldingResponse", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenImportMeldingResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenImportMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenImportMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public vastleggenImportMeldingResponse1 As vastleggenImportMeldingResponseType
         
         Public Sub New()
@@ -206,8 +206,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenAfvoerMelding", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenAfvoerMeldingRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenAfvoerMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenAfvoerMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public vastleggenAfvoerMeldingRequest1 As vastleggenAfvoerMeldingRequestType
         
         Public Sub New()
@@ -226,8 +226,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenAfvoerMeldingResponse", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenAfvoerMeldingResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenAfvoerMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenAfvoerMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public vastleggenAfvoerMeldingResponse1 As vastleggenAfvoerMeldingResponseType
         
         Public Sub New()
@@ -246,8 +246,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenExportMelding", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenExportMeldingRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenExportMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenExportMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public vastleggenExportMeldingRequest1 As vastleggenExportMeldingRequestType
         
         Public Sub New()
@@ -266,8 +266,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenExportMeldingResponse", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenExportMeldingResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenExportMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenExportMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public vastleggenExportMeldingResponse1 As vastleggenExportMeldingResponseType
         
         Public Sub New()
@@ -286,8 +286,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenDoodMelding", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenDoodMeldingRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenDoodMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenDoodMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public vastleggenDoodMeldingRequest1 As vastleggenDoodMeldingRequestType
         
         Public Sub New()
@@ -306,8 +306,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="vastleggenDoodMeldingResponse", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class vastleggenDoodMeldingResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="vastleggenDoodMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="vastleggenDoodMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public vastleggenDoodMeldingResponse1 As vastleggenDoodMeldingResponseType
         
         Public Sub New()
@@ -326,8 +326,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="intrekkenMelding", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class intrekkenMeldingRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="intrekkenMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="intrekkenMeldingRequest", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public intrekkenMeldingRequest1 As intrekkenMeldingRequestType
         
         Public Sub New()
@@ -346,8 +346,8 @@ Namespace ref.nl.minlnv.meldingen.v3
      System.ServiceModel.MessageContractAttribute(WrapperName:="intrekkenMeldingResponse", WrapperNamespace:="", IsWrapped:=true)>  _
     Public Class intrekkenMeldingResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="intrekkenMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(ElementName:="intrekkenMeldingResponse", [Namespace]:="http://www.ienr.org/schemas/types/meldingen_v3_0")>  _
         Public intrekkenMeldingResponse1 As intrekkenMeldingResponseType
         
         Public Sub New()
