@@ -108,6 +108,15 @@ Public Class MinLnvV3MeldingenHandler
     Public ReadOnly pMeldingen As New List(Of Melding)
     Private _next As Long = 1000
 
+    ''' <summary>Starts with the notifications held in data/minlnv-v3.xml.</summary>
+    Public Sub New()
+        For Each vSeed In MinLnvV3Data.pData.Elements("notification")
+            pMeldingen.Add(New Melding With {.pNumber = Threading.Interlocked.Increment(_next), .pType = vSeed.@type, .pHolder = vSeed.@holder,
+                .pUnit = vSeed.@unit, .pCountry = vSeed.@country, .pAnimal = vSeed.@animal, .pSpecies = CInt(vSeed.@species),
+                .pDate = mDate(vSeed.@date).Value, .pStatus = "VG", .pReported = .pDate})
+        Next
+    End Sub
+
     Protected Overrides ReadOnly Property pName As String
         Get
             Return "meldingen"

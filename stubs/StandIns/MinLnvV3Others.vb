@@ -6,7 +6,7 @@ Imports System.Xml.Linq
 
 ''' <summary>Data the V3 stand-ins hold, read once from data/minlnv-v3.xml.</summary>
 Public Module MinLnvV3Data
-    Public ReadOnly pData As XElement = XElement.Load(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(MinLnvV3Data).Assembly.Location), "data", "minlnv-v3.xml"))
+    Public ReadOnly pData As XElement = XElement.Load(IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(MinLnvV3Data).Assembly.CodeBase).LocalPath), "data", "minlnv-v3.xml"))
 End Module
 
 ''' <summary>Holdings by UBN and authorisations: listed, added and ended.</summary>

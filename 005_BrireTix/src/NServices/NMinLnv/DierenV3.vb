@@ -27,10 +27,10 @@ Namespace NServices.NMinLnv
             Dim RefCalls = New ReferentieV3
             MyBase.mSetCodelistLoader(RefCalls)
             MyBase.mInit()
-            ' The reference service URL is derived from this one by replacing "DierenWS" with
-            ' "ReferentieWS". mSetUrl and mSetToken must therefore be called before mInit; a null
+            ' The reference service URL is derived from this one by replacing "DierenV3" with
+            ' "ReferentieV3". mSetUrl and mSetToken must therefore be called before mInit; a null
             ' _url throws here.
-            RefCalls.mSetUrl(_url.Replace("DierenWS", "ReferentieWS"))
+            RefCalls.mSetUrl(_url.Replace("DierenV3", "ReferentieV3"))
             RefCalls.mSetToken(_token)
             RefCalls.mInit()
         End Sub
@@ -52,7 +52,7 @@ Namespace NServices.NMinLnv
         ''' <summary>
         ''' Raadplegen dier details
         ''' </summary>
-        Public Overridable Function mRaadplegenDierDetails(iAnimalGroup As EAnimalGroup, iAnimalCountry As ECountry, iDierLevensnumer As String, Optional iWhereAboutsYN As Boolean = True, Optional iExportDignity As Boolean = True, Optional iFlags As Boolean = True, Optional iOffspings As Boolean = False, Optional iMaxTries As Integer = 0) As AnimalDetails
+        Public Overridable Function mRaadplegenDierDetails(iAnimalGroup As NEnums.EAnimalGroup, iAnimalCountry As ECountry, iDierLevensnumer As String, Optional iWhereAboutsYN As Boolean = True, Optional iExportDignity As Boolean = True, Optional iFlags As Boolean = True, Optional iOffspings As Boolean = False, Optional iMaxTries As Integer = 0) As AnimalDetails
             Dim iAwnser = New AnimalDetails
 
             ' The animal group is handed to the reference loader before any mGetCode lookup in
@@ -103,7 +103,7 @@ Namespace NServices.NMinLnv
                 iAwnser.pSelAnimalCountryCode = mGetCode(Of ECountry)(iResult.selDierLandcode)
                 iAwnser.pSelAnimalTagNumber = iResult.selDierLevensnummer
                 iAwnser.pSelAnimalTagWorkNumber = iResult.selDierWerknummer
-                iAwnser.pSelAnimalGroup = mGetCode(Of EAnimalGroup)(iResult.selDierSoort)
+                iAwnser.pSelAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(iResult.selDierSoort)
 
                 iAwnser.pIndFlags = mGetCode(Of EYesNo)(iResult.indVlaggen)
                 iAwnser.pIndAnimalWereAbouts = mGetCode(Of EYesNo)(iResult.indVerblijfplaatsen)
@@ -261,7 +261,7 @@ Namespace NServices.NMinLnv
                 ' The probe looks up a fixed cattle number with the default iMaxTries of 0, so
                 ' there is no retry. Any state other than OK, or any exception, reports the
                 ' service as unavailable.
-                If mRaadplegenDierDetails(EAnimalGroup.CATTLE, ECountry.NL, "875766047").pState.pEnum.Value <> EResponseState.OK Then
+                If mRaadplegenDierDetails(NEnums.EAnimalGroup.CATTLE, ECountry.NL, "875766047").pState.pEnum.Value <> EResponseState.OK Then
                     Throw New Exception("Service response invalid")
                 End If
                 iAvailable = True
@@ -374,7 +374,7 @@ Namespace NServices.NMinLnv
 
             For Each iNakomeling In iDierDetailsNakomelingenType
                 Dim iOffspring As New Offspring
-                iOffspring.pAnimalGroup = mGetCode(Of EAnimalGroup)(iNakomeling.dierSoort)
+                iOffspring.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(iNakomeling.dierSoort)
                 iOffspring.pAnimalGender = mGetCode(Of EGender)(iNakomeling.dierGeslacht)
                 iOffspring.pAnimalHairColor = mGetCode(Of EHairColor)(iNakomeling.dierHaarkleur)
                 iOffspring.pAnimalTagCountry = mGetCode(Of ECountry)(iNakomeling.dierLandcode)

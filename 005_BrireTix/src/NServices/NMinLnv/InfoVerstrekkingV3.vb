@@ -32,7 +32,7 @@ Namespace NServices.NMinLnv
             MyBase.mInit()
 
             ' Init reference service with refrence url, token
-            vReferentieService.mSetUrl(_url.Replace("InfoverstrekkingWS", "ReferentieWS"))
+            vReferentieService.mSetUrl(_url.Replace("InfoverstrekkingV3", "ReferentieV3"))
             vReferentieService.mSetToken(_token)
             vReferentieService.mInit()
         End Sub

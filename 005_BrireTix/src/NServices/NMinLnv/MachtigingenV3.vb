@@ -43,13 +43,13 @@ Namespace NServices.NMinLnv
             ' reach it.
             Dim iReferentie = New ReferentieV3
 
-            mSetCodelistLoader(_codelistLoader)
+            mSetCodelistLoader(iReferentie)
 
             'Set endpoint URL
             MyBase.mInit()
 
-            'Replaces MachtigingenWS in url to create address for iReferentie
-            iReferentie.mSetUrl(_url.Replace("MachtigingenWS", "ReferentieWS"))
+            'Replaces MachtigingenV3 in url to create address for iReferentie
+            iReferentie.mSetUrl(_url.Replace("MachtigingenV3", "ReferentieV3"))
             ' This takes the token as it is at this moment, so mSetToken must be called before
             ' mInit.
             iReferentie.mSetToken(_token)
@@ -92,7 +92,7 @@ Namespace NServices.NMinLnv
             Dim iRelationDetailList = New RelationDetailList
             ' This call is outside the Try, so a failure getting the connection propagates to the
             ' caller instead of becoming a Faulted state.
-            Dim iService = MyBase.mGetConnection()
+            Dim iService = mGetConnection()
             Dim iRequest = New rdplnMEUBNWaarvoorGemachtigdRequestType With {
                                                         .requestID = Date.Now.ToString,
                                                         .selMeldingeenheid = iUbnNumber
@@ -100,6 +100,7 @@ Namespace NServices.NMinLnv
 
             Try
                 Dim iResponse = iService.rdplgnMEUBNWaarvoorGemachtigd(iRequest)
+                iRelationDetailList.pProcessingResult = mGetProcessingResult(iResponse.verwerkingsresultaat)
 
                 'If true, the service indication indicates an error.
                 Dim iSomeErrorOccured As Boolean?
@@ -122,8 +123,6 @@ Namespace NServices.NMinLnv
                         Log.mWrite(EState.Warning, $"{iRelationDetailList.pProcessingResult.pErrorCode}: {iRelationDetailList.pProcessingResult.pErrorMessage}")
                 End Select
 
-                ' From here on the state is based on the processing result the service returned.
-                iRelationDetailList.pProcessingResult = mGetProcessingResult(iResponse.verwerkingsresultaat)
 
                 'If true, the service indication indicates no error and the service
                 'returned meldingeenheidgegevens

@@ -48,7 +48,7 @@ Namespace NServices.NMinLnv
         ''' Needs _url already set through mSetUrl, or Replace fails on Nothing. The token must be
         ''' set beforehand as well, because the reference service receives it only here. The
         ''' reference service is registered as code list loader before the base initialisation runs.
-        ''' Its URL swaps "MeldingenWS" for "ReferentieWS" with a case-sensitive match; a URL
+        ''' Its URL swaps "MeldingenV3" for "ReferentieV3" with a case-sensitive match; a URL
         ''' without that text is used unchanged.
         ''' </summary>
         Public Overrides Sub mInit()
@@ -59,7 +59,7 @@ Namespace NServices.NMinLnv
 
             MyBase.mInit()
 
-            referentieWS.mSetUrl(_url.Replace("MeldingenWS", "ReferentieWS"))
+            referentieWS.mSetUrl(_url.Replace("MeldingenV3", "ReferentieV3"))
             referentieWS.mSetToken(_token)
             referentieWS.mInit()
 
@@ -69,7 +69,7 @@ Namespace NServices.NMinLnv
         ''' mGetConnection reads this on every call, so a new token applies to the next request. The
         ''' reference and animal-detail clients keep the token they were given when created.
         ''' </summary>
-        Public Overridable Sub mSetToken(iToken As String) Implements Interfaces.IMeldingen.mSetToken
+        Public Overridable Sub mSetToken(iToken As String)
 
             _token = iToken
 
@@ -145,6 +145,7 @@ Namespace NServices.NMinLnv
                 Dim request As New ref.nl.minlnv.meldingen.v3.raadplegenMeldingAlgRequestType
                 request.requestID = Date.Now.ToString
                 request.selDiersoort = _animalGroup
+                request.selDiersoortSpecified = True
                 ' Holder and unit are sent together or not at all. If either is empty, the query
                 ' runs without both.
                 If Not String.IsNullOrEmpty(_relationNumber) AndAlso Not String.IsNullOrEmpty(_ubnNumber) Then
@@ -298,6 +299,7 @@ Namespace NServices.NMinLnv
                                                                         .selDierLandcode = mGetCode(Of NEnums.ECountry)(iAnimalCountry).pCode,
                                                                         .selDierLevensnummer = iAnimalNumber,
                                                                         .selDiersoort = mGetCode(Of NEnums.EAnimalGroup)(iAnimalGroup).pCode,
+                                                                        .selDiersoortSpecified = True,
                                                                         .statusgegevens = New ref.nl.minlnv.meldingen.v3.statusgegevensType() _
                                                                         With {
                                                                             .selMeldingStatus = mGetCode(Of NEnums.ENotificationStatus)(CInt(status)).pCode
@@ -909,9 +911,8 @@ Namespace NServices.NMinLnv
 
         ''' <summary>
         ''' The MachtigingenV3 client is created on first use and then reused, so later changes to
-        ''' relation or URL do not reach it. Its URL swaps "MeldingenV3" for "MachtigingenV3", a
-        ''' different text from the "MeldingenWS" used in mInit. A URL without that text is used
-        ''' unchanged.
+        ''' relation or URL do not reach it. Its URL swaps "MeldingenV3" for "MachtigingenV3", like
+        ''' the other sibling URLs. A URL without that text is used unchanged.
         ''' </summary>
         Protected Friend Overridable Function mGetRelationDetails(iUbnNumber As String) As Models.RelationDetails Implements Interfaces.IMeldingen.mGetRelationDetails
 
@@ -925,6 +926,9 @@ Namespace NServices.NMinLnv
                 ' Set relation
                 _machtigingWS.mSetRelation(_relationNumber, _ubnNumber)
 
+                ' Set token
+                _machtigingWS.mSetToken(_token)
+
                 ' Init service
                 _machtigingWS.mSetUrl(_url.Replace("MeldingenV3", "MachtigingenV3"))
             End If
@@ -933,7 +937,7 @@ Namespace NServices.NMinLnv
             Dim relationDetailList As Models.RelationDetailList = _machtigingWS.mGetRelationDetails(iUbnNumber)
 
             ' Check response
-            If relationDetailList.pState.Equals(NCommon.NEnums.EResponseState.NOTFOUND) AndAlso relationDetailList.Any Then
+            If relationDetailList.pState.Equals(NCommon.NEnums.EResponseState.SUCCESS) AndAlso relationDetailList.Any Then
 
                 ' Add data
                 result = relationDetailList.First
@@ -969,7 +973,7 @@ Namespace NServices.NMinLnv
             End If
 
             'Vul dierdetails in
-            Call _dierdetailsWS.mRaadplegenDierDetails(_animalGroup, iAnimalNotification.pAnimalTagCountry.pEnum.Value, iAnimalNotification.pAnimalTagNumber, True, False, False, False, 5)
+            Return _dierdetailsWS.mRaadplegenDierDetails(_animalGroup, iAnimalNotification.pAnimalTagCountry.pEnum.Value, iAnimalNotification.pAnimalTagNumber, True, False, False, False, 5)
 
         End Function
 

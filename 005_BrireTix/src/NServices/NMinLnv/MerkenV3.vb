@@ -23,7 +23,7 @@ Partial Public Class MerkenV3
 
         MyBase.mInit()
 
-        lCodelistLoader.mSetUrl(_url.Replace("MerkenWS", "ReferentieWS"))
+        lCodelistLoader.mSetUrl(_url.Replace("MerkenV3", "ReferentieV3"))
         lCodelistLoader.mSetToken(_token)
         lCodelistLoader.mInit()
     End Sub

@@ -25,11 +25,25 @@ Namespace NServices.NMinLnv
 
             MyBase.mInit()
 
-            ' The reference URL is derived from this one: "…/MachtigingenWS/…" becomes
-            ' "…/ReferentieWS/…". A URL without that text is used unchanged.
-            lReferentieServicev3.mSetUrl(Me._url.Replace("MachtigingenWS", "ReferentieWS"))
+            ' The reference URL is derived from this one: "…/MutatiesV3" becomes
+            ' "…/ReferentieV3". A URL without that text is used unchanged.
+            lReferentieServicev3.mSetUrl(Me._url.Replace("MutatiesV3", "ReferentieV3"))
             lReferentieServicev3.mSetToken(Me._token)
             lReferentieServicev3.mInit()
+        End Sub
+
+        Public Sub mSetToken(iToken As String)
+            Me._token = iToken
+        End Sub
+
+        Public Overrides Sub mSetUrl(iUrl As String)
+            MyBase.mSetUrl(iUrl)
+            Me._url = iUrl
+        End Sub
+
+        Public Sub mSetRelation(iRelationNumber As String, iUbnNumber As String)
+            Me._relationNumber = iRelationNumber
+            Me._ubnNumber = iUbnNumber
         End Sub
 
 #Region "   Methods"
@@ -50,10 +64,14 @@ Namespace NServices.NMinLnv
         End Function
 
         ''' <summary>
-        ''' Always throws NotSupportedException.
+        ''' True when the orders of the last day can be asked; any exception counts as unavailable.
         ''' </summary>
         Public Overrides Function mIsAvailable() As Boolean
-            Throw New NotSupportedException()
+            Try
+                Return Me.mGetOrders(Date.Now.AddDays(-1), Date.Now) IsNot Nothing
+            Catch
+                Return False
+            End Try
         End Function
 
 #End Region

@@ -17,6 +17,7 @@ Namespace ref.nl.minlnv.dieren.v3
         
         Private dierenField() As dierenType
         
+        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
         Public Property verwerkingsresultaat() As verwerkingsresultaatType
             Get
                 Return Me.verwerkingsresultaatField
@@ -30,7 +31,7 @@ Namespace ref.nl.minlnv.dieren.v3
         ''' Each animal is a repeated dieren element placed directly under the response, in array
         ''' order.
         ''' </summary>
-        <System.Xml.Serialization.XmlElementAttribute("dieren")>  _
+        <System.Xml.Serialization.XmlElementAttribute("dieren", Order:=1)>  _
         Public Property dieren() As dierenType()
             Get
                 Return Me.dierenField

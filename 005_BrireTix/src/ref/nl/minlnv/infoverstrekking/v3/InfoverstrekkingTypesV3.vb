@@ -56,6 +56,7 @@ Namespace ref.nl.minlnv.infoverstrekking.v3
         
         Private codeStatusField As String
         
+        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
         Public Property requestID() As String
             Get
                 Return Me.requestIDField
@@ -65,6 +66,7 @@ Namespace ref.nl.minlnv.infoverstrekking.v3
             End Set
         End Property
         
+        <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
         Public Property relatienummerHouder() As String
             Get
                 Return Me.relatienummerHouderField
@@ -74,6 +76,7 @@ Namespace ref.nl.minlnv.infoverstrekking.v3
             End Set
         End Property
         
+        <System.Xml.Serialization.XmlElementAttribute(Order:=2)>  _
         Public Property actie() As String
             Get
                 Return Me.actieField
@@ -83,6 +86,7 @@ Namespace ref.nl.minlnv.infoverstrekking.v3
             End Set
         End Property
         
+        <System.Xml.Serialization.XmlElementAttribute(Order:=3)>  _
         Public Property selAanvraagnummer() As String
             Get
                 Return Me.selAanvraagnummerField
@@ -92,6 +96,7 @@ Namespace ref.nl.minlnv.infoverstrekking.v3
             End Set
         End Property
         
+        <System.Xml.Serialization.XmlElementAttribute(Order:=4)>  _
         Public Property selInformatieproductCode() As String
             Get
                 Return Me.selInformatieproductCodeField
@@ -101,6 +106,7 @@ Namespace ref.nl.minlnv.infoverstrekking.v3
             End Set
         End Property
         
+        <System.Xml.Serialization.XmlElementAttribute(Order:=5)>  _
         Public Property codeStatus() As String
             Get
                 Return Me.codeStatusField

@@ -16,6 +16,7 @@ Namespace ref.nl.minlnv.merken.v3
         
         Private merkentypeField() As merkentypeType
         
+        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
         Public Property verwerkingsresultaat() As verwerkingsresultaatType
             Get
                 Return Me.verwerkingsresultaatField
@@ -29,7 +30,7 @@ Namespace ref.nl.minlnv.merken.v3
         ''' Tag types arrive as repeated "merkentype" elements. The array may be Nothing when the
         ''' list is absent.
         ''' </summary>
-        <System.Xml.Serialization.XmlElementAttribute("merkentype")>  _
+        <System.Xml.Serialization.XmlElementAttribute("merkentype", Order:=1)>  _
         Public Property merkentype() As merkentypeType()
             Get
                 Return Me.merkentypeField
@@ -54,6 +55,7 @@ Namespace ref.nl.minlnv.merken.v3
         
         Private dierWerknummerField As String
         
+        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
         Public Property verwerkingsresultaat() As verwerkingsresultaatType
             Get
                 Return Me.verwerkingsresultaatField
@@ -66,7 +68,7 @@ Namespace ref.nl.minlnv.merken.v3
         ''' <summary>
         ''' Nillable: a nil element leaves this Nothing.
         ''' </summary>
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=1)>  _
         Public Property dierWerknummer() As String
             Get
                 Return Me.dierWerknummerField
