@@ -14,7 +14,7 @@ Namespace NServices.NMinLnv
 ''' request's save callbacks.
 ''' </summary>
 Public Class AnimalSynchronisation
-    Inherits BrireTix.NServices.NCommon.AnimalSynchronisation(Of SyncMinLnvRelation, EAnimalGroup, AnimalNotification, AnimalNotificationGroup)
+    Inherits BrireTix.NServices.NCommon.AnimalSynchronisation(Of SyncMinLnvRelation, NEnums.EAnimalGroup, AnimalNotification, AnimalNotificationGroup)
     Private ReadOnly _meldingen As IMeldingen
 
     Public Sub New(iMeldingen As IMeldingen, iSynchronisationRequest As SyncMinLnvRequest)
@@ -45,7 +45,7 @@ Public Class AnimalSynchronisation
     ''' <summary>
     ''' Keeps the base class and the service client on the same animal group.
     ''' </summary>
-    Protected Overrides Sub mSetAnimalGroup(iAnimalGroup As EAnimalGroup)
+    Protected Overrides Sub mSetAnimalGroup(iAnimalGroup As NEnums.EAnimalGroup)
         MyBase.mSetAnimalGroup(iAnimalGroup)
         _meldingen.mSetAnimalGroup(iAnimalGroup)
     End Sub

@@ -89,7 +89,7 @@ Namespace NServices.NMinLnv
         ''' <param name="iOffspings">If true get Offsprings</param>
         ''' <param name="iMaxTries">The maximum nummer of tries a request can be resend when failed</param>
         ''' <returns>Animal Details</returns>
-        Public Overridable Function mRaadplegenDierDetails(ByVal iAnimalGroup As EAnimalGroup, ByVal iAnimalCountry As ECountry, ByVal iDierLevensnumer As String, Optional ByVal iWhereAboutsYN As Boolean = True, Optional ByVal iExportDignity As Boolean = True, Optional ByVal iFlags As Boolean = True,
+        Public Overridable Function mRaadplegenDierDetails(ByVal iAnimalGroup As NEnums.EAnimalGroup, ByVal iAnimalCountry As ECountry, ByVal iDierLevensnumer As String, Optional ByVal iWhereAboutsYN As Boolean = True, Optional ByVal iExportDignity As Boolean = True, Optional ByVal iFlags As Boolean = True,
                                                          Optional ByVal iOffspings As Boolean = False, Optional ByVal iMaxTries As Integer = 0) As AnimalDetails
             ' Gives the catch blocks a result to mark when the request fails before a reply
             ' exists. A reply replaces it with a fresh instance.
@@ -142,7 +142,7 @@ Namespace NServices.NMinLnv
                 mRaadplegenDierDetails.pSelAnimalCountryCode = mGetCode(Of ECountry)(response.selDierLandcode)
                 mRaadplegenDierDetails.pSelAnimalTagNumber = response.selDierLevensnummer
                 mRaadplegenDierDetails.pSelAnimalTagWorkNumber = response.selDierWerknummer
-                mRaadplegenDierDetails.pSelAnimalGroup = mGetCode(Of EAnimalGroup)(response.selDierSoort)
+                mRaadplegenDierDetails.pSelAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(response.selDierSoort)
                 mRaadplegenDierDetails.pIndFlags = mGetCode(Of EYesNo)(response.indVlaggen)
                 mRaadplegenDierDetails.pIndAnimalWereAbouts = mGetCode(Of EYesNo)(response.indVerblijfplaatsen)
                 mRaadplegenDierDetails.pIndOffSpring = mGetCode(Of EYesNo)(response.indNakomelingen)
@@ -166,7 +166,7 @@ Namespace NServices.NMinLnv
                 End If
 
                 If response.dierDetails IsNot Nothing Then
-                    mRaadplegenDierDetails.pAnimalGroup = mGetCode(Of EAnimalGroup)(response.dierDetails.dierSoort)
+                    mRaadplegenDierDetails.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(response.dierDetails.dierSoort)
                     mRaadplegenDierDetails.pAnimalCategory = mGetCode(Of EAnimalCategory)(response.dierDetails.dierCategorie)
                     mRaadplegenDierDetails.pAnimalTagCountry = mGetCode(Of ECountry)(response.dierDetails.dierLandcode)
                     mRaadplegenDierDetails.pAnimalTagNumber = response.dierDetails.dierLevensnummer
@@ -277,7 +277,7 @@ Namespace NServices.NMinLnv
                 ' Uses the instance settings, so relation and UBN are sent when set. It also
                 ' switches the code list loader to cattle. No retries are made. Any exception or
                 ' non-OK state counts as unavailable.
-                Dim resp = mRaadplegenDierDetails(EAnimalGroup.CATTLE, ECountry.NL, "875766047")
+                Dim resp = mRaadplegenDierDetails(NEnums.EAnimalGroup.CATTLE, ECountry.NL, "875766047")
                 If resp.pState.pEnum.Value <> EResponseState.OK Then : Throw New Exception("Service response invalid") : End If
                 result = True
             Catch ex As Exception
@@ -368,7 +368,7 @@ Namespace NServices.NMinLnv
             Dim offsprings As IList(Of Offspring) = New List(Of Offspring)
             For Each dierDeatisNakomelingType As ref.nl.minlnv.dierenws.dierDetailsNakomelingenType In iDierDetailsNakomelingenType
                 Dim newOffspring As New Offspring()
-                newOffspring.pAnimalGroup = mGetCode(Of EAnimalGroup)(dierDeatisNakomelingType.dierSoort)
+                newOffspring.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(dierDeatisNakomelingType.dierSoort)
                 newOffspring.pAnimalGender = mGetCode(Of EGender)(dierDeatisNakomelingType.dierGeslacht)
                 newOffspring.pAnimalHairColor = mGetCode(Of EHairColor)(dierDeatisNakomelingType.dierHaarkleur)
                 newOffspring.pAnimalTagCountry = mGetCode(Of ECountry)(dierDeatisNakomelingType.dierLandcode)

@@ -239,7 +239,7 @@ Public Class InfoVerstrekkingWS
     ''' (indicator 20) or on any exception, which is also stored in pException. Other indicator
     ''' values leave the state unset.
     ''' </summary>
-    Public Overridable Function mOrderInformationProductAnimalTagReorder(iMailAddress As String, iAddressType As EAddressType, iRelationNumberAddress As Nullable(Of Long), iAnimalGroup As EAnimalGroup, iTagTypeCode As String, iTagCountry As ECountry, iTagNumber As String, iDateFrom As Date, iDateUntil As Date) As OrderResponse
+    Public Overridable Function mOrderInformationProductAnimalTagReorder(iMailAddress As String, iAddressType As EAddressType, iRelationNumberAddress As Nullable(Of Long), iAnimalGroup As NEnums.EAnimalGroup, iTagTypeCode As String, iTagCountry As ECountry, iTagNumber As String, iDateFrom As Date, iDateUntil As Date) As OrderResponse
         Dim oOrderResponse = New OrderResponse()
         Try
 

@@ -426,7 +426,7 @@ Namespace NServices.NMinLnv
 			Return lProcessingResult
 		End Function
 
-		Public Function mExecuteVastleggenVervangendMerk(iRequestID As String, iDate As Date, iAnimalCountry As String, iAnimalNumber As String, iAnimalGroup As String, iAnimalReplacementCountry As String, iAnimalReplacementNumber As String, iAction As NEnums.EAction) As NModels.ProcessingResult Implements NInterfaces.IMeldingen.mExecuteVastleggenVervangendMerk
+		Public Function mExecuteVastleggenVervangendMerk(iRequestID As String, iDate As Date, iAnimalCountry As String, iAnimalNumber As String, iAnimalGroup As String, iAnimalReplacementCountry As String, iAnimalReplacementNumber As String, iAction As NEnums.EAction) As NModels.ProcessingResult
 			Dim lProcessingResult As New NModels.ProcessingResult
 
 			Try
@@ -481,7 +481,7 @@ Namespace NServices.NMinLnv
 			Return lProcessingResult
 		End Function
 
-		Public Function mExecuteVastleggenTijdelijkMerk(iRequestID As String, iAnimalCountry As String, iAnimalNumber As String, iAnimalGroup As String, iAnimalTemporaryCountry As String, iAnimalTemporaryNumber As String, iAction As NEnums.EAction) As NModels.ProcessingResult Implements NInterfaces.IMeldingen.mExecuteVastleggenTijdelijkMerk
+		Public Function mExecuteVastleggenTijdelijkMerk(iRequestID As String, iAnimalCountry As String, iAnimalNumber As String, iAnimalGroup As String, iAnimalTemporaryCountry As String, iAnimalTemporaryNumber As String, iAction As NEnums.EAction) As NModels.ProcessingResult
 			Dim lProcessingResult As New NModels.ProcessingResult
 
 			Try
@@ -907,7 +907,7 @@ Namespace NServices.NMinLnv
 		''' Stored for queries and animal details. It is also forwarded to the codelist loader when
 		''' that loader is a ReferentieWS, which is only the case after mInit.
 		''' </summary>
-		Public Sub mSetAnimalGroup(ByVal iAnimalGroup As NEnums.EAnimalGroup)
+		Public Sub mSetAnimalGroup(ByVal iAnimalGroup As NEnums.EAnimalGroup) Implements NInterfaces.IMeldingen.mSetAnimalGroup
 			_animalGroup = iAnimalGroup
 
 			If Not Me.pCodelistLoader Is Nothing AndAlso TypeOf Me.pCodelistLoader Is ReferentieWS Then

@@ -134,7 +134,7 @@ Public Class ReferentieWS
     ''' Set the animal group
     ''' </summary>
     ''' <param name="iAnimalGroup">Animal group</param>
-    Public Overridable Sub mSetAnimalGroup(ByVal iAnimalGroup As EAnimalGroup) Implements ICodelistLoader.mSetAnimalGroup
+    Public Overridable Sub mSetAnimalGroup(ByVal iAnimalGroup As EAnimalGroup)
         ' Setting the group changes only this instance. It has no effect on lists that are already
         ' cached.
         Me._animalGroup = iAnimalGroup

@@ -29,9 +29,9 @@ Namespace NServices.NMinLnv.NModels
         Public Property pRetractable As Codelist(Of EYesNo)
 
         Public Property pAnimalDetails As AnimalDetails
-        Public Property pRelation As Relation
-        Public Property pTrader As Relation
-        Public Property pBirthRelation As Relation
+        Public Property pRelation As Relation Implements IAnimalNotification.pRelation
+        Public Property pTrader As Relation Implements IAnimalNotification.pTrader
+        Public Property pBirthRelation As Relation Implements IAnimalNotification.pBirthRelation
 
 #Region "IAnimalNotification"
         Public ReadOnly Property pDateMovement As DateTime Implements IAnimalNotification.pDateMovement

@@ -11,7 +11,7 @@ Namespace NServices.NMinLnv.NModels
         Implements IAnimalNotificationGroup
 
         Public Property pSyncType As ESyncType Implements IAnimalNotificationGroup.pSyncType
-        Public Property pNotificationDate As Date Implements IAnimalNotificationGroup.pNotificationDate
+        Public Property pNotificationDate As Date
         Public Property pRevoked As Boolean
         Public Property pSourceRelation As Relation
 
