@@ -80,6 +80,7 @@ Public Class MinLnvV3Tests
         Dim vDetails = mNew(Of DierenV3)("DierenV3").mRaadplegenDierDetails(Enums.EAnimalGroup.CATTLE, Enums.ECountry.NL, vAnimal)
         Assert.Equal(Common.EResponseState.OK, vDetails.pState.pEnum)
         Assert.Equal(New Date(2026, 9, 15), vDetails.pAnimalBirthDate.Value)
+        Assert.Equal("Rund", vDetails.pAnimalGroup.pDescription)
         Assert.Equal("1234567", vDetails.pAnimalWhereAbouts.Single().pReportingUnit)
     End Sub
 
@@ -97,6 +98,7 @@ Public Class MinLnvV3Tests
         Dim vMachtigingen = mNew(Of MachtigingenV3)("MachtigingenV3", "900900901", "")
         Dim vAdded = vMachtigingen.mAddAuthorization(New AuthorizedRelationAddRequest With {.pNumberHolder = "200300400", .pFromDate = Date.Today, .pUntilDate = Date.Today.AddYears(1)})
         Assert.Equal(Common.EResponseState.SUCCESS, vAdded.pState.pEnum)
+        Assert.Equal("Ja", vAdded.pProcessingResult.pSuccesIndicator.pDescription)
         Dim vListed = vMachtigingen.mGetAuthorizations("900900901").pAuthorizedRelations.Single()
         Assert.Equal("Veehandel Oost", vListed.pName)
         Dim vEnded = vMachtigingen.mRejectAuthorization(New AuthorizedRelationRejectRequest With {.pNumberHolder = "200300400", .pFromDate = Date.Today, .pUntilDate = Date.Today})
@@ -115,7 +117,7 @@ Public Class MinLnvV3Tests
     Public Sub InfoVerstrekkingGivesAddressesProductsAndOrders()
         Dim vInfo = mNew(Of InfoVerstrekkingV3)("InfoverstrekkingV3", "300400500")
         Assert.Equal("Eindhoven", vInfo.mGetDeliveryAddresses().Single().pCity)
-        Assert.Contains(vInfo.mRequestInformationProduct(), Function(p) p.pCode = "MRKHER")
+        Assert.Equal("E-mail", CType(vInfo.mRequestInformationProduct().Single(Function(p) p.pCode = "MRKHER"), InformationProduct).pMedium.pDescription)
         Dim vOrder = vInfo.mOrderInformationProductAnimalTagReorder("boer@example.nl", CType(0, Enums.EAddressType), Nothing, Enums.EAnimalGroup.CATTLE, "101", Enums.ECountry.NL, "123456789", Date.Today, Date.Today.AddDays(7))
         Assert.Equal(Common.EResponseState.Succesvol, vOrder.pState.pEnum)
         Assert.Contains(vInfo.mGetOrderInfoProduct(), Function(o) o.pRequestNumber = vOrder.pRequestNumber)
