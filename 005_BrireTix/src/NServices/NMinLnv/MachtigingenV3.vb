@@ -123,7 +123,6 @@ Namespace NServices.NMinLnv
                         Log.mWrite(EState.Warning, $"{iRelationDetailList.pProcessingResult.pErrorCode}: {iRelationDetailList.pProcessingResult.pErrorMessage}")
                 End Select
 
-
                 'If true, the service indication indicates no error and the service
                 'returned meldingeenheidgegevens
                 'Ergens kunnen rommelpunten boven in, zie 7842556.

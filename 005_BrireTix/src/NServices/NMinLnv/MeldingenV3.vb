@@ -67,7 +67,7 @@ Namespace NServices.NMinLnv
 
         ''' <summary>
         ''' mGetConnection reads this on every call, so a new token applies to the next request. The
-        ''' reference and animal-detail clients keep the token they were given when created.
+        ''' reference, authorisation and animal-detail clients keep the token they were given when created.
         ''' </summary>
         Public Overridable Sub mSetToken(iToken As String)
 
