@@ -64,14 +64,10 @@ Namespace NServices.NMinLnv
         End Function
 
         ''' <summary>
-        ''' True when the orders of the last day can be asked; any exception counts as unavailable.
+        ''' Always throws NotSupportedException.
         ''' </summary>
         Public Overrides Function mIsAvailable() As Boolean
-            Try
-                Return Me.mGetOrders(Date.Now.AddDays(-1), Date.Now) IsNot Nothing
-            Catch
-                Return False
-            End Try
+            Throw New NotSupportedException()
         End Function
 
 #End Region
