@@ -5,7 +5,6 @@ Imports BrireTix.NServices.NHiTier.NModels
 Imports StandIns
 Imports Xunit
 
-<Collection("Framework")>
 Public Class HiTierTests
     Private Const cHolding As String = "276090000000001"
     Private Shared ReadOnly _host As Host = Host.mStart()

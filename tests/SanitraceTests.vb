@@ -5,7 +5,6 @@ Imports BrireTix.NServices.NSanitrace.NModels
 Imports StandIns
 Imports Xunit
 
-<Collection("Framework")>
 Public Class SanitraceTests
     Private Shared ReadOnly _host As Host = Host.mStart()
     Private Shared ReadOnly _sanitel As SanitelHandler = mFill(_host.mGet(Of SanitelHandler)())
