@@ -85,9 +85,9 @@ Namespace NServices.NObjectStore
             If String.IsNullOrEmpty(Me._tempUrlKey) Then Throw New Exception("No key set")
             Dim path As String = "/" & mGetResource(iFile)
 
-            ' Signed body is method, expiry and path joined by line feeds. For container "docs",
-            ' folder "a" and file "b.pdf" the path is "/docs/a/b.pdf".
-            Dim hmacBody As String = "GET" & vbLf & iExpiration & vbLf & path
+            ' Signed body is method, expiry and the URL's whole path joined by line feeds. For
+            ' pUrl ".../v1/acc", container "docs", folder "a" and file "b.pdf" it is "/v1/acc/docs/a/b.pdf".
+            Dim hmacBody As String = "GET" & vbLf & iExpiration & vbLf & New Uri(Me.pUrl).AbsolutePath.TrimEnd("/"c) & path
             Dim sig As String = Me.mEncodeHMacSha1(hmacBody, Me._tempUrlKey)
             ' The path already starts with "/", so pUrl is expected without a trailing slash.
             result = $"{Me.pUrl}{path}?temp_url_sig={sig}&temp_url_expires={iExpiration}"

@@ -8,7 +8,7 @@ Namespace NServices.NBSAnimalDetail.NModels
     ''' </summary>
     Public InputType As EInputType?
     Public InputMethod As EInputMethod?
-    Public AnimalGroup As EAnimalGroup?
+    Public AnimalGroup As NCommon.NEnums.EAnimalGroup?
     Public AnimalTagCountry As String
     Public AnimalTagNumber As String
     Public AnimalId As Integer?

@@ -54,9 +54,8 @@ Namespace NServices.NBSAnimalDetail.NServices
                     Select Case vResponse.ExportV2.State
                         Case "NOTFOUND"
                             vResponse.pState = New BrireTix.NServices.NCommon.NModels.Codelist(Of BrireTix.NServices.NCommon.NEnums.EResponseState)(Nothing, BrireTix.NServices.NCommon.NEnums.EResponseState.NOTFOUND)
-                        ' ERROR and FAILED both map to FAILED, so callers cannot tell them apart.
                         Case "ERROR"
-                            vResponse.pState = New BrireTix.NServices.NCommon.NModels.Codelist(Of BrireTix.NServices.NCommon.NEnums.EResponseState)(Nothing, BrireTix.NServices.NCommon.NEnums.EResponseState.FAILED)
+                            vResponse.pState = New BrireTix.NServices.NCommon.NModels.Codelist(Of BrireTix.NServices.NCommon.NEnums.EResponseState)(Nothing, BrireTix.NServices.NCommon.NEnums.EResponseState.ERROR)
                         Case "FAILED"
                             vResponse.pState = New BrireTix.NServices.NCommon.NModels.Codelist(Of BrireTix.NServices.NCommon.NEnums.EResponseState)(Nothing, BrireTix.NServices.NCommon.NEnums.EResponseState.FAILED)
                         Case "WARNING"
