@@ -35,7 +35,8 @@ Namespace ref.nl.dalnora.net
      System.Runtime.Serialization.KnownTypeAttribute(GetType(AgentDeletePrintDevice_Request)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(AgentDeletePrintTemplate_Request)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(AgentSavePrintTemplate_Request)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(PrintJob_Request))> _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(PrintJob_Request)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(IsAvailable_Request))> _
     Public Class Request
         Inherits Object
         Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged

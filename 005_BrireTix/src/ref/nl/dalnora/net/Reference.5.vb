@@ -12,7 +12,7 @@ Namespace ref.nl.dalnora.net
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="TableColumn", [Namespace]:="http://schemas.datacontract.org/2004/07/BriroVia.NActions.NDatab"& _
+     System.Runtime.Serialization.DataContractAttribute(Name:="TableColumn", [Namespace]:="http://schemas.datacontract.org/2004/07/BRIGHT_Net_Server_Library.NActions.NDatab"& _
         "aseExecute.NModels.NRequest"),  _
      System.SerializableAttribute()>  _
     Public Class TableColumn
@@ -127,7 +127,7 @@ Namespace ref.nl.dalnora.net
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="DatabaseExecute_Request_WhereCondition", [Namespace]:="http://schemas.datacontract.org/2004/07/BriroVia.NActions.NDatab"& _
+     System.Runtime.Serialization.DataContractAttribute(Name:="DatabaseExecute_Request_WhereCondition", [Namespace]:="http://schemas.datacontract.org/2004/07/BRIGHT_Net_Server_Library.NActions.NDatab"& _
         "aseExecute.NModels.NRequest"),  _
      System.SerializableAttribute(),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(AgentSaveSettings_Response)),  _
@@ -318,7 +318,7 @@ Namespace ref.nl.dalnora.net
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="TableRow", [Namespace]:="http://schemas.datacontract.org/2004/07/BriroVia.NActions.NDatab"& _
+     System.Runtime.Serialization.DataContractAttribute(Name:="TableRow", [Namespace]:="http://schemas.datacontract.org/2004/07/BRIGHT_Net_Server_Library.NActions.NDatab"& _
         "aseExecute.NModels"),  _
      System.SerializableAttribute()>  _
     Public Class TableRow
@@ -383,7 +383,7 @@ Namespace ref.nl.dalnora.net
     ''' and Value as Nothing and no extension data.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0"),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="TableCell", [Namespace]:="http://schemas.datacontract.org/2004/07/BriroVia.NActions.NDatab"& _
+     System.Runtime.Serialization.DataContractAttribute(Name:="TableCell", [Namespace]:="http://schemas.datacontract.org/2004/07/BRIGHT_Net_Server_Library.NActions.NDatab"& _
         "aseExecute.NModels"),  _
      System.SerializableAttribute(),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(AgentDeletePrintDevice_Response)),  _
@@ -563,7 +563,7 @@ Namespace ref.nl.dalnora.net
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="DatabaseExecute_Response", [Namespace]:="http://schemas.datacontract.org/2004/07/BriroVia.NActions.NDatab"& _
+     System.Runtime.Serialization.DataContractAttribute(Name:="DatabaseExecute_Response", [Namespace]:="http://schemas.datacontract.org/2004/07/BRIGHT_Net_Server_Library.NActions.NDatab"& _
         "aseExecute.NModels"),  _
      System.SerializableAttribute()>  _
     Public Class DatabaseExecute_Response

@@ -18,7 +18,7 @@ Namespace ref.nl.dalnora.portal
         ''' the service receives.
         ''' </summary>
         <System.Web.Services.Protocols.SoapHeaderAttribute("SessionValue"),  _
-         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.vendor-portal.example/Webservice/mDeleteStadRelationArticle", RequestNamespace:="http://x.portal.vendor-portal.example/Webservice", ResponseNamespace:="http://x.portal.vendor-portal.example/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.dalnora.nl/Webservice/mDeleteStadRelationArticle", RequestNamespace:="http://x.portal.dalnora.nl/Webservice", ResponseNamespace:="http://x.portal.dalnora.nl/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function mDeleteStadRelationArticle(ByVal iRequest As DeleteStadRelationArticle_Request) As DeleteStadRelationArticle_Response
             ' Invoke looks up the method to serialize by this name, so the string must stay equal
             ' to the name of the method carrying the SoapDocumentMethod attribute. Renaming one
@@ -84,7 +84,7 @@ Namespace ref.nl.dalnora.portal
         ''' exactly.
         ''' </summary>
         <System.Web.Services.Protocols.SoapHeaderAttribute("SessionValue"),  _
-         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.vendor-portal.example/Webservice/mGetBaseAddressType", RequestNamespace:="http://x.portal.vendor-portal.example/Webservice", ResponseNamespace:="http://x.portal.vendor-portal.example/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.dalnora.nl/Webservice/mGetBaseAddressType", RequestNamespace:="http://x.portal.dalnora.nl/Webservice", ResponseNamespace:="http://x.portal.dalnora.nl/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function mGetBaseAddressType(ByVal iRequest As GetBaseAddressType_Request) As GetBaseAddressType_Response
             ' The string must equal the method name mGetBaseAddressType, or Invoke cannot find the
             ' method description.
@@ -126,7 +126,7 @@ Namespace ref.nl.dalnora.portal
         ''' match the service binding exactly.
         ''' </summary>
         <System.Web.Services.Protocols.SoapHeaderAttribute("SessionValue"),  _
-         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.vendor-portal.example/Webservice/mGetBaseAnimalBreed", RequestNamespace:="http://x.portal.vendor-portal.example/Webservice", ResponseNamespace:="http://x.portal.vendor-portal.example/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.dalnora.nl/Webservice/mGetBaseAnimalBreed", RequestNamespace:="http://x.portal.dalnora.nl/Webservice", ResponseNamespace:="http://x.portal.dalnora.nl/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function mGetBaseAnimalBreed(ByVal iRequest As GetBaseAnimalBreed_Request) As GetBaseAnimalBreed_Response
             ' The string must equal the method name mGetBaseAnimalBreed, or Invoke cannot find the
             ' method description.
@@ -168,7 +168,7 @@ Namespace ref.nl.dalnora.portal
         ''' match the service binding exactly.
         ''' </summary>
         <System.Web.Services.Protocols.SoapHeaderAttribute("SessionValue"),  _
-         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.vendor-portal.example/Webservice/mGetBaseAnimalClassification", RequestNamespace:="http://x.portal.vendor-portal.example/Webservice", ResponseNamespace:="http://x.portal.vendor-portal.example/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.dalnora.nl/Webservice/mGetBaseAnimalClassification", RequestNamespace:="http://x.portal.dalnora.nl/Webservice", ResponseNamespace:="http://x.portal.dalnora.nl/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function mGetBaseAnimalClassification(ByVal iRequest As GetBaseAnimalClassification_Request) As GetBaseAnimalClassification_Response
             ' The string must equal the method name mGetBaseAnimalClassification, or Invoke cannot
             ' find the method description.
@@ -210,7 +210,7 @@ Namespace ref.nl.dalnora.portal
         ''' match the service binding exactly.
         ''' </summary>
         <System.Web.Services.Protocols.SoapHeaderAttribute("SessionValue"),  _
-         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.vendor-portal.example/Webservice/mGetBaseAnimalGender", RequestNamespace:="http://x.portal.vendor-portal.example/Webservice", ResponseNamespace:="http://x.portal.vendor-portal.example/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.dalnora.nl/Webservice/mGetBaseAnimalGender", RequestNamespace:="http://x.portal.dalnora.nl/Webservice", ResponseNamespace:="http://x.portal.dalnora.nl/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function mGetBaseAnimalGender(ByVal iRequest As GetBaseAnimalGender_Request) As GetBaseAnimalGender_Response
             ' The string must equal the method name mGetBaseAnimalGender, or Invoke cannot find
             ' the method description.
@@ -252,7 +252,7 @@ Namespace ref.nl.dalnora.portal
         ''' match the service binding exactly.
         ''' </summary>
         <System.Web.Services.Protocols.SoapHeaderAttribute("SessionValue"),  _
-         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.vendor-portal.example/Webservice/mGetBaseAnimalGroup", RequestNamespace:="http://x.portal.vendor-portal.example/Webservice", ResponseNamespace:="http://x.portal.vendor-portal.example/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.dalnora.nl/Webservice/mGetBaseAnimalGroup", RequestNamespace:="http://x.portal.dalnora.nl/Webservice", ResponseNamespace:="http://x.portal.dalnora.nl/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function mGetBaseAnimalGroup(ByVal iRequest As GetBaseAnimalGroup_Request) As GetBaseAnimalGroup_Response
             ' The string must equal the method name mGetBaseAnimalGroup, or Invoke cannot find the
             ' method description.
@@ -294,7 +294,7 @@ Namespace ref.nl.dalnora.portal
         ''' the spelling Haircolor, which must match the service binding exactly.
         ''' </summary>
         <System.Web.Services.Protocols.SoapHeaderAttribute("SessionValue"),  _
-         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.vendor-portal.example/Webservice/mGetBaseAnimalHaircolor", RequestNamespace:="http://x.portal.vendor-portal.example/Webservice", ResponseNamespace:="http://x.portal.vendor-portal.example/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.dalnora.nl/Webservice/mGetBaseAnimalHaircolor", RequestNamespace:="http://x.portal.dalnora.nl/Webservice", ResponseNamespace:="http://x.portal.dalnora.nl/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function mGetBaseAnimalHaircolor(ByVal iRequest As GetBaseAnimalHaircolor_Request) As GetBaseAnimalHaircolor_Response
             ' The string must equal the method name mGetBaseAnimalHaircolor, or Invoke cannot find
             ' the method description.
@@ -336,7 +336,7 @@ Namespace ref.nl.dalnora.portal
         ''' match the service binding exactly.
         ''' </summary>
         <System.Web.Services.Protocols.SoapHeaderAttribute("SessionValue"),  _
-         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.vendor-portal.example/Webservice/mGetBaseAnimalHealthProblem", RequestNamespace:="http://x.portal.vendor-portal.example/Webservice", ResponseNamespace:="http://x.portal.vendor-portal.example/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.dalnora.nl/Webservice/mGetBaseAnimalHealthProblem", RequestNamespace:="http://x.portal.dalnora.nl/Webservice", ResponseNamespace:="http://x.portal.dalnora.nl/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function mGetBaseAnimalHealthProblem(ByVal iRequest As GetBaseAnimalHealthProblem_Request) As GetBaseAnimalHealthProblem_Response
             ' The string must equal the method name mGetBaseAnimalHealthProblem, or Invoke cannot
             ' find the method description.
@@ -378,7 +378,7 @@ Namespace ref.nl.dalnora.portal
         ''' match the service binding exactly.
         ''' </summary>
         <System.Web.Services.Protocols.SoapHeaderAttribute("SessionValue"),  _
-         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.vendor-portal.example/Webservice/mGetBaseAnimalHealthState", RequestNamespace:="http://x.portal.vendor-portal.example/Webservice", ResponseNamespace:="http://x.portal.vendor-portal.example/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.dalnora.nl/Webservice/mGetBaseAnimalHealthState", RequestNamespace:="http://x.portal.dalnora.nl/Webservice", ResponseNamespace:="http://x.portal.dalnora.nl/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function mGetBaseAnimalHealthState(ByVal iRequest As GetBaseAnimalHealthState_Request) As GetBaseAnimalHealthState_Response
             ' The string must equal the method name mGetBaseAnimalHealthState, or Invoke cannot
             ' find the method description.
@@ -420,7 +420,7 @@ Namespace ref.nl.dalnora.portal
         ''' match the service binding exactly.
         ''' </summary>
         <System.Web.Services.Protocols.SoapHeaderAttribute("SessionValue"),  _
-         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.vendor-portal.example/Webservice/mGetBaseAnimalMovementType", RequestNamespace:="http://x.portal.vendor-portal.example/Webservice", ResponseNamespace:="http://x.portal.vendor-portal.example/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.dalnora.nl/Webservice/mGetBaseAnimalMovementType", RequestNamespace:="http://x.portal.dalnora.nl/Webservice", ResponseNamespace:="http://x.portal.dalnora.nl/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function mGetBaseAnimalMovementType(ByVal iRequest As GetBaseAnimalMovementType_Request) As GetBaseAnimalMovementType_Response
             ' The string must equal the method name mGetBaseAnimalMovementType, or Invoke cannot
             ' find the method description.
@@ -462,7 +462,7 @@ Namespace ref.nl.dalnora.portal
         ''' match the service binding exactly.
         ''' </summary>
         <System.Web.Services.Protocols.SoapHeaderAttribute("SessionValue"),  _
-         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.vendor-portal.example/Webservice/mGetBaseAnimalProductionTarget", RequestNamespace:="http://x.portal.vendor-portal.example/Webservice", ResponseNamespace:="http://x.portal.vendor-portal.example/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+         System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://x.portal.dalnora.nl/Webservice/mGetBaseAnimalProductionTarget", RequestNamespace:="http://x.portal.dalnora.nl/Webservice", ResponseNamespace:="http://x.portal.dalnora.nl/Webservice", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function mGetBaseAnimalProductionTarget(ByVal iRequest As GetBaseAnimalProductionTarget_Request) As GetBaseAnimalProductionTarget_Response
             ' The string must equal the method name mGetBaseAnimalProductionTarget, or Invoke
             ' cannot find the method description.

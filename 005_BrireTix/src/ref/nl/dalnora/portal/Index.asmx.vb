@@ -8,14 +8,6 @@ Namespace ref.nl.dalnora.portal
     Partial Public Class Index
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' The SoapHeaderAttribute on each web method names this property by string, so renaming it
-        ''' breaks the header binding at runtime, not at compile time. Its value is read as each
-        ''' call is sent, so set it before calling. Every call made through this instance carries
-        ''' the same Session object.
-        ''' </summary>
-        Public Property SessionValue As Session
-        
         '''<remarks/>
         Public Function BeginmSaveFdorDeliveryMoment(ByVal iRequest As SaveFdorDeliveryMoment_Request, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             ' The protocol uses this method name string to look up the SOAP action, namespaces and

@@ -18,7 +18,7 @@ Namespace ref.nl.dalnora.portal
      System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.6.1590.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://services.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class SaveSlinInvoice_Request_InvoiceLine
         
         ''' <summary>
@@ -875,7 +875,7 @@ Namespace ref.nl.dalnora.portal
      System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.6.1590.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://services.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class SaveSlinInvoice_Request_Invoice
         
         ''' <summary>
@@ -1089,7 +1089,7 @@ Namespace ref.nl.dalnora.portal
      System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.6.1590.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://services.example/Webservice"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice"),  _
      System.Xml.Serialization.XmlIncludeAttribute(GetType(SaveSlinInvoice_Request)),  _
      System.Xml.Serialization.XmlIncludeAttribute(GetType(SaveSlinPaymethod_Request)),  _
      System.Xml.Serialization.XmlIncludeAttribute(GetType(SaveSlhsProduct_Request)),  _
@@ -1212,7 +1212,7 @@ Namespace ref.nl.dalnora.portal
      System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.6.1590.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://services.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class SaveSlinChain_Request
         Inherits Request
         

@@ -15,7 +15,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.livestock-vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class SaveBaseAnimal_Request_BaseAnimal
         
         ''' <summary>
@@ -610,7 +610,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.livestock-vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class GetExchTreatment_Request_Relation
         
         Private relationTypeField As String
@@ -727,7 +727,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.livestock-vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class GetExchRelationTemplate_Request_BaseUser
         
         Private pUsernameField As String
@@ -765,7 +765,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.livestock-vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class GetExchRelationStamp_Request_BaseUser
         
         Private pUsernameField As String
@@ -799,7 +799,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.livestock-vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class GetExchImportData_Request_Relation
         
         Private relationTypeField As String
@@ -859,7 +859,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.livestock-vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class GetExchHbMeasurement_Request_Relation
         
         Private relationTypeField As String
@@ -966,7 +966,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.livestock-vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class DeleteExchTreatment_Request_Treatment
         
         ''' <summary>
@@ -993,7 +993,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.livestock-vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class AddExchHbMeasurement_Request_Measurement
         
         Private departmentField As Nullable(Of Integer)
@@ -1152,7 +1152,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.livestock-vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class AddExchHbMeasurement_Request_Animal
         
         Private tagCountryField As String
@@ -1202,7 +1202,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.livestock-vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class AddExchAnimalInfo_Request_Relation
         
         Private beBeslagNumberField As String

@@ -19,7 +19,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class AddExchAnimalInfo_Request_AnimalInfo
         
         ''' <summary>
@@ -1571,7 +1571,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class AddExchAnimalInfo_Request_Receiver
         
         Private emailField As String
@@ -1594,7 +1594,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.vendor.example/Webservice")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>  _
     Public Class AddExchAnimalInfo_Request_Sender
         
         Private applicationNameField As String

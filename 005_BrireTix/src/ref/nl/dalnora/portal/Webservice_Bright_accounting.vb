@@ -23,7 +23,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),
      System.Diagnostics.DebuggerStepThroughAttribute(),
      System.ComponentModel.DesignerCategoryAttribute("code"),
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.vendor.example/Webservice")>
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>
     Public Class SaveBaseRelation_Request_Relation
         Inherits Object
 
@@ -283,7 +283,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),
      System.Diagnostics.DebuggerStepThroughAttribute(),
      System.ComponentModel.DesignerCategoryAttribute("code"),
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.vendor.example/Webservice")>
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>
     Public Class SaveBasePackaging_Request_BasePackaging
         Inherits Object
 
@@ -397,7 +397,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),
      System.Diagnostics.DebuggerStepThroughAttribute(),
      System.ComponentModel.DesignerCategoryAttribute("code"),
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.vendor.example/Webservice")>
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>
     Public Class General_Translation
         Inherits Object
 
@@ -472,7 +472,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),
      System.Diagnostics.DebuggerStepThroughAttribute(),
      System.ComponentModel.DesignerCategoryAttribute("code"),
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.vendor.example/Webservice")>
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>
     Public Class SaveBaseDeliveryMoment_Request_BaseDeliveryMoment
         Inherits Object
 
@@ -574,7 +574,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),
      System.Diagnostics.DebuggerStepThroughAttribute(),
      System.ComponentModel.DesignerCategoryAttribute("code"),
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.vendor.example/Webservice")>
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>
     Public Class SaveBaseArticle_Request_Article
         Inherits Object
 
@@ -1052,7 +1052,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),
      System.Diagnostics.DebuggerStepThroughAttribute(),
      System.ComponentModel.DesignerCategoryAttribute("code"),
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.vendor.example/Webservice")>
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>
     Public Class SaveBaseAnimalMovementGroupItem_Request_AnimalMovementGroupItem
         Inherits Object
 
@@ -1230,7 +1230,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),
      System.Diagnostics.DebuggerStepThroughAttribute(),
      System.ComponentModel.DesignerCategoryAttribute("code"),
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.vendor.example/Webservice")>
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>
     Public Class SaveBaseAnimalMovementGroup_Request_AnimalMovementGroup
         Inherits Object
 
@@ -1468,7 +1468,7 @@ Namespace ref.nl.dalnora.portal
      System.SerializableAttribute(),
      System.Diagnostics.DebuggerStepThroughAttribute(),
      System.ComponentModel.DesignerCategoryAttribute("code"),
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.vendor.example/Webservice")>
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x.portal.dalnora.nl/Webservice")>
     Public Class SaveBaseAnimal_Request_BaseAnimalBlood
         Inherits Object
 
