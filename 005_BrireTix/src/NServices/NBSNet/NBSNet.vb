@@ -36,7 +36,7 @@ Namespace NServices.NBSNet
             If (Not resp Is Nothing AndAlso resp.pState = net.EResponseState.OK) Then
                 res = True
                 Me._sessionGuid = resp.pSessionGUID
-                Me._clientGuid = resp.pSessionGUID
+                Me._clientGuid = resp.pClientGUID
             End If
             Return res
         End Function

@@ -57,6 +57,8 @@ Namespace NServices.NBSSupport
 
       lRequest.pLicenseDealer = iLicenseDealer
       lRequest.pLicenseNumber = iLicenseNumber
+      lRequest.pLicenseDealerSpecified = True
+      lRequest.pLicenseNumberSpecified = True
 
       lRequest.pFilePath = iFilePath
       lRequest.pFileMd5 = iFileMd5
@@ -73,6 +75,8 @@ Namespace NServices.NBSSupport
 
       lRequest.pLicenseDealer = _licenseDealer
       lRequest.pLicenseNumber = _licenseNumber
+      lRequest.pLicenseDealerSpecified = True
+      lRequest.pLicenseNumberSpecified = True
 
       lRequest.pFilePath = iFilePath
       lRequest.pFileMd5 = iFileMd5
@@ -134,6 +138,10 @@ Namespace NServices.NBSSupport
             If (lCounter > 0) Then
               lResponse = mGetFile(iFilePathOnline, lFileMd5, lCounter, iBlockSize)
             End If
+            If (lResponse.pFile Is Nothing OrElse lResponse.pFile.pContent Is Nothing OrElse lResponse.pFile.pContent.Length = 0) Then
+              lReturnState = NEnums.EDownloadState.FAILED
+              Exit While
+            End If
             lStreamWriter.Write(lResponse.pFile.pContent, 0, lResponse.pFile.pContent.Length)
 
             lCounter = lCounter + lResponse.pFile.pContent.Length
@@ -144,7 +152,7 @@ Namespace NServices.NBSSupport
           End While
         End Using
 
-        lReturnState = NEnums.EDownloadState.UPDATED
+        If (lReturnState = NEnums.EDownloadState.UPDATING) Then lReturnState = NEnums.EDownloadState.UPDATED
       End If
 
       ' The final notification carries the end state with offset and size 0.
@@ -162,6 +170,8 @@ Namespace NServices.NBSSupport
 
       lRequest.pLicenseDealer = _licenseDealer
       lRequest.pLicenseNumber = _licenseNumber
+      lRequest.pLicenseDealerSpecified = True
+      lRequest.pLicenseNumberSpecified = True
 
       Return lIndex.mGetIPAddress(lRequest)
     End Function
@@ -171,6 +181,8 @@ Namespace NServices.NBSSupport
 
       lRequest.pLicenseDealer = _licenseDealer
       lRequest.pLicenseNumber = _licenseNumber
+      lRequest.pLicenseDealerSpecified = True
+      lRequest.pLicenseNumberSpecified = True
 
       lRequest.pIPAddress = iIpAddress
       lRequest.pPortNumber = iPortNumber
