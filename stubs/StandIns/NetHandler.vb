@@ -1,7 +1,8 @@
 ' Stand-in for the agent service (WCF basicHttp, DataContract bodies). A session open carries the
 ' client's licence fields; no licence is granted here, so it always answers FAILED and a close finds
 ' no session. Database actions run without a session on in-memory tables: TableToServer stores the
-' rows sent, TableToClient returns the rows whose cells equal the where conditions.
+' rows sent, TableToClient returns the rows whose cells meet the where conditions
+' (IS_EQUAL, NOT_EQUAL).
 Imports System.Net
 Imports System.Xml.Linq
 
@@ -66,8 +67,8 @@ Public Class NetHandler
             Next
             vResult.Add(New XElement(_actions + "pNumberOfRecordsAdded", vRows.Count), New XElement(_actions + "pNumberOfRecordsChanged", 0))
         ElseIf vType.EndsWith("TableToClient") Then
-            Dim vWhere = iAction.Descendants().Where(Function(e) e.Name.LocalName = "DatabaseExecute_Request_WhereCondition").Select(Function(w) Tuple.Create(PortalSoap.mValue(w, "pName"), PortalSoap.mValue(w, "pValue"))).ToList()
-            Dim vFound = vTable.Where(Function(r) vWhere.All(Function(w) r.ContainsKey(w.Item1) AndAlso r(w.Item1) = w.Item2)).ToList()
+            Dim vWhere = iAction.Descendants().Where(Function(e) e.Name.LocalName = "DatabaseExecute_Request_WhereCondition").Select(Function(w) Tuple.Create(PortalSoap.mValue(w, "pName"), PortalSoap.mValue(w, "pValue"), PortalSoap.mValue(w, "pCompareType") = "NOT_EQUAL")).ToList()
+            Dim vFound = vTable.Where(Function(r) vWhere.All(Function(w) r.ContainsKey(w.Item1) AndAlso (r(w.Item1) = w.Item2) <> w.Item3)).ToList()
             Dim vMax = PortalSoap.mValue(iAction, "pMaxNumberOfRecords")
             Dim vRows = vFound.Take(If(String.IsNullOrEmpty(vMax), Integer.MaxValue, CInt(vMax))).ToList()
             vResult.Add(New XElement(_actions + "pNumberOfRecords", vRows.Count),

@@ -42,7 +42,7 @@ Namespace ref.nl.dalnora.net
         ''' If the message omits the type, it keeps the default value of OdbcType.
         ''' </summary>
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private pTypeField As System.Data.Odbc.OdbcType
+        Private pTypeField As OdbcType
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
         Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
@@ -90,7 +90,7 @@ Namespace ref.nl.dalnora.net
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property pType() As System.Data.Odbc.OdbcType
+        Public Property pType() As OdbcType
             Get
                 Return Me.pTypeField
             End Get
@@ -183,7 +183,7 @@ Namespace ref.nl.dalnora.net
      System.Runtime.Serialization.KnownTypeAttribute(GetType(FileToClient_Response)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(FileToClient_Request)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(EActionType)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(System.Data.Odbc.OdbcType)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(OdbcType)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(DatabaseExecute_Response_ActionTableToServer)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(DatabaseExecute_Response_ActionTableToClient)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(DatabaseExecute_Response_ActionStoredProcedureArgument)),  _
@@ -442,7 +442,7 @@ Namespace ref.nl.dalnora.net
      System.Runtime.Serialization.KnownTypeAttribute(GetType(EWhereConditionCompareType)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(EStoredProcedureArgumentDirection)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(EActionType)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(System.Data.Odbc.OdbcType)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(OdbcType)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(DatabaseExecute_Response_ActionTableToServer)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(DatabaseExecute_Response_ActionTableToClient)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(DatabaseExecute_Response_ActionStoredProcedureArgument)),  _
