@@ -12,7 +12,7 @@ Namespace ref.nl.dalnora.net
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="TableColumn", [Namespace]:="http://schemas.datacontract.org/2004/07/BriroVia.NActions.NDatab"& _
+     System.Runtime.Serialization.DataContractAttribute(Name:="TableColumn", [Namespace]:="http://schemas.datacontract.org/2004/07/BRIGHT_Net_Server_Library.NActions.NDatab"& _
         "aseExecute.NModels.NRequest"),  _
      System.SerializableAttribute()>  _
     Public Class TableColumn
@@ -42,7 +42,7 @@ Namespace ref.nl.dalnora.net
         ''' If the message omits the type, it keeps the default value of OdbcType.
         ''' </summary>
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private pTypeField As System.Data.Odbc.OdbcType
+        Private pTypeField As OdbcType
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
         Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
@@ -90,7 +90,7 @@ Namespace ref.nl.dalnora.net
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property pType() As System.Data.Odbc.OdbcType
+        Public Property pType() As OdbcType
             Get
                 Return Me.pTypeField
             End Get
@@ -127,7 +127,7 @@ Namespace ref.nl.dalnora.net
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="DatabaseExecute_Request_WhereCondition", [Namespace]:="http://schemas.datacontract.org/2004/07/BriroVia.NActions.NDatab"& _
+     System.Runtime.Serialization.DataContractAttribute(Name:="DatabaseExecute_Request_WhereCondition", [Namespace]:="http://schemas.datacontract.org/2004/07/BRIGHT_Net_Server_Library.NActions.NDatab"& _
         "aseExecute.NModels.NRequest"),  _
      System.SerializableAttribute(),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(AgentSaveSettings_Response)),  _
@@ -183,7 +183,7 @@ Namespace ref.nl.dalnora.net
      System.Runtime.Serialization.KnownTypeAttribute(GetType(FileToClient_Response)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(FileToClient_Request)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(EActionType)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(System.Data.Odbc.OdbcType)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(OdbcType)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(DatabaseExecute_Response_ActionTableToServer)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(DatabaseExecute_Response_ActionTableToClient)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(DatabaseExecute_Response_ActionStoredProcedureArgument)),  _
@@ -318,7 +318,7 @@ Namespace ref.nl.dalnora.net
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="TableRow", [Namespace]:="http://schemas.datacontract.org/2004/07/BriroVia.NActions.NDatab"& _
+     System.Runtime.Serialization.DataContractAttribute(Name:="TableRow", [Namespace]:="http://schemas.datacontract.org/2004/07/BRIGHT_Net_Server_Library.NActions.NDatab"& _
         "aseExecute.NModels"),  _
      System.SerializableAttribute()>  _
     Public Class TableRow
@@ -383,7 +383,7 @@ Namespace ref.nl.dalnora.net
     ''' and Value as Nothing and no extension data.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0"),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="TableCell", [Namespace]:="http://schemas.datacontract.org/2004/07/BriroVia.NActions.NDatab"& _
+     System.Runtime.Serialization.DataContractAttribute(Name:="TableCell", [Namespace]:="http://schemas.datacontract.org/2004/07/BRIGHT_Net_Server_Library.NActions.NDatab"& _
         "aseExecute.NModels"),  _
      System.SerializableAttribute(),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(AgentDeletePrintDevice_Response)),  _
@@ -442,7 +442,7 @@ Namespace ref.nl.dalnora.net
      System.Runtime.Serialization.KnownTypeAttribute(GetType(EWhereConditionCompareType)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(EStoredProcedureArgumentDirection)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(EActionType)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(System.Data.Odbc.OdbcType)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(OdbcType)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(DatabaseExecute_Response_ActionTableToServer)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(DatabaseExecute_Response_ActionTableToClient)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(DatabaseExecute_Response_ActionStoredProcedureArgument)),  _
@@ -563,7 +563,7 @@ Namespace ref.nl.dalnora.net
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="DatabaseExecute_Response", [Namespace]:="http://schemas.datacontract.org/2004/07/BriroVia.NActions.NDatab"& _
+     System.Runtime.Serialization.DataContractAttribute(Name:="DatabaseExecute_Response", [Namespace]:="http://schemas.datacontract.org/2004/07/BRIGHT_Net_Server_Library.NActions.NDatab"& _
         "aseExecute.NModels"),  _
      System.SerializableAttribute()>  _
     Public Class DatabaseExecute_Response
