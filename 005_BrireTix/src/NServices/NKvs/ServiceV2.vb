@@ -92,7 +92,7 @@ Public Class ServiceV2
 
       ' Extra detail is logged when no RitNummer came back (0), unless the first melding has code
       ' KVS002. This only writes a log line; the result state still comes from SuccesIndicator.
-      If ((Not response.Meldingen?.Any()) OrElse Not response.Meldingen?.First().FoutCode Like "KVS002") AndAlso
+      If ((Not response.Meldingen?.Any()) OrElse Not response.Meldingen?.First().FoutCodek__BackingField Like "KVS002") AndAlso
          response.RitNummer = 0 Then
         ' The melding array is serialized to XML so the whole list fits in one log line.
         Dim ser As New System.Xml.Serialization.XmlSerializer(GetType(Melding()))

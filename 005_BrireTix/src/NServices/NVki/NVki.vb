@@ -281,7 +281,7 @@ Namespace NServices.NVki
             ' The version is copied whether or not the animal is known.
             vResult.pVersion = iAnimalChainAvailable.chainValueAvailable.chainVersion
             If iAnimalChainAvailable.chainValueAvailable.chainAvailable = "F" AndAlso Not vResult.pDateSignature.HasValue AndAlso String.IsNullOrEmpty(vResult.pVersion) Then vResult.pState = mGetCode(Of EResponseState)(40)
-            vResult.pState = mGetCode(Of EResponseState)(10)
+            If vResult.pState Is Nothing Then vResult.pState = mGetCode(Of EResponseState)(10)
 
             Return vResult
         End Function

@@ -1,4 +1,4 @@
-Namespace ref.nl.skv.infoschaap
+Namespace ref.nl.skv.inforund
 ''' <summary>
 ''' Per-animal view of a food-chain information form, as returned by GetVKIDieren. It holds the
 ''' keeper, company and veterinarian details of the form together with one Dier. Its XML type
@@ -607,7 +607,7 @@ Public Class Geneesmiddel
 End Class
 End Namespace
 
-Namespace ref.nl.skv.infoschaap
+Namespace ref.nl.skv.inforund
 ''' <summary>
 ''' The full form as sent with AddVKIFormulieren: one signature and veterinarian block that covers
 ''' every animal in Dieren. Compared with VKIDier it adds NaarWaarheidIngevuld, two e-mail addresses
