@@ -88,6 +88,7 @@ Namespace NServices.NAimWS
             }
 
             oResult.pRawRequest = oData.serviceProcessorElement?.ToString()
+            Try
 
             '2. Send Request
             Dim oService = mGetConnection()
@@ -171,7 +172,9 @@ Namespace NServices.NAimWS
                 End If
             End If
 
-            mDisconnect()
+            Finally
+                mDisconnect()
+            End Try
 
             Return oResult
         End Function
@@ -218,6 +221,7 @@ Namespace NServices.NAimWS
             ' The raw request is recorded before sending, so a failed or swallowed call still
             ' carries it.
             oResult.pRawRequest = oData.serviceProcessorElement?.ToString()
+            Try
 
             '2. Send Request
             Dim oRegisterAnimalMovementStatus As EResponseState
@@ -282,7 +286,9 @@ Namespace NServices.NAimWS
 
                 End If
             End If
-            mDisconnect()
+            Finally
+                mDisconnect()
+            End Try
             Return oResult
         End Function
 
