@@ -4,6 +4,13 @@ Imports BrireTix.NServices.NVki.NEnums
 Imports StandIns
 Imports Xunit
 
+' The SOAP log switch (Settings.pSoapLogEnabled) is process-wide and Mono mixes the streams of
+' concurrent ASMX calls when it is on, so these ASMX calls run alone, after the parallel tests.
+<CollectionDefinition("Asmx alone", DisableParallelization:=True)>
+Public Class AsmxAlone
+End Class
+
+<Collection("Asmx alone")>
 Public Class VkiTests
     Private Shared ReadOnly _host As Host = Host.mStart()
 
