@@ -89,4 +89,15 @@ Public Class KvsTests
         Next
         Assert.Equal(vBefore + 2, vStandIn.pSignIns)
     End Sub
+
+    <Fact>
+    Public Sub V2SignsInAgainWhenTheCredentialsChange()
+        Dim vService As New NKvs.ServiceV2()
+        vService.mInit()
+        vService.mSetUrl(_host.mUrl(Of KvsV2)())
+        vService.mSetAuthentication("trader2", "pw", "pakket", "ppw")
+        Assert.Equal(EResponseState.SUCCEEDED, vService.mOpvragenAfkeurGezondheid(New V2.OpvragenAfkeurGezondheidRequest()).pState.pEnum)
+        vService.mSetAuthentication("trader2", "wrong", "pakket", "ppw")
+        Assert.Equal(EResponseState.FAILED, vService.mOpvragenAfkeurGezondheid(New V2.OpvragenAfkeurGezondheidRequest()).pState.pEnum)
+    End Sub
 End Class

@@ -501,6 +501,7 @@ Public Class ServiceV2
       _settingsPassword = iPassword
       _settingsManagementPakketUsername = iPakketUsername
       _settingsManagementPakketPassword = iPakketPassword
+      _token = Nothing
       mDisconnect()
     End If
   End Sub
