@@ -698,8 +698,8 @@ Namespace NServices.NMinLnv
 
 		''' <summary>
 		''' Queries notifications of one message type and status. It returns a set whose pState is
-		''' OK, NoData or ServerError. pState is FAILED only if a caller-supplied type sets it,
-		''' which is when the retry below applies.
+		''' SUCCESS, NoData or FAILED, the states AnimalSynchronisation reads; FAILED is retried as
+		''' described below.
 		''' </summary>
 		Public Function mRaadplegenMeldingenAlg(Of TAnimalNotification As {NModels.AnimalNotification, New})(ByVal iBerichtType As NEnums.EMessageType, _
 																											ByVal iNotificationStatus As NEnums.ENotificationStatus, _
@@ -768,31 +768,31 @@ Namespace NServices.NMinLnv
 				'Get result
 				lAnimalNotifications = New NModels.AnimalNotifications(Of TAnimalNotification)
 				' Maps all four fields without null checks. A missing verwerkingsresultaat throws
-				' and ends as ServerError.
+				' and ends as FAILED.
 				lAnimalNotifications.pProcessingResult = Me.mGetProcessingResult(lResponseMeldingAlg.verwerkingsresultaat)
 				' The IRD-00187 check must stay before the general N check below. Otherwise that
-				' code would be reported as ServerError instead of NoData.
+				' code would be reported as FAILED instead of NoData.
 				If lAnimalNotifications.pState Is Nothing AndAlso _
 				   lAnimalNotifications.pProcessingResult.pSuccesIndicator.pEnum = NEnums.EYesNo.N AndAlso _
 				   lAnimalNotifications.pProcessingResult.pErrorCode = "IRD-00187" Then
 					lAnimalNotifications.pState = Me.mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.NoData)
 				End If
-				' Any other unsuccessful answer becomes ServerError. The notifications are then
+				' Any other unsuccessful answer becomes FAILED. The notifications are then
 				' not converted and pNotifications is left unset.
 				If lAnimalNotifications.pState Is Nothing AndAlso lAnimalNotifications.pProcessingResult.pSuccesIndicator.pEnum = NEnums.EYesNo.N Then
-					lAnimalNotifications.pState = Me.mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.ServerError)
+					lAnimalNotifications.pState = Me.mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.FAILED)
 				End If
 				' Only reached when neither failure rule matched. Conversion happens only here, so
 				' a failed answer never yields a partial list.
 				If lAnimalNotifications.pState Is Nothing Then
 					lAnimalNotifications.pNotifications = Me.mConvertToAnimalNotifications(Of TAnimalNotification)(lResponseMeldingAlg.meldinggegevens, iBerichtType, iNotificationStatus)
-					lAnimalNotifications.pState = Me.mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.OK)
+					lAnimalNotifications.pState = Me.mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.SUCCESS)
 				End If
 
 				'Exception?
 			Catch ex As Exception
 				Me.mLog(ex)
-				lAnimalNotifications.pState = Me.mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.ServerError)
+				lAnimalNotifications.pState = Me.mGetCode(Of NCommon.NEnums.EResponseState)(NCommon.NEnums.EResponseState.FAILED)
 				lAnimalNotifications.pException = ex
 			End Try
 
@@ -923,7 +923,7 @@ Namespace NServices.NMinLnv
 
 		''' <summary>
 		''' Returns the first relation details found for the UBN. It returns Nothing when the lookup
-		''' state is not OK or the list is empty.
+		''' state is not SUCCESS or the list is empty.
 		''' </summary>
 		Protected Friend Overridable Function mGetRelationDetails(iUbnNumber As String) As NModels.RelationDetails Implements NInterfaces.IMeldingen.mGetRelationDetails
 			Dim lRelationDetails As NModels.RelationDetails = Nothing
@@ -940,7 +940,7 @@ Namespace NServices.NMinLnv
 
 			Dim lRelationDetailList As NModels.RelationDetailList = _machtigingWS.mGetRelationDetails(iUbnNumber)
 
-			If lRelationDetailList.pState.Equals(NCommon.NEnums.EResponseState.OK) AndAlso _
+			If lRelationDetailList.pState.Equals(NCommon.NEnums.EResponseState.SUCCESS) AndAlso _
 			   lRelationDetailList.Any Then
 				lRelationDetails = lRelationDetailList.First
 			End If
