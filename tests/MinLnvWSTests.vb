@@ -216,4 +216,59 @@ Public Class MinLnvWSTests
         Assert.False(mService(Of MeldingenWS)("MeldingenWS", iPassword:="wrong").mIsAvailable())
         Assert.False(mService(Of DierenWS)("DierenWS", iPassword:="wrong").mIsAvailable())
     End Sub
+    <Fact>
+    Public Sub States_FailedQueriesAreRetriedAndStopTheSynchronisation_RefusedCredentialsAreForbidden()
+        ' Without a holder the registry answers N with another code than IRD-00187: FAILED, retried.
+        Dim vMeldingen = mService(Of MeldingenWS)("MeldingenWS", Nothing)
+        Dim vBefore = mRequests(Of MinLnvWSMeldingen)("raadplegenMeldingenAlg").Count
+        Dim vFailed = vMeldingen.mRaadplegenMeldingenAlg(Of AnimalNotification)(EMessageType.AAN, ENotificationStatus.VG, New Date(2026, 1, 1), New Date(2026, 1, 31), Nothing, Nothing, 2)
+        Assert.Equal(C.EResponseState.FAILED, vFailed.pState.pEnum)
+        Assert.Equal("IRD-00010", vFailed.pProcessingResult.pErrorCode)
+        Assert.Equal(vBefore + 3, mRequests(Of MinLnvWSMeldingen)("raadplegenMeldingenAlg").Count)
+        Dim vRequest As New SyncMinLnvRequest With {.pAnimalGroup = EAnimalGroup.CATTLE}
+        vRequest.mAddSyncObject(C.ESyncType.DEAD, New Date(2026, 1, 1), New Date(2026, 1, 31))
+        Assert.Contains("Synchronisation failed", Assert.Throws(Of Exception)(Function() vMeldingen.mSynchroniseRelation(vRequest)).Message)
+
+        Dim vRefused = mService(Of MachtigingenWS)("MachtigingenWS", iPassword:="wrong").mGetRelationDetails("2345678")
+        Assert.Equal(C.EResponseState.FORBIDDEN, vRefused.pState.pEnum)
+    End Sub
+
+    <Fact>
+    Public Sub Dieren_UnknownAnimalsAreRetriedInvalidNumbersAreNotSent()
+        Dim vDieren = mService(Of DierenWS)("DierenWS")
+        Dim vBefore = mRequests(Of MinLnvWSDieren)("raadplegenDierDetails").Count
+        Dim vUnknown = vDieren.mRaadplegenDierDetails(EAnimalGroup.CATTLE, ECountry.NL, "699999999", iMaxTries:=2)
+        Assert.Equal(C.EResponseState.FAILED, vUnknown.pState.pEnum)
+        Assert.Equal("IRD-00192", vUnknown.pProcessingResult.pErrorCode)
+        Assert.Equal(vBefore + 3, mRequests(Of MinLnvWSDieren)("raadplegenDierDetails").Count)
+
+        Dim vInvalid = vDieren.mRaadplegenDierDetails(EAnimalGroup.CATTLE, ECountry.NL, "NL12AB", iMaxTries:=2)
+        Assert.Equal(C.EResponseState.FAILED, vInvalid.pState.pEnum)
+        Assert.IsType(Of BrireTix.NServices.NCommon.NExceptions.NotFoundException)(vInvalid.pException)
+        Assert.Equal(vBefore + 3, mRequests(Of MinLnvWSDieren)("raadplegenDierDetails").Count)
+    End Sub
+
+    <Fact>
+    Public Sub Synchronisation_QueriesInWindowsOfAtMostAMonth()
+        Dim vMeldingen = mService(Of MeldingenWS)("MeldingenWS", "100200300", "7000003")
+        Dim vRequest As New SyncMinLnvRequest With {.pAnimalGroup = EAnimalGroup.CATTLE}
+        Dim vWindows = Function() mRequests(Of MinLnvWSMeldingen)("raadplegenMeldingenAlg").
+            Where(Function(r) mValue(r, "meldingeenheid") = "7000003" AndAlso mValue(r, "selMeldingStatus") = "VG").
+            Select(Function(r) $"{mValue(r, "gebeurtenisBegindatum")}/{mValue(r, "gebeurtenisEinddatum")} {mValue(r, "periodeBegindatum")}/{mValue(r, "periodeEinddatum")}").ToList()
+
+        ' Event dates from..until, the until date included.
+        vRequest.mAddSyncObject(C.ESyncType.ARRIVAL, New Date(2026, 1, 1), New Date(2026, 3, 10))
+        vMeldingen.mSynchroniseRelation(vRequest)
+        Assert.Equal({"01-01-2026/01-02-2026 /", "01-02-2026/01-03-2026 /", "01-03-2026/10-03-2026 /"}, vWindows())
+
+        ' A recording period: its windows, the end excluded; the event dates are passed as they are.
+        vRequest.pTypeOfSynchronisation(C.ESyncType.ARRIVAL).pSyncFromDate = New Date(2026, 1, 15)
+        vRequest.pTypeOfSynchronisation(C.ESyncType.ARRIVAL).pSyncUntilDate = New Date(2026, 3, 10)
+        vMeldingen.mSynchroniseRelation(vRequest)
+        Assert.Equal({"01-01-2026/10-03-2026 15-01-2026/15-02-2026", "01-01-2026/10-03-2026 15-02-2026/10-03-2026"}, vWindows().Skip(3))
+
+        Dim vNoDates As New SyncMinLnvRequest With {.pAnimalGroup = EAnimalGroup.CATTLE}
+        vNoDates.mAddSyncObject(C.ESyncType.ARRIVAL)
+        Assert.Throws(Of ArgumentException)(Function() vMeldingen.mSynchroniseRelation(vNoDates))
+    End Sub
 End Class

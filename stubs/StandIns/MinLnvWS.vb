@@ -249,7 +249,7 @@ Public Class MinLnvWSMeldingen
     End Function
 
     ''' <summary>
-    ''' The holding's own notifications of one message type and status, within the event dates
+    ''' The holding's own notifications (holder and UBN required) of one message type and status, within the event dates
     ''' (gebeurtenis) and recording dates (periode) when given; none is IRD-00187.
     ''' </summary>
     Private Function mQuery(iRequest As XElement) As XElement
@@ -257,12 +257,13 @@ Public Class MinLnvWSMeldingen
         Dim vRecordFrom = MinLnvWSStore.mDate(V(iRequest, "periodeBegindatum")), vRecordUntil = MinLnvWSStore.mDate(V(iRequest, "periodeEinddatum"))
         Dim vUbn = V(iRequest, "meldingeenheid"), vRelation = V(iRequest, "relatienummerHouder")
         Dim vCountry = V(iRequest, "selDierLandcode"), vNumber = V(iRequest, "selDierLevensnummer"), vSpecies = V(iRequest, "selDiersoort")
-        Dim vFound = pStore.pNotifications.Where(Function(n) (vUbn Is Nothing OrElse n.pUbn = vUbn) AndAlso (vRelation Is Nothing OrElse n.pRelation = vRelation) AndAlso
+        Dim vFound = pStore.pNotifications.Where(Function(n) n.pUbn = vUbn AndAlso n.pRelation = vRelation AndAlso
             n.pType = V(iRequest, "selBerichttype") AndAlso n.pStatus = V(iRequest, "selMeldingStatus") AndAlso
             (Not vFrom.HasValue OrElse n.pEventDate >= vFrom.Value) AndAlso (Not vUntil.HasValue OrElse n.pEventDate <= vUntil.Value) AndAlso
             (Not vRecordFrom.HasValue OrElse n.pRecordDate >= vRecordFrom.Value) AndAlso (Not vRecordUntil.HasValue OrElse n.pRecordDate <= vRecordUntil.Value) AndAlso
             (vCountry Is Nothing OrElse n.pCountry = vCountry) AndAlso (vNumber Is Nothing OrElse n.pLifeNumber = vNumber) AndAlso
             (vSpecies Is Nothing OrElse Not n.pSpecies.HasValue OrElse n.pSpecies.ToString() = vSpecies)).OrderBy(Function(n) n.pNumber).ToList()
+        If vUbn Is Nothing OrElse vRelation Is Nothing Then Return New XElement("raadplegenMeldingAlgResponse", R("IRD-00010", "Houder en meldingeenheid verplicht"))
         Dim vAnswer = New XElement("raadplegenMeldingAlgResponse", E("meldingeenheid", vUbn),
                                    R(If(vFound.Any, Nothing, "IRD-00187"), If(vFound.Any, Nothing, "Geen meldingen gevonden")))
         For Each vNotification In vFound
