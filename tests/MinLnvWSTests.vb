@@ -8,7 +8,12 @@ Imports StandIns
 Imports Xunit
 Imports C = BrireTix.NServices.NCommon.NEnums
 
-''' <summary>S2: the MinLnv *WS classes against the MinLnvWS stand-ins (data/minlnv-ws.xml).</summary>
+''' <summary>
+''' S2: the MinLnv *WS classes against the MinLnvWS stand-ins (data/minlnv-ws.xml). Run after the
+''' parallel collections: under Mono, once an old RPC proxy is built before the support proxy, the
+''' config's TraceExtension runs for no ASMX call at all, and the Framework tests need it.
+''' </summary>
+<Collection("MinLnvWS")>
 Public Class MinLnvWSTests
     Private Shared ReadOnly _host As Host = Host.mStart()
 
@@ -271,4 +276,8 @@ Public Class MinLnvWSTests
         vNoDates.mAddSyncObject(C.ESyncType.ARRIVAL)
         Assert.Throws(Of ArgumentException)(Function() vMeldingen.mSynchroniseRelation(vNoDates))
     End Sub
+End Class
+
+<CollectionDefinition("MinLnvWS", DisableParallelization:=True)>
+Public Class MinLnvWSCollection
 End Class
