@@ -57,6 +57,8 @@ Public Class MinLnvWSTests
         Assert.Equal({"GER", "AAN", "IMP", "AFV", "EXP", "DOO", "VVM", "TMK"}, vStored.Select(Function(n) n.pType))
         Assert.Equal("2345678", vStored(1).pSecondUbn)
         Assert.Equal(vDate, vStored(0).pEventDate)
+        ' A birth goes with gender code V (EGender.Female stands for V).
+        Assert.Equal("V", mValue(mRequests(Of MinLnvWSMeldingen)("vastleggenGeboorteMelding").Last(), "dierGeslacht"))
 
         ' The same notification twice is refused: N with the service's error, no number.
         Dim vTwice = vMeldingen.mExecuteVastleggenDoodMelding("9", vDate, "NL", "600000006", "1", EAction.V)
