@@ -3,9 +3,6 @@ Imports BrireTix.NServices.NFidin.NModels
 Imports StandIns
 Imports Xunit
 
-' In the framework's collection: its tests switch the process-wide SOAP log on, which these ASMX calls
-' would write into.
-<Collection("Framework")>
 Public Class FidinTests
     Private Shared ReadOnly _host As Host = Host.mStart()
 
