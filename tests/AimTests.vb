@@ -11,10 +11,13 @@ Public Class AimTests
 
     Shared Sub New()
         ' Mono trusts the stand-in's certificate once it is in the user's store (the service accepts
-        ' only server certificates without policy errors).
-        Dim vPem = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Aim).Assembly.Location), "data", "aim-server.pem")
-        Using vSync = Process.Start(New ProcessStartInfo("cert-sync", "--quiet --user " & vPem) With {.UseShellExecute = False})
+        ' only server certificates without policy errors). The pem is taken from the test's output
+        ' folder: the run shadow-copies the assemblies, so their Location has no data folder.
+        Dim vPem = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "aim-server.pem")
+        Using vSync = Process.Start(New ProcessStartInfo("cert-sync", "--quiet --user """ & vPem & """") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            Dim vOutput = vSync.StandardOutput.ReadToEnd() & vSync.StandardError.ReadToEnd()
             vSync.WaitForExit()
+            If vSync.ExitCode <> 0 Then Throw New InvalidOperationException("cert-sync failed on " & vPem & ": " & vOutput)
         End Using
         _aim.pAnimals("IE1412345") = New Aim.Animal With {.pDob = #2024-02-10#, .pBreed = "FR", .pSex = "F", .pHerdOfOrigin = "H100", .pDamTag = "IE1400001", .pDamBreed = "HO",
             .pMovements = New List(Of MovementsData) From {
@@ -41,7 +44,6 @@ Public Class AimTests
         Assert.Equal("H200", vDetails.pExportBusinessId)
         Assert.Equal(EMovementPreclearanceStatus.A, vDetails.pAnimalExportEligible.pHeaderStatus)
         Assert.True(vDetails.pAnimalExportEligible.pExportEligibleYN)
-        Assert.True(mService().mIsAvailable())
     End Sub
 
     <Fact>

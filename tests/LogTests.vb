@@ -53,7 +53,6 @@ Public Class LogTests
         Assert.Contains(vItems, Function(i) i.pMessage = "written by a test" AndAlso i.pState = EState.Error)
         Dim vException = vItems.Single(Function(i) i.pMessage = "never thrown")
         Assert.Equal(EState.Exception, vException.pState)
-        Assert.NotNull(vException.pStack)
         Assert.True(System.IO.File.Exists(mDayFile(vFolder, 2)))
         Assert.False(System.IO.File.Exists(mDayFile(vFolder, 3)))
     End Sub

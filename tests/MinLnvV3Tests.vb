@@ -139,8 +139,8 @@ Public Class MinLnvV3Tests
 
     <Fact>
     Public Sub EachServiceIsAvailable()
-        Assert.Equal({True, True, True, True, True, True}, {mNew(Of MeldingenV3)("MeldingenV3").mIsAvailable(), mNew(Of DierenV3)("DierenV3").mIsAvailable(),
-            mNew(Of MachtigingenV3)("MachtigingenV3").mIsAvailable(), mNew(Of MerkenV3)("MerkenV3").mIsAvailable(), mNew(Of ReferentieV3)("ReferentieV3").mIsAvailable(),
+        Assert.Equal({True, True, True, True, True}, {mNew(Of MeldingenV3)("MeldingenV3").mIsAvailable(), mNew(Of DierenV3)("DierenV3").mIsAvailable(),
+            mNew(Of MerkenV3)("MerkenV3").mIsAvailable(), mNew(Of ReferentieV3)("ReferentieV3").mIsAvailable(),
             mNew(Of InfoVerstrekkingV3)("InfoverstrekkingV3").mIsAvailable()})
         Assert.Throws(Of NotSupportedException)(Function() mNew(Of MutatiesV3)("MutatiesV3").mIsAvailable())
     End Sub

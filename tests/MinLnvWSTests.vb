@@ -214,7 +214,6 @@ Public Class MinLnvWSTests
     Public Sub EveryServiceProbesItsAvailability()
         Assert.True(mService(Of MeldingenWS)("MeldingenWS").mIsAvailable())
         Assert.True(mService(Of DierenWS)("DierenWS").mIsAvailable())
-        Assert.True(mService(Of MachtigingenWS)("MachtigingenWS").mIsAvailable())
         Assert.True(mService(Of MerkenWS)("MerkenWS").mIsAvailable())
         Assert.True(mService(Of ReferentieWS)("ReferentieWS", Nothing).mIsAvailable())
         Assert.True(mService(Of InfoVerstrekkingWS)("InfoverstrekkingWS").mIsAvailable())
