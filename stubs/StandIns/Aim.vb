@@ -5,7 +5,7 @@
 ' MPC with a preclearance per animal, and MOV by recording the movement and answering per tag.
 ' Batches are read and written with XmlSerializer and the project's NAimWS.NModels types.
 ' Certificates: data/aim-server.pfx.b64 (CN=127.0.0.1, password "standin"; data/aim-server.pem is
-' what Mono must trust, see .ci/run) and data/aim-client.pfx.b64 (password "client", accepted).
+' what Mono must trust; AimTests adds it with cert-sync) and data/aim-client.pfx.b64 (password "client", accepted).
 Imports System.IO
 Imports System.Net
 Imports System.Net.Security
