@@ -82,6 +82,8 @@ Public Class MinLnvV3Tests
         Assert.Equal(New Date(2026, 9, 15), vDetails.pAnimalBirthDate.Value)
         Assert.Equal("Rund", vDetails.pAnimalGroup.pDescription)
         Assert.Equal("1234567", vDetails.pAnimalWhereAbouts.Single().pReportingUnit)
+        ' An animal the registry does not know is not found (FAILED), not a connection error.
+        Assert.Equal(Common.EResponseState.FAILED, mNew(Of DierenV3)("DierenV3").mRaadplegenDierDetails(Enums.EAnimalGroup.CATTLE, Enums.ECountry.NL, mAnimal()).pState.pEnum)
     End Sub
 
     <Fact>
@@ -96,11 +98,13 @@ Public Class MinLnvV3Tests
     <Fact>
     Public Sub MachtigingenListsAddsAndEndsAuthorisations()
         Dim vMachtigingen = mNew(Of MachtigingenV3)("MachtigingenV3", "900900901", "")
-        Dim vAdded = vMachtigingen.mAddAuthorization(New AuthorizedRelationAddRequest With {.pNumberHolder = "200300400", .pFromDate = Date.Today, .pUntilDate = Date.Today.AddYears(1)})
+        ' Added without an end date, so it is in force until it is ended.
+        Dim vAdded = vMachtigingen.mAddAuthorization(New AuthorizedRelationAddRequest With {.pNumberHolder = "200300400", .pFromDate = Date.Today})
         Assert.Equal(Common.EResponseState.SUCCESS, vAdded.pState.pEnum)
         Assert.Equal("Ja", vAdded.pProcessingResult.pSuccesIndicator.pDescription)
         Dim vListed = vMachtigingen.mGetAuthorizations("900900901").pAuthorizedRelations.Single()
         Assert.Equal("Veehandel Oost", vListed.pName)
+        Assert.Null(vListed.pUntilDate)
         Dim vEnded = vMachtigingen.mRejectAuthorization(New AuthorizedRelationRejectRequest With {.pNumberHolder = "200300400", .pFromDate = Date.Today, .pUntilDate = Date.Today})
         Assert.Equal(Common.EResponseState.SUCCESS, vEnded.pState.pEnum)
         Assert.Equal(Date.Today, vMachtigingen.mGetAuthorizations("900900901", True).pAuthorizedRelations.Single().pUntilDate.Value)
@@ -116,11 +120,14 @@ Public Class MinLnvV3Tests
     <Fact>
     Public Sub InfoVerstrekkingGivesAddressesProductsAndOrders()
         Dim vInfo = mNew(Of InfoVerstrekkingV3)("InfoverstrekkingV3", "300400500")
-        Assert.Equal("Eindhoven", vInfo.mGetDeliveryAddresses().Single().pCity)
+        Dim vAddress = vInfo.mGetDeliveryAddresses().Single()
+        Assert.Equal("Eindhoven", vAddress.pCity)
+        Assert.Equal(Enums.EAddressType.C_2, vAddress.pAddressType.pEnum)
         Assert.Equal("E-mail", CType(vInfo.mRequestInformationProduct().Single(Function(p) p.pCode = "MRKHER"), InformationProduct).pMedium.pDescription)
-        Dim vOrder = vInfo.mOrderInformationProductAnimalTagReorder("boer@example.nl", CType(0, Enums.EAddressType), Nothing, Enums.EAnimalGroup.CATTLE, "101", Enums.ECountry.NL, "123456789", Date.Today, Date.Today.AddDays(7))
+        Dim vOrder = vInfo.mOrderInformationProductAnimalTagReorder("boer@example.nl", vAddress.pAddressType.pEnum.Value, Nothing, Enums.EAnimalGroup.CATTLE, "101", Enums.ECountry.NL, "123456789", Date.Today, Date.Today.AddDays(7))
         Assert.Equal(Common.EResponseState.Succesvol, vOrder.pState.pEnum)
-        Assert.Contains(vInfo.mGetOrderInfoProduct(), Function(o) o.pRequestNumber = vOrder.pRequestNumber)
+        Assert.Equal({"IRD_CODE_DIERSOORT", "MTE_CODE", "ELD_CODE", "MRK_LEVENSNR"}, vOrder.pParameters.Select(Function(p) p.pCode))
+        Assert.Equal(Enums.EFrequenty.EM, vInfo.mGetOrderInfoProduct().Single(Function(o) o.pRequestNumber = vOrder.pRequestNumber).pFrequency.pEnum)
     End Sub
 
     <Fact>
@@ -135,6 +142,7 @@ Public Class MinLnvV3Tests
         Dim vReferentie = mNew(Of ReferentieV3)("ReferentieV3")
         Assert.Equal({"GER", "AAN", "AFV", "IMP", "EXP", "DOO"}, vReferentie.mGetDomain(Of Enums.EMessageType)().Select(Function(d) d.pCode))
         Assert.Equal("Schaap", vReferentie.mGetCodelist(Of Enums.EAnimalGroup)(3).pDescription)
+        Assert.Equal("Dier heeft een afvoermelding", vReferentie.mGetCodelist(Of Enums.EExportDignity)("BS_7").pDescription)
     End Sub
 
     <Fact>

@@ -60,7 +60,8 @@ Public MustInherit Class MinLnvV3Handler
             End SyncLock
         Catch vException As Exception
             vReply = New XElement(Soap + "Fault", New XElement("faultcode", "soap:Server"), New XElement("faultstring", vException.Message))
-            mReply(iContext, 500, "text/xml; charset=utf-8", New XElement(Soap + "Envelope", New XElement(Soap + "Body", vReply)).ToString())
+            ' The fault code is a QName in the soap prefix, so the envelope declares that prefix.
+            mReply(iContext, 500, "text/xml; charset=utf-8", New XElement(Soap + "Envelope", New XAttribute(XNamespace.Xmlns + "soap", Soap), New XElement(Soap + "Body", vReply)).ToString())
             Return
         End Try
         mReply(iContext, 200, "text/xml; charset=utf-8", New XElement(Soap + "Envelope", New XElement(Soap + "Body", vReply)).ToString())
@@ -202,7 +203,7 @@ Public Class MinLnvV3DierenHandler
             vMeldingen = vStore.pMeldingen.Where(Function(m) m.pAnimal = vAnimal AndAlso m.pStatus <> "IT").OrderBy(Function(m) m.pDate).ThenBy(Function(m) m.pNumber).ToList()
         End SyncLock
         Dim vSelection = {E("selDierLandcode", F(iRequest, "selDierLandcode")), E("selDierLevensnummer", vAnimal), E("selDierSoort", F(iRequest, "selDierSoort"))}
-        If vMeldingen.Count = 0 Then Return vSelection.Concat({mResult("IRD-00119", "Dier niet gevonden")})
+        If vMeldingen.Count = 0 Then Return vSelection.Concat({mResult("IRD-00192", "Dier komt niet voor")})
         ' Stays per unit: [unit, arrival, removal], opened by birth/arrival/import, closed by the others.
         Dim vStays As New List(Of Object())
         Dim vEnd As MinLnvV3MeldingenHandler.Melding = Nothing

@@ -35,7 +35,7 @@ Public Class MinLnvV3MachtigingenHandler
             Case "rdplnMachtigingen"
                 oMember = "rdplnMachtigingenResponse"
                 Dim vRelation = F(iRequest, "relatienummer")
-                Dim vFound = pMachtigingen.Where(Function(m) m(0) = vRelation OrElse m(1) = vRelation).Where(Function(m) F(iRequest, "historieIndicator") = "J" OrElse mDate(m(4)) >= Date.Today).ToList()
+                Dim vFound = pMachtigingen.Where(Function(m) m(0) = vRelation OrElse m(1) = vRelation).Where(Function(m) F(iRequest, "historieIndicator") = "J" OrElse Not mDate(m(4)).HasValue OrElse mDate(m(4)).Value >= Date.Today).ToList()
                 If vFound.Count = 0 Then Return {mResult("IRD-00212", "Geen machtigingen")}
                 Return {mResult()}.Concat(vFound.Select(Function(m)
                                                             Dim vHolding = MinLnvV3Data.pData.Elements("holding").FirstOrDefault(Function(h) h.@relation = m(0))
@@ -120,7 +120,8 @@ Public Class MinLnvV3InfoverstrekkingHandler
     Inherits MinLnvV3Handler
 
     Public Class Order
-        Public pNumber As Long, pRelation, pProduct, pMail, pFrom, pUntil As String, pCreated As Date
+        Public pNumber As Long, pRelation, pProduct, pMail, pFrequency, pFrom, pUntil As String, pCreated As Date
+        Public pParameters As New Dictionary(Of String, String)
     End Class
 
     Public ReadOnly pOrders As New List(Of Order)
@@ -144,7 +145,7 @@ Public Class MinLnvV3InfoverstrekkingHandler
                 Dim vHolding = MinLnvV3Data.pData.Elements("holding").FirstOrDefault(Function(h) h.@relation = F(iRequest, "selRelatienummerHouder"))
                 If vHolding Is Nothing Then Return {mResult("IRD-00212", "Relatie niet gevonden")}
                 Return {New XElement(pNs + "ontvangstAdres", E("relatienummer", vHolding.@relation), E("adresOmschrijving", vHolding.@address),
-                    E("postCode", vHolding.@zip), E("woonplaats", vHolding.@city), E("adresType", "FO")), mResult()}
+                    E("postCode", vHolding.@zip), E("woonplaats", vHolding.@city), E("adresType", vHolding.@addresstype)), mResult()}
             Case "raadplegenInformatieproduct"
                 Return MinLnvV3Data.pData.Elements("product").Select(Function(p) New XElement(pNs + "raadpInfoProd", E("codeProduct", p.@code),
                     E("productOmschrijving", p.@description), E("codeMedium", p.@medium), E("codeWijzeVerzending", p.@shipping), E("voorgeschrevenFrequentie", p.@frequency))).Concat({mResult()})
@@ -152,15 +153,19 @@ Public Class MinLnvV3InfoverstrekkingHandler
                 Dim vProduct = MinLnvV3Data.pData.Elements("product").FirstOrDefault(Function(p) p.@code = F(iRequest, "codeProduct"))
                 If vProduct Is Nothing OrElse F(iRequest, "relatienummerHouder") Is Nothing Then Return {mResult("IRD-00400", "Product of relatie onbekend")}
                 Dim vOrder As New Order With {.pNumber = Threading.Interlocked.Increment(_next), .pRelation = F(iRequest, "relatienummerHouder"),
-                    .pProduct = vProduct.@code, .pMail = F(iRequest, "emailAdres"), .pFrom = F(iRequest, "datumIngang"), .pUntil = F(iRequest, "datumEinde"), .pCreated = Date.Now}
+                    .pProduct = vProduct.@code, .pMail = F(iRequest, "emailAdres"), .pFrequency = F(iRequest, "codeFrequentie"), .pFrom = F(iRequest, "datumIngang"), .pUntil = F(iRequest, "datumEinde"), .pCreated = Date.Now}
+                For Each vParameter In iRequest.Elements().Where(Function(e) e.Name.LocalName = "infoProdParametersRequest")
+                    vOrder.pParameters(F(vParameter, "parameterCode")) = F(vParameter, "parameterWaarde")
+                Next
                 pOrders.Add(vOrder)
-                Return {E("aanvraagnummer", vOrder.pNumber), E("orderVolgnummer", 1), mResult()}
+                Return vOrder.pParameters.Select(Function(p) New XElement(pNs + "infoProdParametersResponse", E("parameterCode", p.Key), E("parameterWaarde", p.Value), E("parmSuccesIndicator", "J"))).Concat(
+                    {E("aanvraagnummer", vOrder.pNumber), E("orderVolgnummer", 1), mResult()})
             Case "raadplegenAanvraagInformatieproduct"
                 Dim vFound = pOrders.Where(Function(o) o.pRelation = F(iRequest, "relatienummerHouder") AndAlso
                     (F(iRequest, "selInformatieproductCode") Is Nothing OrElse o.pProduct = F(iRequest, "selInformatieproductCode")) AndAlso
                     (F(iRequest, "selDatumIngangAanvInfoProd") Is Nothing OrElse mDate(o.pFrom) >= mDate(F(iRequest, "selDatumIngangAanvInfoProd")))).ToList()
                 Return vFound.Select(Function(o) New XElement(pNs + "raadpAanvInfoProd", E("aanvraagnummer", o.pNumber), E("informatieproductCode", o.pProduct),
-                    E("datumAanvraag", mText(o.pCreated)), E("datumIngangAanvInfoProd", o.pFrom), E("datumEindeAanvInfoProd", o.pUntil), E("emailAdres", o.pMail), E("codeStatus", "A"))).Concat({mResult()})
+                    E("datumAanvraag", mText(o.pCreated)), E("datumIngangAanvInfoProd", o.pFrom), E("datumEindeAanvInfoProd", o.pUntil), E("emailAdres", o.pMail), E("codeFrequentie", o.pFrequency), E("codeStatus", "A"))).Concat({mResult()})
         End Select
         Throw New NotSupportedException(iOperation)
     End Function
