@@ -26,7 +26,7 @@ Public Class HttpForm
 
             For Each tKey As [String] In tForm.AllKeys
                 If Not System.String.IsNullOrEmpty(tKey) Then
-                    Dim tValue As String = iDelegate(tForm(tKey))
+                    Dim tValue As String = If(mIsSensitive(tKey), "***", iDelegate(tForm(tKey)))
                     tList.Add(String.Format("{0}:{1}", tKey, tValue))
                 End If
             Next
@@ -41,6 +41,15 @@ Public Class HttpForm
 
         Return Nothing
 
+    End Function
+
+    ' Keys whose values are never logged: passwords, tokens, card data, session and auth cookies.
+    Friend Shared Function mIsSensitive(iKey As String) As Boolean
+        Dim tKey As String = iKey.ToLowerInvariant()
+        Return tKey.Contains("password") OrElse tKey.Contains("passwd") OrElse tKey.Contains("pwd") _
+            OrElse tKey.Contains("token") OrElse tKey.Contains("secret") OrElse tKey.Contains("card") _
+            OrElse tKey.Contains("cvv") OrElse tKey.Contains("cvc") OrElse tKey.Contains("session") _
+            OrElse tKey.Contains("auth")
     End Function
 
 End Class
