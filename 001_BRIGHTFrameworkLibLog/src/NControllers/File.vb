@@ -63,6 +63,8 @@ Namespace NControllers
                         vFile = vXmlSerializer.Deserialize(XmlReader.Create(vFileStream, vXmlReaderSettings))
                     End Using
                 End If
+            Catch vIOException As IOException
+                Throw
             Catch vException
                 If iInvalidRenameOrRemove Then
                     'Intenta renombrar el fichero con sufijo "invalid-HHmmss"
@@ -136,7 +138,10 @@ Namespace NControllers
                     If vDate >= vBorder Then Continue For
 
                     'Delete file
-                    vFile.Delete()
+                    Try
+                        vFile.Delete()
+                    Catch vException
+                    End Try
                 Next
             Catch vException
             End Try
