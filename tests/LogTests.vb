@@ -33,6 +33,7 @@ Public Class LogTests
         AppDomain.CurrentDomain.SetData(".appVPath", "/")
         HttpContext.Current = New HttpContext(New HttpRequest("", "http://localhost/page.aspx?a=1", "a=1"), New HttpResponse(New StringWriter()))
         HttpContext.Current.Request.Cookies.Add(New System.Web.HttpCookie("session", "abc"))
+        HttpContext.Current.Request.Cookies.Add(New System.Web.HttpCookie("theme", "dark"))
         HttpContext.Current.Items("animal") = New Animal()
     End Sub
 
@@ -69,7 +70,7 @@ Public Class LogTests
 
         Dim vWeb = Log.mRead(mDayFile(Log.pSettings.pFolder, 0)).pItems.OfType(Of NItems.Web)().Single()
         Assert.Equal("http://localhost/page.aspx?a=1", vWeb.pURL)
-        Assert.Equal("session: abc", vWeb.pVarCookie)
+        Assert.Equal("session: ***" & vbLf & "theme: dark", vWeb.pVarCookie)
         Assert.Equal("animal: NL-123", vWeb.pVarRequest)
     End Sub
 
@@ -84,7 +85,7 @@ Public Class LogTests
         End Try
 
         Assert.Contains("Url: http://localhost/page.aspx?a=1", vHttp)
-        Assert.Contains("Cookie: [session:abc]", vHttp)
+        Assert.Contains("Cookie: [session:***, theme:dark]", vHttp)
         Assert.Contains("Request: [animal:NL-123]", vHttp)
         Assert.Null(NCollectors.Http.mGet())
         Assert.Contains("BRIGHTFrameworkLibLog (", NCollectors.Assembly.mGet())

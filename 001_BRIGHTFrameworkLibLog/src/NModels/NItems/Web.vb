@@ -63,7 +63,7 @@ Namespace NModels.NItems
 
                 For Each vKey In vContext.Request.Cookies.AllKeys
                     Me._varCookie += If(Me._varCookie.Length > 0, vbNewLine, "")
-                    Me._varCookie += vKey.ToString() & ": " & mValueToString(vContext.Request.Cookies(vKey).Value)
+                    Me._varCookie += vKey.ToString() & ": " & If(NCollectors.HttpForm.mIsSensitive(vKey), "***", mValueToString(vContext.Request.Cookies(vKey).Value))
                 Next
             End If
 
@@ -88,7 +88,7 @@ Namespace NModels.NItems
                     If vFirstTime Then : vFirstTime = False
                     Else : vVarForm.Append(vbNewLine)
                     End If
-                    vVarForm.Append(vKey.ToString() & ": " & mValueToString(vContext.Request.Form(vKey)))
+                    vVarForm.Append(vKey.ToString() & ": " & If(NCollectors.HttpForm.mIsSensitive(vKey), "***", mValueToString(vContext.Request.Form(vKey))))
                 Next
 
                 Me._varForm = vVarForm.ToString()
