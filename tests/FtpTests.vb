@@ -72,6 +72,8 @@ Public Class FtpTests
         Assert.Equal(File.ReadAllBytes(mLocal("down.bin")), File.ReadAllBytes(vLocal))
         Assert.Equal(2, vReady)
         Assert.Null(_ftp.mDownload("/missing.bin"))
+        Assert.ThrowsAny(Of Exception)(Sub() _ftp.mDownload("/missing.bin", vLocal))
+        Assert.Equal(File.ReadAllBytes(mLocal("down.bin")), File.ReadAllBytes(vLocal))
     End Sub
 
     <Fact>
@@ -85,10 +87,12 @@ Public Class FtpTests
         Assert.True(_ftp.mUpload("/bytes.bin", vBytes))
         Assert.True(_ftp.mUpload("/up/file/a.bin", vLocal))
         Assert.True(_ftp.mUpload("/up/stream/b.bin", New MemoryStream(vBytes)))
+        Assert.True(_ftp.mUpload("plain.bin", vLocal))
 
         Assert.Equal(vBytes, File.ReadAllBytes(mLocal("bytes.bin")))
         Assert.Equal(vBytes, File.ReadAllBytes(mLocal("up/file/a.bin")))
         Assert.Equal(vBytes, File.ReadAllBytes(mLocal("up/stream/b.bin")))
+        Assert.Equal(vBytes, File.ReadAllBytes(mLocal("plain.bin")))
         Assert.Equal({0, 20, 41, 61, 82, 100, -100}, vPercentages.Skip(vPercentages.Count - 7))
     End Sub
 

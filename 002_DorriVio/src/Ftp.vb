@@ -112,6 +112,7 @@ Public Class Ftp
 
     Public Sub mDownload(iFtpFile As String, iLocalFile As String)
         Dim vResponse As Byte() = mExecute(EMethod.DOWNLOAD, iFtpFile)
+        If vResponse Is Nothing Then Throw New Exception("Download of '" & iFtpFile & "' failed.", _lastException)
 
         ' Deleted first because OpenOrCreate does not truncate, so a longer old file would keep
         ' its tail.
@@ -144,7 +145,7 @@ Public Class Ftp
 
     Public Function mUpload(iFtpFile As String, iLocalFile As String) As Boolean
         Dim vResult As Boolean = False
-        Dim vMemoryStream As New FileStream(iLocalFile, FileMode.Open)
+        Dim vMemoryStream As New FileStream(iLocalFile, FileMode.Open, FileAccess.Read)
 
         Using vMemoryStream
             vResult = mUpload(iFtpFile, vMemoryStream)
@@ -158,11 +159,12 @@ Public Class Ftp
 
         Try
             Dim vTest As String = iPath.Replace("\", "/")
-            If vTest.Contains("/") Then vTest = vTest.Substring(0, vTest.LastIndexOf("/"))
+            Dim vHasFolderYN As Boolean = vTest.Contains("/")
+            If vHasFolderYN Then vTest = vTest.Substring(0, vTest.LastIndexOf("/"))
 
             ' The result is ignored: a failure here is only logged, and the upload is still
             ' attempted.
-            mCreateDirectory(vTest, True)
+            If vHasFolderYN Then mCreateDirectory(vTest, True)
 
             ' Rewinds the stream so the upload loop sends it from the first byte.
             iStream.Position = 0
@@ -202,6 +204,8 @@ Public Class Ftp
             If vResult = False Then
                 _lastException = New Exception(String.Format("Failed to createDirectory: {0} {1}", vResponse.StatusCode, vResponse.StatusDescription))
             End If
+
+            vResponse.Close()
         Catch vException As WebException
             mException(vException)
 
@@ -436,7 +440,7 @@ Public Class Ftp
 
                             vStateAverage = vTickStates.Where(AddressOf vDownloadState.mIsValid).Select(Function(d) d.Value).Average()
 
-                            Dim vPercentage As Integer = (vBytesWritten / vSize) * 100
+                            Dim vPercentage As Integer = If(vSize > 0, (vBytesWritten / vSize) * 100, 0)
 
                             RaiseEvent eDownloadStateChange(vPercentage, vStateAverage, vUrl, False)
                         End If
@@ -455,6 +459,7 @@ Public Class Ftp
             'nieuwe poging met passive
             If _passiveYN = False Then
                 _passiveYN = True
+                If iStream IsNot Nothing Then iStream.Position = 0
                 vResponse = mExecute(iMethod, iPath, iStream)
             End If
         End Try
