@@ -277,7 +277,7 @@ Namespace NServices.NAimWS
                         oResult.pState = New Codelist(Of EResponseState)(Nothing, EResponseState.FAILED)
                         oResult.pHeaderStatus = oData1.batchTransResponse?.MovementResponse?.headerStatus
                         oResult.pInwardMovementRefId = oData1.batchTransResponse?.MovementResponse?.inwardMovementRefId
-                        oResult.pErrorCode = If(oData1.batchError?.FirstOrDefault(), oData1.batchTransResponse.MovementResponse.amsError)
+                        oResult.pErrorCode = If(oData1.batchError?.FirstOrDefault(), oData1.batchTransResponse?.MovementResponse?.amsError)
 
                         If oData1.batchTransResponse?.MovementResponse IsNot Nothing Then
                             oResult.pMoveTagResponse = mMapMoveTagResponse(oData1.batchTransResponse.MovementResponse.moveTagResponse)
@@ -372,7 +372,7 @@ Namespace NServices.NAimWS
                     oData1.batchError.FirstOrDefault()
 
 
-                oAnimalExportEligible.pAmsErrorCode = mGetMovementPreclearanceError(oData1.batchTransResponse.MovementPreclearanceResponse)
+                oAnimalExportEligible.pAmsErrorCode = mGetMovementPreclearanceError(oData1.batchTransResponse?.MovementPreclearanceResponse)
             Else
 
 
@@ -381,7 +381,7 @@ Namespace NServices.NAimWS
                 ' the first batch error and the most specific amsError.
                 If String.IsNullOrEmpty(oData1.batchTransResponse.MovementPreclearanceResponse.amsError) AndAlso
                     (Not oData1.batchTransResponse.MovementPreclearanceResponse.movementPreclearanceAnimalResponse Is Nothing AndAlso
-                    String.IsNullOrEmpty(oData1.batchTransResponse.MovementPreclearanceResponse.movementPreclearanceAnimalResponse.FirstOrDefault.amsError)) Then
+                    String.IsNullOrEmpty(oData1.batchTransResponse.MovementPreclearanceResponse.movementPreclearanceAnimalResponse.FirstOrDefault?.amsError)) Then
                     Dim oMovementPreclearanceResponse = oData1.batchTransResponse.MovementPreclearanceResponse
                     Dim oMovementPreclearanceAnimalResponse = oMovementPreclearanceResponse.movementPreclearanceAnimalResponse?.FirstOrDefault
 
