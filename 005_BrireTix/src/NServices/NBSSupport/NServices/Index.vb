@@ -51,6 +51,13 @@ Namespace NServices.NBSSupport.NServices
     Protected Overrides Function GetWebResponse(request As WebRequest) As WebResponse
       Dim lWebResponse As WebResponse = MyBase.GetWebResponse(request)
 
+      ' The request headers carry the body length once the request has been sent.
+      Dim lRequestLength As String = request.Headers.Item("content-length")
+
+      If (Not String.IsNullOrEmpty(lRequestLength) AndAlso IsNumeric(lRequestLength)) Then
+        _lengthRequest = CULng(lRequestLength)
+      End If
+
       Dim lContentLength As String = lWebResponse.Headers.Item("content-length")
 
       If (Not String.IsNullOrEmpty(lContentLength) AndAlso IsNumeric(lContentLength)) Then
