@@ -66,6 +66,20 @@ Public Class FrameworkTests
     End Sub
 
     <Fact>
+    Public Sub WcfListenerSavesEachRecordOfOneWrite()
+        Settings.pSoapLogFolder = Path.Combine(Path.GetTempPath(), "soaplog-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Settings.pSoapLogFolder)
+        Settings.pSoapLogEnabled = True
+        Try
+            Dim vListener As New NExtensions.WcfListener()
+            vListener.WriteLine("<MessageLogTraceRecord><a>1</a></MessageLogTraceRecord><MessageLogTraceRecord><a>2</a></MessageLogTraceRecord>")
+        Finally
+            Settings.pSoapLogEnabled = False
+        End Try
+        Assert.Equal(2, Directory.GetFiles(Settings.pSoapLogFolder, "*-WcfListener.xml").Length)
+    End Sub
+
+    <Fact>
     Public Sub MapsServiceCodesToEnumsWithDescriptions()
         Dim vService = CheckVatTests.mService()
         Assert.Equal(EResponseState.OK, vService.mGetCode(Of EResponseState)(10).pEnum)

@@ -65,9 +65,9 @@ Namespace NServices.NCommon.NExtensions
       End If
     End Sub
     Private Sub mExtract()
-      ' Singleline lets . match line breaks. The pattern is greedy, so several records in the
-      ' buffer match as one span from the first opening tag to the last closing tag.
-      Dim lRegex As New Regex("<MessageLogTraceRecord(.*.)</MessageLogTraceRecord>", RegexOptions.Singleline)
+      ' Singleline lets . match line breaks. The pattern is lazy, so each record in the
+      ' buffer matches on its own, from an opening tag to the next closing tag.
+      Dim lRegex As New Regex("<MessageLogTraceRecord(.*?)</MessageLogTraceRecord>", RegexOptions.Singleline)
       Dim lMatchLast As Match = Nothing
 
       For Each Match As Match In lRegex.Matches(_buffer)
