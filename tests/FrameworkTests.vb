@@ -80,6 +80,16 @@ Public Class FrameworkTests
     End Sub
 
     <Fact>
+    Public Sub RelationsServeAsKeysWhatEverTheirCaseOrAMissingNumber()
+        Dim vCache As New Dictionary(Of Relation, Relation)
+        vCache.Add(New Relation(ERelationNumberType.COUNTRY, "nl"), Nothing)
+        Assert.True(vCache.ContainsKey(New Relation(ERelationNumberType.COUNTRY, "NL")))
+        Assert.False(vCache.ContainsKey(New Relation(ERelationNumberType.UBNNUMBER, Nothing)))
+        Dim vNone As Relation = Nothing
+        Assert.True(vNone = CType(Nothing, Relation))
+    End Sub
+
+    <Fact>
     Public Sub MapsServiceCodesToEnumsWithDescriptions()
         Dim vService = CheckVatTests.mService()
         Assert.Equal(EResponseState.OK, vService.mGetCode(Of EResponseState)(10).pEnum)

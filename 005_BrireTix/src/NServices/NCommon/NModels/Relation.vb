@@ -6,12 +6,12 @@ Namespace NServices.NCommon.NModels
 
 #Region "Operators"
     Public Overloads Shared Operator =(ByVal iRelation1 As Relation, ByVal iRelation2 As Relation) As Boolean
-      If CType(iRelation1, Object) Is Nothing Then Return False
+      If CType(iRelation1, Object) Is Nothing Then Return CType(iRelation2, Object) Is Nothing
       Return iRelation1.Equals(iRelation2)
     End Operator
 
     Public Overloads Shared Operator <>(ByVal iRelation1 As Relation, ByVal iRelation2 As Relation) As Boolean
-      If CType(iRelation1, Object) Is Nothing Then Return True
+      If CType(iRelation1, Object) Is Nothing Then Return CType(iRelation2, Object) IsNot Nothing
       Return (Not iRelation1.Equals(iRelation2))
     End Operator
 #End Region
@@ -31,7 +31,7 @@ Namespace NServices.NCommon.NModels
     End Function
 
     Public Overrides Function GetHashCode() As Integer
-      Return pNumber.GetHashCode << (4 + pType)
+      Return If(pNumber Is Nothing, 0, StringComparer.InvariantCultureIgnoreCase.GetHashCode(pNumber)) << (4 + pType)
     End Function
 #End Region
 
