@@ -6,8 +6,8 @@ Namespace NServices.NCommon
     Implements ICertificatePolicy
 
     Public Function CheckValidationResult(ByVal srvPoint As ServicePoint, ByVal certificate As X509Certificate, ByVal request As WebRequest, ByVal certificateProblem As Integer) As Boolean Implements ICertificatePolicy.CheckValidationResult
-      'Return True to force the certificate to be accepted.
-      Return True
+      'Accept the certificate only when no problem was reported.
+      Return certificateProblem = 0
     End Function
   End Class
 End Namespace
