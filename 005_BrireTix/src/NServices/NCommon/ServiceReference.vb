@@ -307,6 +307,18 @@ Namespace NServices.NCommon
         End Function
         Protected Sub mDisconnect()
             If Me._connection IsNot Nothing Then
+                Dim vCommunicationObject As ICommunicationObject = TryCast(CObj(Me._connection), ICommunicationObject)
+                If vCommunicationObject IsNot Nothing Then
+                    Try
+                        If vCommunicationObject.State = CommunicationState.Faulted Then
+                            vCommunicationObject.Abort()
+                        Else
+                            vCommunicationObject.Close()
+                        End If
+                    Catch
+                        vCommunicationObject.Abort()
+                    End Try
+                End If
                 ' Dropping the reference makes the next mGetConnection build a new client.
                 Me._connection = Nothing
             End If
