@@ -119,7 +119,6 @@ Namespace NServices.NCommon
 
         Protected Overridable Sub mDefaultSecurityProtocols()
             SecurityProtocolManager.mInitializeProtocols(New ESecurityProtocolType() {
-                ESecurityProtocolType.SSLv3,
                 ESecurityProtocolType.TLS,
                 ESecurityProtocolType.TLS1_1,
                 ESecurityProtocolType.TLS1_2})
