@@ -29,8 +29,8 @@ Namespace NServices.NHiTier.NModels
         ' *****************************************************************
         Public tHauptTeile() As String      ' Teile des Parse-Strings
         Public lThisAntwortKenner As String      '(1) : Kenner der Antwort = '%' oder '='
-        Public lThisUnterNummer As Integer          '%(n)+n: Nummer der Unterantwort; -1 = no subanswer
-        Public lThisAntwortNummer As Integer        '%n+(n): Nummer der Antwort; -1 = no subanswer
+        Public lThisUnterNummer As Integer = scintLeer          '%(n)+n: Nummer der Unterantwort; -1 = no subanswer
+        Public lThisAntwortNummer As Integer = scintLeer        '%n+(n): Nummer der Antwort; -1 = no subanswer
         Public lThisAntwortSchwere As Integer   ':(n)/n: Schwere der Antwort; nur zu Teil 2: 0 = hoechste, 2 = zweithoechste
         Public lThisAntwortCode As Integer      ':n/(n): Nummer des Antwort-Codes;
         Public lThisAntwortText As String      ':n/n:(abcd): Text-String mit Code,Meldungstext,Menge=Anzahlfelder;Felderinhalt;...
@@ -445,7 +445,6 @@ strAntwortParseText_exit:
                 End If
 
                 If lThisFeldnameAnz > 0 Then
-                    strAntworttext = strAntworttext & scchrForwardSlash
                     strAntworttext = strAntworttext & scchrForwardSlash
                     For counter = LBound(lThisFeldname) To UBound(lThisFeldname)
                         strAntworttext = strAntworttext & lThisFeldname(counter)
