@@ -241,7 +241,7 @@ Namespace NServices.NMinLnv
                 ' FAILED, the counter goes 1, 2, 3, so there are 4 calls in all, and the innermost
                 ' call returns the last FAILED answer.
                 _triesRaadplegen += 1
-                iAwnser = mRaadplegenDierDetails(iAnimalGroup, iAnimalCountry, iDierLevensnumer, iWhereAboutsYN, iExportDignity, iFlags, False, iMaxTries)
+                iAwnser = mRaadplegenDierDetails(iAnimalGroup, iAnimalCountry, iDierLevensnumer, iWhereAboutsYN, iExportDignity, iFlags, iOffspings, iMaxTries)
             End If
             ' The counter returns to 0 once an attempt does not end FAILED, or once it has reached
             ' iMaxTries, so the next lookup starts fresh. With iMaxTries = 0 it stays at 0.
