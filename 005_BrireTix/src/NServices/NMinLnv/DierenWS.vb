@@ -253,7 +253,7 @@ Namespace NServices.NMinLnv
                 ' at once. The counter is shared across the recursive calls, so at most 1 +
                 ' iMaxTries requests are sent. The default of 0 sends one.
                 _triesRaadplegen += 1
-                mRaadplegenDierDetails = mRaadplegenDierDetails(iAnimalGroup, iAnimalCountry, iDierLevensnumer, iWhereAboutsYN, iExportDignity, iFlags, False, iMaxTries)
+                mRaadplegenDierDetails = mRaadplegenDierDetails(iAnimalGroup, iAnimalCountry, iDierLevensnumer, iWhereAboutsYN, iExportDignity, iFlags, iOffspings, iMaxTries)
             End If
 
             'reset retries if success, or max tries reached
