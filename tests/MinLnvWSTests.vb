@@ -179,6 +179,8 @@ Public Class MinLnvWSTests
         Dim vParameters = _host.mGet(Of MinLnvWSInfoverstrekking)().pStore.pOrders.Single(Function(o) o.pRequestNumber = vOrder.pRequestNumber).pParameters
         Assert.Equal("1", vParameters("IRD_CODE_DIERSOORT"))
         Assert.Equal("NL", vParameters("ELD_CODE"))
+        ' A period without orders gives Nothing.
+        Assert.Null(vInfo.mGetOrderInfoProduct(New Date(2000, 1, 1), New Date(2000, 1, 31)))
     End Sub
 
     <Fact>
