@@ -223,6 +223,8 @@ Public Class MinLnvWSTests
         ' Refused credentials: not available.
         Assert.False(mService(Of MeldingenWS)("MeldingenWS", iPassword:="wrong").mIsAvailable())
         Assert.False(mService(Of DierenWS)("DierenWS", iPassword:="wrong").mIsAvailable())
+        Assert.True(mService(Of MachtigingenWS)("MachtigingenWS").mIsAvailable())
+        Assert.False(mService(Of MachtigingenWS)("MachtigingenWS", iPassword:="wrong").mIsAvailable())
     End Sub
     <Fact>
     Public Sub States_FailedQueriesAreRetriedAndStopTheSynchronisation_RefusedCredentialsAreForbidden()

@@ -309,13 +309,15 @@ Public Class MachtigingenWS
   End Function
 
   ''' <summary>
-  ''' Availability depends only on getting a response object back. Its pState is not inspected, so
-  ''' only exceptions that escape mGetRelationDetails, such as one from mGetConnection, give False.
+  ''' Availability depends on getting a response object back whose pState is not ERROR or FORBIDDEN.
+  ''' Exceptions that escape mGetRelationDetails, such as one from mGetConnection, also give False.
   ''' </summary>
   Public Overrides Function mIsAvailable() As Boolean
     Dim lResponse As Boolean = False
     Try
-      If mGetRelationDetails("6275248") Is Nothing Then Throw New Exception("Service response invalid")
+      Dim lDetails As RelationDetailList = mGetRelationDetails("6275248")
+      If lDetails Is Nothing Then Throw New Exception("Service response invalid")
+      If lDetails.pState.pEnum = EResponseState.ERROR OrElse lDetails.pState.pEnum = EResponseState.FORBIDDEN Then Throw New Exception("Service response invalid")
       lResponse = True
     Catch ex As Exception
     End Try
