@@ -47,8 +47,8 @@ Partial Public Class MerkenV3
         Dim lConnection As NServices.MerkenV3 = mGetConnection()
         Dim lRequest As New merktypenRequestType With {
                                                        .requestID = Now.ToString(),
-                                                       .selTypeBestelling = "B",
-                                                       .selDierSoort = "1"
+                                                       .selTypeBestelling = iOrderType,
+                                                       .selDierSoort = iAnimalType
                                                        }
 
         Return lConnection.raadplegenMerktypen(lRequest)
