@@ -52,8 +52,8 @@ Public Class MerkenWS
         Dim lConnection As NServices.MerkenWS = mGetConnection()
         Dim lRequest As New merktypenRequestType With {
                                                        .requestID = Now.ToString(),
-                                                       .selTypeBestelling = "B",
-                                                       .selDierSoort = "1"
+                                                       .selTypeBestelling = iOrderType,
+                                                       .selDierSoort = iAnimalType
                                                        }
 
         Return lConnection.raadplegenMerktypen(lRequest)
