@@ -96,6 +96,7 @@ Namespace NServices.NMinLnv
       ' the life of the process. Every instance and token shares it, later changes in the service
       ' are not seen, and the cache is not part of serialized state.
       Dim lDomain As IList(Of DomainItem) = mGetDomainlist(Of TEnum)()
+      If lDomain Is Nothing Then Return Nothing
       For Each lItem In lDomain
         ' Each service code is turned into the enum through a loader-less Codelist and matched on
         ' the enum value, so codes that map to no enum value never match a code that is set. The
@@ -206,7 +207,11 @@ Namespace NServices.NMinLnv
       If ReferentieV3._domainlists Is Nothing Then ReferentieV3._domainlists = New Dictionary(Of Type, IList(Of DomainItem))()
 
       'Get 
-      If Not ReferentieV3._domainlists.ContainsKey(GetType(TEnum)) Then ReferentieV3._domainlists.Add(GetType(TEnum), mGetDomain(Of TEnum)())
+      If Not ReferentieV3._domainlists.ContainsKey(GetType(TEnum)) Then
+        Dim lList As IList(Of DomainItem) = mGetDomain(Of TEnum)()
+        If lList Is Nothing Then Return Nothing
+        ReferentieV3._domainlists.Add(GetType(TEnum), lList)
+      End If
 
       'Return
       Return ReferentieV3._domainlists(GetType(TEnum))
@@ -303,6 +308,7 @@ Namespace NServices.NMinLnv
       ' Five fixed codes, BS_3 to BS_7, are appended after whatever the service returns. They
       ' carry no dates and no animal group.
       Dim lReturn As List(Of DomainItem) = mRequestDomainType("IRD_OPM_EXPORTWAARDIGHEID")
+      If lReturn Is Nothing Then lReturn = New List(Of DomainItem)
 
       'Default
       lReturn.Add(New DomainItem() With {.pCode = "BS_3", .pDescription = "Het dier is na verblijf op een verzamelplaats aangevoerd op een veehouderijbedrijf"})
