@@ -210,6 +210,9 @@ Public Class MinLnvWSTests
         Assert.Equal(EYesNo.N, vMeldingen.mGetCode(Of EYesNo)("20").pEnum)
         Assert.Equal("N", vMeldingen.mGetCode(Of EYesNo)(EYesNo.No).pCode)
         Assert.Null(vMeldingen.mGetCode(Of ECountry)("XX").pEnum)
+        ' A domain the registry sends no codes for (IRD_STATUS_ODR) gives no description, and does so again.
+        Assert.Null(vMeldingen.mGetCode(Of EStateOrder)("AC").pDescription)
+        Assert.Null(vMeldingen.mGetCode(Of EStateOrder)("AC").pDescription)
     End Sub
 
     <Fact>

@@ -170,9 +170,12 @@ Public Class ReferentieWS
     ''' <returns>Description</returns>
     Public Overridable Function mGetDescription(Of TEnum As Structure)(ByVal iCode As ICodelist(Of TEnum)) As String Implements ICodelistLoader.mGetDescription
         Dim xDescription As String = Nothing
-        ' This comes from the shared cache, so only the first description lookup per domain calls
-        ' the service.
+        ' This comes from the shared cache, so the service is called only while no list is cached
+        ' for the domain.
         Dim xList As IList(Of DomainItem) = Me.mGetDomainlist(Of TEnum)()
+        If xList Is Nothing Then
+            Return xDescription
+        End If
         For Each xItem As DomainItem In xList
             ' The match is on pEnum, not on the code text, so two codes that give the same pEnum
             ' count as equal. The first match wins, and Nothing is returned when none matches.
@@ -240,11 +243,14 @@ Public Class ReferentieWS
             ' The dictionary is created on first use by any instance.
             _domainlists = New Dictionary(Of Type, IList(Of DomainItem))
         End If
-        ' The first result for a type is kept for the life of the process, even when it is Nothing
-        ' after an empty or failed request. Later calls never query the service again for that
-        ' type.
+        ' The first list for a type is kept for the life of the process. A Nothing result after an
+        ' empty or failed request is not kept, so a later call queries the service again.
         If Not _domainlists.ContainsKey(GetType(TEnum)) Then
-            _domainlists.Add(GetType(TEnum), Me.mGetDomain(Of TEnum)())
+            Dim xList As IList(Of DomainItem) = Me.mGetDomain(Of TEnum)()
+            If xList Is Nothing Then
+                Return Nothing
+            End If
+            _domainlists.Add(GetType(TEnum), xList)
         End If
         ' The cached list itself is returned, so a change made by a caller shows up in every later
         ' lookup for that type.
@@ -414,6 +420,9 @@ Public Class ReferentieWS
         ' The five BS_ items are appended after the service items on every fetch. They have no
         ' validity dates and no animal group.
         Dim xResult As List(Of DomainItem) = Me.mRequestDomainType("IRD_OPM_EXPORTWAARDIGHEID")
+        If xResult Is Nothing Then
+            xResult = New List(Of DomainItem)
+        End If
         Dim xItem As New DomainItem
         xItem.pCode = "BS_3"
         xItem.pDescription = "Het dier is na verblijf op een verzamelplaats aangevoerd op een veehouderijbedrijf"
