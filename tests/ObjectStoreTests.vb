@@ -42,4 +42,13 @@ Public Class ObjectStoreTests
             Assert.Equal(HttpStatusCode.Unauthorized, CType(vError.Response, HttpWebResponse).StatusCode)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AFailedDownloadKeepsItsError()
+        Dim vService As New NObjectStore.Service()
+        vService.mSetUrl("http://127.0.0.1:1/objectstore/v1/AUTH_test")
+        Dim vResponse = vService.mGetFile(New File With {.pContainer = "docs", .pFileName = "a.txt"})
+        Assert.Equal(EResponseState.FAILED, vResponse.pState.pEnum)
+        Assert.NotNull(vResponse.pException)
+    End Sub
 End Class

@@ -15,6 +15,7 @@ Namespace NServices.NObjectStore.NModels
         Sub New(iResponse As Response)
             MyBase.New(iResponse.pResponse)
             Me.pState = iResponse.pState
+            Me.pException = iResponse.pException
         End Sub
 
         Public Function GetBytes() As Byte()
