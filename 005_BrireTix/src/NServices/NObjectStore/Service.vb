@@ -93,7 +93,7 @@ Namespace NServices.NObjectStore
             result = $"{Me.pUrl}{path}?temp_url_sig={sig}&temp_url_expires={iExpiration}"
             ' The filename parameter is appended after signing and is not part of the signature.
             If Not String.IsNullOrEmpty(iFile.pOriginalFileName) Then
-                result &= "&filename=" & iFile.pOriginalFileName
+                result &= "&filename=" & Uri.EscapeDataString(iFile.pOriginalFileName)
             End If
             Return result
         End Function
@@ -260,10 +260,11 @@ Namespace NServices.NObjectStore
             ' signature to match.
             Dim encoding As System.Text.ASCIIEncoding = New System.Text.ASCIIEncoding
             Dim keyByte() As Byte = encoding.GetBytes(iKey)
-            Dim hmac As HMACSHA1 = New HMACSHA1(keyByte)
-            Dim messageBytes() As Byte = encoding.GetBytes(iInput)
-            Dim hashmessage() As Byte = hmac.ComputeHash(messageBytes)
-            Return mByteToString(hashmessage)
+            Using hmac As HMACSHA1 = New HMACSHA1(keyByte)
+                Dim messageBytes() As Byte = encoding.GetBytes(iInput)
+                Dim hashmessage() As Byte = hmac.ComputeHash(messageBytes)
+                Return mByteToString(hashmessage)
+            End Using
         End Function
 
         Private Function mByteToString(iBuff() As Byte) As String
