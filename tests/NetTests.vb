@@ -22,4 +22,13 @@ Public Class NetTests
         Assert.Null(vRefused.pActions)
         Assert.False(vService.mSessionClose())
     End Sub
+
+    <Fact>
+    Public Sub AFileActionKeepsItsNameOnTheWire()
+        Dim vSerializer As New Runtime.Serialization.DataContractSerializer(GetType(AgentGetRequests_Response_Request))
+        Using vStream As New IO.MemoryStream()
+            vSerializer.WriteObject(vStream, New AgentGetRequests_Response_Request With {.pAction = ERequestAction.FILE_INFO})
+            Assert.Contains(">FILE_INFO<", Text.Encoding.UTF8.GetString(vStream.ToArray()))
+        End Using
+    End Sub
 End Class

@@ -591,16 +591,16 @@ Namespace ref.nl.dalnora.net
         AGENT_SAVEWEIGHDEVICE = 23
         
         <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        FILE_INFO = 20
+        FILE_INFO = 26
         
         <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        FILE_LIST = 21
+        FILE_LIST = 27
         
         <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        FILE_TOCLIENT = 22
+        FILE_TOCLIENT = 28
         
         <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        FILE_TOSERVER = 23
+        FILE_TOSERVER = 29
         
         <System.Runtime.Serialization.EnumMemberAttribute()>  _
         PRINT_JOB = 24
