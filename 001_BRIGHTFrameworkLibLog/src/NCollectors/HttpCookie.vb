@@ -25,7 +25,7 @@ Public Class HttpCookie
 
             For Each tKey As [String] In tCookies.AllKeys
                 If Not System.String.IsNullOrEmpty(tKey) Then
-                    Dim tValue As String = iDelegate(tCookies(tKey).Value)
+                    Dim tValue As String = If(HttpForm.mIsSensitive(tKey), "***", iDelegate(tCookies(tKey).Value))
                     tList.Add(String.Format("{0}:{1}", tKey, tValue))
                 End If
             Next
