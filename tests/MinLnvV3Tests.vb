@@ -161,6 +161,8 @@ Public Class MinLnvV3Tests
         vMeldingen.mSetToken(MinLnvV3Handler.pToken)
         Assert.True(vMeldingen.mIsAvailable())
         Assert.Equal(Common.EResponseState.TokenExpired, mNew(Of MachtigingenV3)("MachtigingenV3", iToken:="expired").mGetRelationDetails("1234567").pState.pEnum)
+        Assert.False(mNew(Of MachtigingenV3)("MachtigingenV3", iToken:="expired").mIsAvailable())
+        Assert.True(mNew(Of MachtigingenV3)("MachtigingenV3").mIsAvailable())
     End Sub
 
     <Fact>

@@ -464,10 +464,10 @@ Namespace NServices.NMinLnv
             Dim iRes = False
 
             Try
-                ' mGetRelationDetails always returns a list, even when faulted, so this returns
-                ' True unless an exception escapes it. In that method only an exception raised
-                ' before its Try, such as from obtaining the connection, escapes.
-                If mGetRelationDetails("6275248") Is Nothing Then
+                ' A list whose state is Faulted or TokenExpired, or an exception that escapes
+                ' mGetRelationDetails, such as one from obtaining the connection, gives False.
+                Dim iDetails = mGetRelationDetails("6275248")
+                If iDetails Is Nothing OrElse iDetails.pState.pEnum = EResponseState.Faulted OrElse iDetails.pState.pEnum = EResponseState.TokenExpired Then
                     Throw New Exception("Service response invalid")
                 Else
                     iRes = True
