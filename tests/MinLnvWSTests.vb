@@ -179,6 +179,8 @@ Public Class MinLnvWSTests
         Dim vParameters = _host.mGet(Of MinLnvWSInfoverstrekking)().pStore.pOrders.Single(Function(o) o.pRequestNumber = vOrder.pRequestNumber).pParameters
         Assert.Equal("1", vParameters("IRD_CODE_DIERSOORT"))
         Assert.Equal("NL", vParameters("ELD_CODE"))
+        ' A period without orders gives Nothing.
+        Assert.Null(vInfo.mGetOrderInfoProduct(New Date(2000, 1, 1), New Date(2000, 1, 31)))
     End Sub
 
     <Fact>
@@ -208,6 +210,9 @@ Public Class MinLnvWSTests
         Assert.Equal(EYesNo.N, vMeldingen.mGetCode(Of EYesNo)("20").pEnum)
         Assert.Equal("N", vMeldingen.mGetCode(Of EYesNo)(EYesNo.No).pCode)
         Assert.Null(vMeldingen.mGetCode(Of ECountry)("XX").pEnum)
+        ' A domain the registry sends no codes for (IRD_STATUS_ODR) gives no description, and does so again.
+        Assert.Null(vMeldingen.mGetCode(Of EStateOrder)("AC").pDescription)
+        Assert.Null(vMeldingen.mGetCode(Of EStateOrder)("AC").pDescription)
     End Sub
 
     <Fact>
@@ -221,6 +226,8 @@ Public Class MinLnvWSTests
         ' Refused credentials: not available.
         Assert.False(mService(Of MeldingenWS)("MeldingenWS", iPassword:="wrong").mIsAvailable())
         Assert.False(mService(Of DierenWS)("DierenWS", iPassword:="wrong").mIsAvailable())
+        Assert.True(mService(Of MachtigingenWS)("MachtigingenWS").mIsAvailable())
+        Assert.False(mService(Of MachtigingenWS)("MachtigingenWS", iPassword:="wrong").mIsAvailable())
     End Sub
     <Fact>
     Public Sub States_FailedQueriesAreRetriedAndStopTheSynchronisation_RefusedCredentialsAreForbidden()
