@@ -68,13 +68,13 @@ Public MustInherit Class MinLnvV3Handler
     End Sub
 
     ''' <summary>The text of the first element of that local name below iRequest, or Nothing.</summary>
-    Protected Shared Function F(iRequest As XElement, iName As String) As String
+    Protected Shared Function mText(iRequest As XElement, iName As String) As String
         Dim vElement = iRequest?.Descendants().FirstOrDefault(Function(e) e.Name.LocalName = iName)
         Return If(vElement Is Nothing OrElse vElement.Value = "", Nothing, vElement.Value)
     End Function
 
     ''' <summary>An element in the types namespace; Nothing (left out) for a Nothing value.</summary>
-    Protected Function E(iName As String, iValue As Object) As XElement
+    Protected Function mElement(iName As String, iValue As Object) As XElement
         Return If(iValue Is Nothing, Nothing, New XElement(pNs + iName, iValue))
     End Function
 
@@ -131,10 +131,10 @@ Public Class MinLnvV3MeldingenHandler
                 Return mQuery(iRequest)
             Case "intrekkenMelding"
                 oMember = "intrekkenMeldingResponse"
-                Dim vWithdrawn = pMeldingen.FirstOrDefault(Function(m) m.pNumber.ToString() = F(iRequest, "meldingnummer") AndAlso m.pUnit = F(iRequest, "meldingeenheid"))
+                Dim vWithdrawn = pMeldingen.FirstOrDefault(Function(m) m.pNumber.ToString() = mText(iRequest, "meldingnummer") AndAlso m.pUnit = mText(iRequest, "meldingeenheid"))
                 If vWithdrawn Is Nothing OrElse vWithdrawn.pStatus = "IT" Then Return {mResult("IRD-00050", "Melding niet gevonden of al ingetrokken")}
                 vWithdrawn.pStatus = "IT"
-                Return {E("meldingnummer", vWithdrawn.pNumber), mResult()}
+                Return {mElement("meldingnummer", vWithdrawn.pNumber), mResult()}
         End Select
         ' vastleggen<Type>Melding: the response list element and the date field per type
         Dim vTypes As New Dictionary(Of String, String()) From {
@@ -147,39 +147,39 @@ Public Class MinLnvV3MeldingenHandler
         If Not vTypes.ContainsKey(iOperation) Then Throw New NotSupportedException(iOperation)
         Dim vType = vTypes(iOperation)
         oMember = iOperation & "Response"
-        Dim vAnimal = If(F(iRequest, "selDierLevensnummer"), F(iRequest, "dierLevensnummer"))
-        Dim vDate = mDate(F(iRequest, vType(2)))
+        Dim vAnimal = If(mText(iRequest, "selDierLevensnummer"), mText(iRequest, "dierLevensnummer"))
+        Dim vDate = mDate(mText(iRequest, vType(2)))
         If vAnimal Is Nothing OrElse (vDate Is Nothing AndAlso vType(0) <> "GER") Then
             Return {New XElement(pNs + vType(1), mResult("IRD-00100", "Dier of datum ontbreekt"))}
         End If
         Dim vMelding As New Melding With {.pNumber = Threading.Interlocked.Increment(_next), .pType = vType(0),
-            .pHolder = F(iRequest, "relatienummerHouder"), .pUnit = F(iRequest, "meldingeenheid"),
-            .pCountry = If(F(iRequest, "selDierLandcode"), F(iRequest, "dierLandcode")), .pAnimal = vAnimal,
-            .pSpecies = CInt(If(F(iRequest, "dierSoort"), "1")), .pDate = If(vDate, Date.Today), .pStatus = "VG", .pReported = Date.Today,
-            .pOtherUnit = If(F(iRequest, "meldingeenheidHerkomst"), F(iRequest, "meldingeenheidBestemming")),
-            .pBirthDate = mDate(F(iRequest, "dierGeboortedatum"))}
+            .pHolder = mText(iRequest, "relatienummerHouder"), .pUnit = mText(iRequest, "meldingeenheid"),
+            .pCountry = If(mText(iRequest, "selDierLandcode"), mText(iRequest, "dierLandcode")), .pAnimal = vAnimal,
+            .pSpecies = CInt(If(mText(iRequest, "dierSoort"), "1")), .pDate = If(vDate, Date.Today), .pStatus = "VG", .pReported = Date.Today,
+            .pOtherUnit = If(mText(iRequest, "meldingeenheidHerkomst"), mText(iRequest, "meldingeenheidBestemming")),
+            .pBirthDate = mDate(mText(iRequest, "dierGeboortedatum"))}
         pMeldingen.Add(vMelding)
-        Return {New XElement(pNs + vType(1), mResult(), E("meldingnummer", vMelding.pNumber))}
+        Return {New XElement(pNs + vType(1), mResult(), mElement("meldingnummer", vMelding.pNumber))}
     End Function
 
     ''' <summary>Every filter the request carries narrows the stored notifications.</summary>
     Private Function mQuery(iRequest As XElement) As Object
-        Dim vFound = pMeldingen.Where(Function(m) (F(iRequest, "meldingeenheid") Is Nothing OrElse m.pUnit = F(iRequest, "meldingeenheid")) AndAlso
-            (F(iRequest, "relatienummerHouder") Is Nothing OrElse m.pHolder = F(iRequest, "relatienummerHouder")) AndAlso
-            (F(iRequest, "selMeldingStatus") Is Nothing OrElse m.pStatus = F(iRequest, "selMeldingStatus")) AndAlso
-            (F(iRequest, "selBerichttype") Is Nothing OrElse m.pType = F(iRequest, "selBerichttype")) AndAlso
-            (F(iRequest, "selDiersoort") Is Nothing OrElse m.pSpecies.ToString() = F(iRequest, "selDiersoort")) AndAlso
-            (F(iRequest, "selDierLevensnummer") Is Nothing OrElse m.pAnimal = F(iRequest, "selDierLevensnummer")) AndAlso
-            (F(iRequest, "gebeurtenisBegindatum") Is Nothing OrElse m.pDate >= mDate(F(iRequest, "gebeurtenisBegindatum"))) AndAlso
-            (F(iRequest, "gebeurtenisEinddatum") Is Nothing OrElse m.pDate <= mDate(F(iRequest, "gebeurtenisEinddatum"))) AndAlso
-            (F(iRequest, "periodeBegindatum") Is Nothing OrElse m.pReported >= mDate(F(iRequest, "periodeBegindatum"))) AndAlso
-            (F(iRequest, "periodeEinddatum") Is Nothing OrElse m.pReported <= mDate(F(iRequest, "periodeEinddatum")))).ToList()
+        Dim vFound = pMeldingen.Where(Function(m) (mText(iRequest, "meldingeenheid") Is Nothing OrElse m.pUnit = mText(iRequest, "meldingeenheid")) AndAlso
+            (mText(iRequest, "relatienummerHouder") Is Nothing OrElse m.pHolder = mText(iRequest, "relatienummerHouder")) AndAlso
+            (mText(iRequest, "selMeldingStatus") Is Nothing OrElse m.pStatus = mText(iRequest, "selMeldingStatus")) AndAlso
+            (mText(iRequest, "selBerichttype") Is Nothing OrElse m.pType = mText(iRequest, "selBerichttype")) AndAlso
+            (mText(iRequest, "selDiersoort") Is Nothing OrElse m.pSpecies.ToString() = mText(iRequest, "selDiersoort")) AndAlso
+            (mText(iRequest, "selDierLevensnummer") Is Nothing OrElse m.pAnimal = mText(iRequest, "selDierLevensnummer")) AndAlso
+            (mText(iRequest, "gebeurtenisBegindatum") Is Nothing OrElse m.pDate >= mDate(mText(iRequest, "gebeurtenisBegindatum"))) AndAlso
+            (mText(iRequest, "gebeurtenisEinddatum") Is Nothing OrElse m.pDate <= mDate(mText(iRequest, "gebeurtenisEinddatum"))) AndAlso
+            (mText(iRequest, "periodeBegindatum") Is Nothing OrElse m.pReported >= mDate(mText(iRequest, "periodeBegindatum"))) AndAlso
+            (mText(iRequest, "periodeEinddatum") Is Nothing OrElse m.pReported <= mDate(mText(iRequest, "periodeEinddatum")))).ToList()
         If vFound.Count = 0 Then Return {mResult("IRD-00187", "Geen meldingen gevonden")}
         Return {mResult()}.Concat(vFound.Select(Function(m) New XElement(pNs + "meldinggegevens",
-            E("berichttype", m.pType), E("meldingeenheidTweedePartij", m.pOtherUnit), E("dierLandcode", m.pCountry),
-            E("dierLevensnummer", m.pAnimal), E("diersoort", m.pSpecies), E("gebeurtenisdatum", mText(m.pDate)),
-            E("herstelIndicator", "N"), E("meldingStatus", m.pStatus), E("meldingnummer", m.pNumber),
-            E("indIntrekbaar", If(m.pStatus = "IT", "N", "J")))))
+            mElement("berichttype", m.pType), mElement("meldingeenheidTweedePartij", m.pOtherUnit), mElement("dierLandcode", m.pCountry),
+            mElement("dierLevensnummer", m.pAnimal), mElement("diersoort", m.pSpecies), mElement("gebeurtenisdatum", mText(m.pDate)),
+            mElement("herstelIndicator", "N"), mElement("meldingStatus", m.pStatus), mElement("meldingnummer", m.pNumber),
+            mElement("indIntrekbaar", If(m.pStatus = "IT", "N", "J")))))
     End Function
 End Class
 
@@ -196,13 +196,13 @@ Public Class MinLnvV3DierenHandler
     Protected Overrides Function mAnswer(iOperation As String, iRequest As XElement, ByRef oMember As String) As Object
         If iOperation <> "raadplegenDierDetails" Then Throw New NotSupportedException(iOperation)
         oMember = "dierDetailsResponse"
-        Dim vAnimal = F(iRequest, "selDierLevensnummer")
+        Dim vAnimal = mText(iRequest, "selDierLevensnummer")
         Dim vStore = _host.mGet(Of MinLnvV3MeldingenHandler)()
         Dim vMeldingen As List(Of MinLnvV3MeldingenHandler.Melding)
         SyncLock vStore
             vMeldingen = vStore.pMeldingen.Where(Function(m) m.pAnimal = vAnimal AndAlso m.pStatus <> "IT").OrderBy(Function(m) m.pDate).ThenBy(Function(m) m.pNumber).ToList()
         End SyncLock
-        Dim vSelection = {E("selDierLandcode", F(iRequest, "selDierLandcode")), E("selDierLevensnummer", vAnimal), E("selDierSoort", F(iRequest, "selDierSoort"))}
+        Dim vSelection = {mElement("selDierLandcode", mText(iRequest, "selDierLandcode")), mElement("selDierLevensnummer", vAnimal), mElement("selDierSoort", mText(iRequest, "selDierSoort"))}
         If vMeldingen.Count = 0 Then Return vSelection.Concat({mResult("IRD-00192", "Dier komt niet voor")})
         ' Stays per unit: [unit, arrival, removal], opened by birth/arrival/import, closed by the others.
         Dim vStays As New List(Of Object())
@@ -224,11 +224,11 @@ Public Class MinLnvV3DierenHandler
         Dim vBirth = vMeldingen.FirstOrDefault(Function(m) m.pType = "GER")
         vStays.Reverse()
         Return vSelection.Concat({mResult(),
-            New XElement(pNs + "dierDetails", E("dierLandcode", vFirst.pCountry), E("dierLevensnummer", vAnimal), E("dierSoort", vFirst.pSpecies),
-                E("geboorteDatum", mText(If(vBirth?.pDate, vMeldingen.FirstOrDefault(Function(m) m.pBirthDate.HasValue)?.pBirthDate))),
-                E("importDatum", mText(vMeldingen.FirstOrDefault(Function(m) m.pType = "IMP")?.pDate)),
-                E("dierEinddatum", mText(vEnd?.pDate)), E("dierRedenEinde", If(vEnd?.pType = "EXP", "EX", Nothing)))}).Concat(
-            If(F(iRequest, "indVerblijfplaatsen") = "J", vStays.Select(Function(s) New XElement(pNs + "dierDetailsVerblijfplaatsen",
-                E("meldingeenheid", s(0)), E("aanvoerDatumME", mText(s(1))), E("afvoerDatumME", mText(s(2))))), {}))
+            New XElement(pNs + "dierDetails", mElement("dierLandcode", vFirst.pCountry), mElement("dierLevensnummer", vAnimal), mElement("dierSoort", vFirst.pSpecies),
+                mElement("geboorteDatum", mText(If(vBirth?.pDate, vMeldingen.FirstOrDefault(Function(m) m.pBirthDate.HasValue)?.pBirthDate))),
+                mElement("importDatum", mText(vMeldingen.FirstOrDefault(Function(m) m.pType = "IMP")?.pDate)),
+                mElement("dierEinddatum", mText(vEnd?.pDate)), mElement("dierRedenEinde", If(vEnd?.pType = "EXP", "EX", Nothing)))}).Concat(
+            If(mText(iRequest, "indVerblijfplaatsen") = "J", vStays.Select(Function(s) New XElement(pNs + "dierDetailsVerblijfplaatsen",
+                mElement("meldingeenheid", s(0)), mElement("aanvoerDatumME", mText(s(1))), mElement("afvoerDatumME", mText(s(2))))), {}))
     End Function
 End Class
