@@ -153,30 +153,30 @@ Public MustInherit Class MinLnvWSHandler
     End Function
 
     ''' <summary>Text of the first element below iRequest with this local name (any namespace).</summary>
-    Protected Shared Function V(iRequest As XElement, iName As String) As String
+    Protected Shared Function mText(iRequest As XElement, iName As String) As String
         Dim vElement = iRequest.Descendants().FirstOrDefault(Function(e) e.Name.LocalName = iName)
         Return If(vElement Is Nothing OrElse vElement.IsEmpty, Nothing, vElement.Value)
     End Function
 
     ''' <summary>Attribute of a stored element, Nothing when there is no element.</summary>
-    Protected Shared Function A(iElement As XElement, iName As String) As String
+    Protected Shared Function mAttribute(iElement As XElement, iName As String) As String
         Return If(iElement Is Nothing, Nothing, CStr(iElement.Attribute(iName)))
     End Function
 
     ''' <summary>Elements below iRequest with this local name.</summary>
-    Protected Shared Function L(iRequest As XElement, iName As String) As IEnumerable(Of XElement)
+    Protected Shared Function mElements(iRequest As XElement, iName As String) As IEnumerable(Of XElement)
         Return iRequest.Descendants().Where(Function(e) e.Name.LocalName = iName)
     End Function
 
     ''' <summary>An element of this service's schema; Nothing values are left out.</summary>
-    Protected Function E(iName As String, ParamArray iContent As Object()) As XElement
+    Protected Function mElement(iName As String, ParamArray iContent As Object()) As XElement
         If iContent Is Nothing OrElse (iContent.Length = 1 AndAlso iContent(0) Is Nothing) Then Return Nothing
         Return New XElement(pNs + iName, iContent)
     End Function
 
     ''' <summary>verwerkingsresultaat: J without error, N with the error code and text.</summary>
-    Protected Function R(Optional iErrorCode As String = Nothing, Optional iMessage As String = Nothing) As XElement
-        Return E("verwerkingsresultaat",
+    Protected Function mResult(Optional iErrorCode As String = Nothing, Optional iMessage As String = Nothing) As XElement
+        Return mElement("verwerkingsresultaat",
                  If(iErrorCode Is Nothing, Nothing, New XElement(_alg + "foutcode", iErrorCode)),
                  If(iMessage Is Nothing, Nothing, New XElement(_alg + "foutmelding", iMessage)),
                  If(iErrorCode Is Nothing, Nothing, New XElement(_alg + "soortFoutIndicator", "F")),
@@ -212,40 +212,40 @@ Public Class MinLnvWSMeldingen
 
     Private Function mRecord(iOperation As String, iRequest As XElement) As XElement
         Dim vKind = _recordings(iOperation)
-        Dim vCountry = If(V(iRequest, "selDierLandcode"), V(iRequest, "dierLandcode"))
-        Dim vNumber = If(V(iRequest, "selDierLevensnummer"), V(iRequest, "dierLevensnummer"))
-        Dim vDate = If(vKind(1) Is Nothing, Date.Today, MinLnvWSStore.mDate(V(iRequest, vKind(1))))
+        Dim vCountry = If(mText(iRequest, "selDierLandcode"), mText(iRequest, "dierLandcode"))
+        Dim vNumber = If(mText(iRequest, "selDierLevensnummer"), mText(iRequest, "dierLevensnummer"))
+        Dim vDate = If(vKind(1) Is Nothing, Date.Today, MinLnvWSStore.mDate(mText(iRequest, vKind(1))))
         Dim vError As String = Nothing
-        If V(iRequest, "relatienummerHouder") Is Nothing OrElse V(iRequest, "meldingeenheid") Is Nothing Then vError = "IRD-00010"
-        If vError Is Nothing AndAlso V(iRequest, "actie") <> "V" Then vError = "IRD-00011"
+        If mText(iRequest, "relatienummerHouder") Is Nothing OrElse mText(iRequest, "meldingeenheid") Is Nothing Then vError = "IRD-00010"
+        If vError Is Nothing AndAlso mText(iRequest, "actie") <> "V" Then vError = "IRD-00011"
         If vError Is Nothing AndAlso (vNumber Is Nothing OrElse Not vNumber.All(AddressOf Char.IsDigit)) Then vError = "IRD-00002"
         If vError Is Nothing AndAlso (Not vDate.HasValue OrElse vDate.Value > Date.Today) Then vError = "IRD-00003"
-        If vError Is Nothing AndAlso pStore.pNotifications.Any(Function(n) n.pType = vKind(0) AndAlso n.pStatus = "VG" AndAlso n.pCountry = vCountry AndAlso n.pLifeNumber = vNumber AndAlso n.pUbn = V(iRequest, "meldingeenheid") AndAlso n.pEventDate = vDate.Value) Then vError = "IRD-00100"
+        If vError Is Nothing AndAlso pStore.pNotifications.Any(Function(n) n.pType = vKind(0) AndAlso n.pStatus = "VG" AndAlso n.pCountry = vCountry AndAlso n.pLifeNumber = vNumber AndAlso n.pUbn = mText(iRequest, "meldingeenheid") AndAlso n.pEventDate = vDate.Value) Then vError = "IRD-00100"
         Dim vNotification As MinLnvWSStore.Notification = Nothing
         If vError Is Nothing Then
             Dim vSpecies As Integer
             vNotification = New MinLnvWSStore.Notification With {
-                .pNumber = pStore.mNextNumber(), .pRelation = V(iRequest, "relatienummerHouder"), .pUbn = V(iRequest, "meldingeenheid"),
+                .pNumber = pStore.mNextNumber(), .pRelation = mText(iRequest, "relatienummerHouder"), .pUbn = mText(iRequest, "meldingeenheid"),
                 .pType = vKind(0), .pCountry = vCountry, .pLifeNumber = vNumber, .pStatus = "VG", .pEventDate = vDate.Value, .pRecordDate = Date.Today,
-                .pSecondUbn = If(vKind(3) Is Nothing, Nothing, V(iRequest, vKind(3))),
-                .pSpecies = If(Integer.TryParse(V(iRequest, "dierSoort"), vSpecies), vSpecies, CType(Nothing, Integer?))}
+                .pSecondUbn = If(vKind(3) Is Nothing, Nothing, mText(iRequest, vKind(3))),
+                .pSpecies = If(Integer.TryParse(mText(iRequest, "dierSoort"), vSpecies), vSpecies, CType(Nothing, Integer?))}
             pStore.pNotifications.Add(vNotification)
         End If
         Return New XElement(iOperation & "Response",
-                            E(vKind(2), E("dierLandcode", vCountry), E("dierLevensnummer", vNumber),
-                              R(vError, If(vError Is Nothing, Nothing, "Melding niet vastgelegd")),
-                              E("meldingnummer", If(vNotification Is Nothing, Nothing, vNotification.pNumber.ToString()))))
+                            mElement(vKind(2), mElement("dierLandcode", vCountry), mElement("dierLevensnummer", vNumber),
+                              mResult(vError, If(vError Is Nothing, Nothing, "Melding niet vastgelegd")),
+                              mElement("meldingnummer", If(vNotification Is Nothing, Nothing, vNotification.pNumber.ToString()))))
     End Function
 
     ''' <summary>Withdraws a recorded (VG) notification of the same holding: its status becomes IT.</summary>
     Private Function mWithdraw(iRequest As XElement) As XElement
-        Dim vNumber = V(iRequest, "meldingnummer")
-        Dim vNotification = pStore.pNotifications.FirstOrDefault(Function(n) n.pNumber.ToString() = vNumber AndAlso n.pUbn = V(iRequest, "meldingeenheid") AndAlso n.pRelation = V(iRequest, "relatienummerHouder"))
+        Dim vNumber = mText(iRequest, "meldingnummer")
+        Dim vNotification = pStore.pNotifications.FirstOrDefault(Function(n) n.pNumber.ToString() = vNumber AndAlso n.pUbn = mText(iRequest, "meldingeenheid") AndAlso n.pRelation = mText(iRequest, "relatienummerHouder"))
         Dim vError As String = Nothing
         If vNotification Is Nothing Then vError = "IRD-00120"
         If vNotification IsNot Nothing AndAlso vNotification.pStatus <> "VG" Then vError = "IRD-00121"
         If vError Is Nothing Then vNotification.pStatus = "IT"
-        Return New XElement("intrekkenMeldingResponse", E("meldingnummer", vNumber), R(vError, If(vError Is Nothing, Nothing, "Melding niet ingetrokken")))
+        Return New XElement("intrekkenMeldingResponse", mElement("meldingnummer", vNumber), mResult(vError, If(vError Is Nothing, Nothing, "Melding niet ingetrokken")))
     End Function
 
     ''' <summary>
@@ -253,25 +253,25 @@ Public Class MinLnvWSMeldingen
     ''' (gebeurtenis) and recording dates (periode) when given; none is IRD-00187.
     ''' </summary>
     Private Function mQuery(iRequest As XElement) As XElement
-        Dim vFrom = MinLnvWSStore.mDate(V(iRequest, "gebeurtenisBegindatum")), vUntil = MinLnvWSStore.mDate(V(iRequest, "gebeurtenisEinddatum"))
-        Dim vRecordFrom = MinLnvWSStore.mDate(V(iRequest, "periodeBegindatum")), vRecordUntil = MinLnvWSStore.mDate(V(iRequest, "periodeEinddatum"))
-        Dim vUbn = V(iRequest, "meldingeenheid"), vRelation = V(iRequest, "relatienummerHouder")
-        Dim vCountry = V(iRequest, "selDierLandcode"), vNumber = V(iRequest, "selDierLevensnummer"), vSpecies = V(iRequest, "selDiersoort")
+        Dim vFrom = MinLnvWSStore.mDate(mText(iRequest, "gebeurtenisBegindatum")), vUntil = MinLnvWSStore.mDate(mText(iRequest, "gebeurtenisEinddatum"))
+        Dim vRecordFrom = MinLnvWSStore.mDate(mText(iRequest, "periodeBegindatum")), vRecordUntil = MinLnvWSStore.mDate(mText(iRequest, "periodeEinddatum"))
+        Dim vUbn = mText(iRequest, "meldingeenheid"), vRelation = mText(iRequest, "relatienummerHouder")
+        Dim vCountry = mText(iRequest, "selDierLandcode"), vNumber = mText(iRequest, "selDierLevensnummer"), vSpecies = mText(iRequest, "selDiersoort")
         Dim vFound = pStore.pNotifications.Where(Function(n) n.pUbn = vUbn AndAlso n.pRelation = vRelation AndAlso
-            n.pType = V(iRequest, "selBerichttype") AndAlso n.pStatus = V(iRequest, "selMeldingStatus") AndAlso
+            n.pType = mText(iRequest, "selBerichttype") AndAlso n.pStatus = mText(iRequest, "selMeldingStatus") AndAlso
             (Not vFrom.HasValue OrElse n.pEventDate >= vFrom.Value) AndAlso (Not vUntil.HasValue OrElse n.pEventDate <= vUntil.Value) AndAlso
             (Not vRecordFrom.HasValue OrElse n.pRecordDate >= vRecordFrom.Value) AndAlso (Not vRecordUntil.HasValue OrElse n.pRecordDate <= vRecordUntil.Value) AndAlso
             (vCountry Is Nothing OrElse n.pCountry = vCountry) AndAlso (vNumber Is Nothing OrElse n.pLifeNumber = vNumber) AndAlso
             (vSpecies Is Nothing OrElse Not n.pSpecies.HasValue OrElse n.pSpecies.ToString() = vSpecies)).OrderBy(Function(n) n.pNumber).ToList()
-        If vUbn Is Nothing OrElse vRelation Is Nothing Then Return New XElement("raadplegenMeldingAlgResponse", R("IRD-00010", "Houder en meldingeenheid verplicht"))
-        Dim vAnswer = New XElement("raadplegenMeldingAlgResponse", E("meldingeenheid", vUbn),
-                                   R(If(vFound.Any, Nothing, "IRD-00187"), If(vFound.Any, Nothing, "Geen meldingen gevonden")))
+        If vUbn Is Nothing OrElse vRelation Is Nothing Then Return New XElement("raadplegenMeldingAlgResponse", mResult("IRD-00010", "Houder en meldingeenheid verplicht"))
+        Dim vAnswer = New XElement("raadplegenMeldingAlgResponse", mElement("meldingeenheid", vUbn),
+                                   mResult(If(vFound.Any, Nothing, "IRD-00187"), If(vFound.Any, Nothing, "Geen meldingen gevonden")))
         For Each vNotification In vFound
-            vAnswer.Add(E("meldinggegevens", E("berichttype", vNotification.pType), E("meldingeenheidTweedePartij", vNotification.pSecondUbn),
-                          E("dierLandcode", vNotification.pCountry), E("dierLevensnummer", vNotification.pLifeNumber),
-                          E("diersoort", If(vNotification.pSpecies, CObj(vSpecies))), E("gebeurtenisdatum", MinLnvWSStore.mText(vNotification.pEventDate)),
-                          E("herstelIndicator", "N"), E("meldingStatus", vNotification.pStatus), E("meldingnummer", vNotification.pNumber),
-                          E("indIntrekbaar", If(vNotification.pStatus = "VG", "J", "N"))))
+            vAnswer.Add(mElement("meldinggegevens", mElement("berichttype", vNotification.pType), mElement("meldingeenheidTweedePartij", vNotification.pSecondUbn),
+                          mElement("dierLandcode", vNotification.pCountry), mElement("dierLevensnummer", vNotification.pLifeNumber),
+                          mElement("diersoort", If(vNotification.pSpecies, CObj(vSpecies))), mElement("gebeurtenisdatum", MinLnvWSStore.mText(vNotification.pEventDate)),
+                          mElement("herstelIndicator", "N"), mElement("meldingStatus", vNotification.pStatus), mElement("meldingnummer", vNotification.pNumber),
+                          mElement("indIntrekbaar", If(vNotification.pStatus = "VG", "J", "N"))))
         Next
         Return vAnswer
     End Function
@@ -286,35 +286,35 @@ Public Class MinLnvWSDieren
     End Sub
 
     Protected Overrides Function mAnswer(iOperation As String, iRequest As XElement) As XElement
-        Dim vCountry = V(iRequest, "selDierLandcode"), vNumber = V(iRequest, "selDierLevensnummer")
+        Dim vCountry = mText(iRequest, "selDierLandcode"), vNumber = mText(iRequest, "selDierLevensnummer")
         Dim vAnimal = pStore.mAnimal(vCountry, vNumber)
-        Dim vAnswer = New XElement("dierDetailsResponse", E("selDierLandcode", vCountry), E("selDierLevensnummer", vNumber))
-        If vAnimal Is Nothing OrElse (V(iRequest, "selDierSoort") IsNot Nothing AndAlso vAnimal.@species <> V(iRequest, "selDierSoort")) Then
-            vAnswer.Add(R("IRD-00192", "Dier komt niet voor"))
+        Dim vAnswer = New XElement("dierDetailsResponse", mElement("selDierLandcode", vCountry), mElement("selDierLevensnummer", vNumber))
+        If vAnimal Is Nothing OrElse (mText(iRequest, "selDierSoort") IsNot Nothing AndAlso vAnimal.@species <> mText(iRequest, "selDierSoort")) Then
+            vAnswer.Add(mResult("IRD-00192", "Dier komt niet voor"))
             Return vAnswer
         End If
-        vAnswer.Add(R(), E("dierDetails", E("dierLandcode", vAnimal.@country), E("dierLevensnummer", vAnimal.@number), E("dierWerknummer", vAnimal.@worknumber),
-                                         E("dierSoort", vAnimal.@species), E("geboorteDatum", vAnimal.@birth), E("importDatum", vAnimal.@import),
-                                         E("dierHaarkleur", vAnimal.@haircolor), E("dierGeslacht", vAnimal.@gender), E("dierEinddatum", vAnimal.@end),
-                                         E("dierRedenEinde", vAnimal.@endreason), E("moederLandcode", vAnimal.@mothercountry), E("moederLevensnummer", vAnimal.@mothernumber),
-                                         E("dierVervangenLandcode", vAnimal.@replacementcountry), E("dierVervangenLevensnummer", vAnimal.@replacementnumber)))
-        If V(iRequest, "indVerblijfplaatsen") = "J" Then
+        vAnswer.Add(mResult(), mElement("dierDetails", mElement("dierLandcode", vAnimal.@country), mElement("dierLevensnummer", vAnimal.@number), mElement("dierWerknummer", vAnimal.@worknumber),
+                                         mElement("dierSoort", vAnimal.@species), mElement("geboorteDatum", vAnimal.@birth), mElement("importDatum", vAnimal.@import),
+                                         mElement("dierHaarkleur", vAnimal.@haircolor), mElement("dierGeslacht", vAnimal.@gender), mElement("dierEinddatum", vAnimal.@end),
+                                         mElement("dierRedenEinde", vAnimal.@endreason), mElement("moederLandcode", vAnimal.@mothercountry), mElement("moederLevensnummer", vAnimal.@mothernumber),
+                                         mElement("dierVervangenLandcode", vAnimal.@replacementcountry), mElement("dierVervangenLevensnummer", vAnimal.@replacementnumber)))
+        If mText(iRequest, "indVerblijfplaatsen") = "J" Then
             For Each vStay In vAnimal.Elements("stay")
                 Dim vHolding = pStore.mHolding(vStay.@ubn)
-                vAnswer.Add(E("dierDetailsVerblijfplaatsen", E("meldingeenheid", vStay.@ubn), E("typeBedrijfsvestiging", A(vHolding, "type")),
-                              E("aanvoerDatumME", vStay.@arrival), E("afvoerDatumME", vStay.@removal), E("adresOmsME", A(vHolding, "address")),
-                              E("postcodeOmsME", A(vHolding, "zip")), E("woonplaatsME", A(vHolding, "city"))))
+                vAnswer.Add(mElement("dierDetailsVerblijfplaatsen", mElement("meldingeenheid", vStay.@ubn), mElement("typeBedrijfsvestiging", mAttribute(vHolding, "type")),
+                              mElement("aanvoerDatumME", vStay.@arrival), mElement("afvoerDatumME", vStay.@removal), mElement("adresOmsME", mAttribute(vHolding, "address")),
+                              mElement("postcodeOmsME", mAttribute(vHolding, "zip")), mElement("woonplaatsME", mAttribute(vHolding, "city"))))
             Next
         End If
-        If V(iRequest, "indVlaggen") = "J" Then
+        If mText(iRequest, "indVlaggen") = "J" Then
             For Each vFlag In vAnimal.Elements("flag")
-                vAnswer.Add(E("dierVlaggen", E("vlagsoort", vFlag.@kind), E("maatregelCode", vFlag.@measure), E("datumIngang", vFlag.@from)))
+                vAnswer.Add(mElement("dierVlaggen", mElement("vlagsoort", vFlag.@kind), mElement("maatregelCode", vFlag.@measure), mElement("datumIngang", vFlag.@from)))
             Next
         End If
-        If V(iRequest, "indNakomelingen") = "J" Then
+        If mText(iRequest, "indNakomelingen") = "J" Then
             For Each vChild In pStore.pAnimals.Where(Function(a) a.@mothercountry = vAnimal.@country AndAlso a.@mothernumber = vAnimal.@number)
-                vAnswer.Add(E("dierNakomelingen", E("dierLandcode", vChild.@country), E("dierLevensnummer", vChild.@number), E("dierSoort", vChild.@species),
-                              E("geboorteDatum", vChild.@birth), E("dierGeslacht", vChild.@gender)))
+                vAnswer.Add(mElement("dierNakomelingen", mElement("dierLandcode", vChild.@country), mElement("dierLevensnummer", vChild.@number), mElement("dierSoort", vChild.@species),
+                              mElement("geboorteDatum", vChild.@birth), mElement("dierGeslacht", vChild.@gender)))
             Next
         End If
         Return vAnswer

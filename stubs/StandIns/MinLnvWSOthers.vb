@@ -14,46 +14,46 @@ Public Class MinLnvWSMachtigingen
     Protected Overrides Function mAnswer(iOperation As String, iRequest As XElement) As XElement
         Select Case iOperation
             Case "rdplgnMEUBNWaarvoorGemachtigd"
-                Dim vHolding = pStore.mHolding(V(iRequest, "selMeldingeenheid"))
-                If vHolding Is Nothing Then Return New XElement("rdplnMEUBNWaarvoorGemachtigdResponse", R("IRD-00212", "Meldingeenheid niet gevonden"))
-                Return New XElement("rdplnMEUBNWaarvoorGemachtigdResponse", R(),
-                    E("meldingeenheidgegevens", E("MEnummer", vHolding.@ubn), E("adresOmsME", vHolding.@address), E("postcodeME", vHolding.@zip),
-                      E("plaatsnaamME", vHolding.@city), E("typeBedrijfsvestiging", vHolding.@type), E("relatienummerHouder", vHolding.@relation),
-                      E("naamHouder", vHolding.@name)))
+                Dim vHolding = pStore.mHolding(mText(iRequest, "selMeldingeenheid"))
+                If vHolding Is Nothing Then Return New XElement("rdplnMEUBNWaarvoorGemachtigdResponse", mResult("IRD-00212", "Meldingeenheid niet gevonden"))
+                Return New XElement("rdplnMEUBNWaarvoorGemachtigdResponse", mResult(),
+                    mElement("meldingeenheidgegevens", mElement("MEnummer", vHolding.@ubn), mElement("adresOmsME", vHolding.@address), mElement("postcodeME", vHolding.@zip),
+                      mElement("plaatsnaamME", vHolding.@city), mElement("typeBedrijfsvestiging", vHolding.@type), mElement("relatienummerHouder", vHolding.@relation),
+                      mElement("naamHouder", vHolding.@name)))
             Case "rdplnMachtigingen"
-                Dim vRole = If(V(iRequest, "machtigerGemachtigdeInd") = "G", "authorised", "holder")
-                Dim vFound = pStore.pAuthorisations.Where(Function(a) a.Attribute(vRole).Value = V(iRequest, "relatienummer") AndAlso
-                    (V(iRequest, "historieIndicator") = "J" OrElse Not MinLnvWSStore.mDate(a.@until).HasValue OrElse MinLnvWSStore.mDate(a.@until).Value >= Date.Today)).ToList()
-                Dim vAnswer = New XElement("rdplnMachtigingenResponse", R(If(vFound.Any, Nothing, "IRD-00212"), If(vFound.Any, Nothing, "Geen machtigingen")))
+                Dim vRole = If(mText(iRequest, "machtigerGemachtigdeInd") = "G", "authorised", "holder")
+                Dim vFound = pStore.pAuthorisations.Where(Function(a) a.Attribute(vRole).Value = mText(iRequest, "relatienummer") AndAlso
+                    (mText(iRequest, "historieIndicator") = "J" OrElse Not MinLnvWSStore.mDate(a.@until).HasValue OrElse MinLnvWSStore.mDate(a.@until).Value >= Date.Today)).ToList()
+                Dim vAnswer = New XElement("rdplnMachtigingenResponse", mResult(If(vFound.Any, Nothing, "IRD-00212"), If(vFound.Any, Nothing, "Geen machtigingen")))
                 For Each vAuthorisation In vFound
                     Dim vHolding = pStore.pHoldings.FirstOrDefault(Function(h) h.@relation = vAuthorisation.@holder)
-                    vAnswer.Add(E("machtiginggegevens", E("relatienummerHouder", vAuthorisation.@holder), E("relatienummerGemachtigde", vAuthorisation.@authorised),
-                                  E("naam", A(vHolding, "name")), E("adresOms", A(vHolding, "address")), E("postcodeOms", A(vHolding, "zip")), E("plaatsnaam", A(vHolding, "city")),
-                                  E("typeMachtiging", vAuthorisation.@type), E("beginDatum", vAuthorisation.@from), E("eindDatum", vAuthorisation.@until)))
+                    vAnswer.Add(mElement("machtiginggegevens", mElement("relatienummerHouder", vAuthorisation.@holder), mElement("relatienummerGemachtigde", vAuthorisation.@authorised),
+                                  mElement("naam", mAttribute(vHolding, "name")), mElement("adresOms", mAttribute(vHolding, "address")), mElement("postcodeOms", mAttribute(vHolding, "zip")), mElement("plaatsnaam", mAttribute(vHolding, "city")),
+                                  mElement("typeMachtiging", vAuthorisation.@type), mElement("beginDatum", vAuthorisation.@from), mElement("eindDatum", vAuthorisation.@until)))
                 Next
                 Return vAnswer
             Case "vastleggenMachtigingen"
                 Dim vAnswer = New XElement("vastleggenMachtigingenResponse")
-                For Each vLine In L(iRequest, "machtiging")
-                    Dim vHolding = pStore.pHoldings.FirstOrDefault(Function(h) h.@relation = V(vLine, "relatienummerHouder") AndAlso h.@zip = V(vLine, "postcode"))
-                    Dim vError = If(vHolding Is Nothing, "IRD-00230", If(V(vLine, "verklaringIndicator") <> "J" OrElse Not MinLnvWSStore.mDate(V(vLine, "datumIngang")).HasValue, "IRD-00231", Nothing))
+                For Each vLine In mElements(iRequest, "machtiging")
+                    Dim vHolding = pStore.pHoldings.FirstOrDefault(Function(h) h.@relation = mText(vLine, "relatienummerHouder") AndAlso h.@zip = mText(vLine, "postcode"))
+                    Dim vError = If(vHolding Is Nothing, "IRD-00230", If(mText(vLine, "verklaringIndicator") <> "J" OrElse Not MinLnvWSStore.mDate(mText(vLine, "datumIngang")).HasValue, "IRD-00231", Nothing))
                     If vError Is Nothing Then
-                        pStore.pAuthorisations.Add(New XElement("authorisation", New XAttribute("holder", V(vLine, "relatienummerHouder")), New XAttribute("authorised", V(vLine, "relatienummerGemachtigde")),
-                            New XAttribute("type", If(V(vLine, "typeMachtiging"), "")), New XAttribute("from", V(vLine, "datumIngang")), New XAttribute("until", If(V(vLine, "datumEinde"), ""))))
+                        pStore.pAuthorisations.Add(New XElement("authorisation", New XAttribute("holder", mText(vLine, "relatienummerHouder")), New XAttribute("authorised", mText(vLine, "relatienummerGemachtigde")),
+                            New XAttribute("type", If(mText(vLine, "typeMachtiging"), "")), New XAttribute("from", mText(vLine, "datumIngang")), New XAttribute("until", If(mText(vLine, "datumEinde"), ""))))
                     End If
-                    vAnswer.Add(E("machtigingenResponse", E("relatienummerHouder", V(vLine, "relatienummerHouder")), E("relatienummerGemachtigde", V(vLine, "relatienummerGemachtigde")),
-                                  E("datumIngang", V(vLine, "datumIngang")), E("datumEinde", V(vLine, "datumEinde")), E("typeMachtiging", V(vLine, "typeMachtiging")),
-                                  R(vError, If(vError Is Nothing, Nothing, "Machtiging niet vastgelegd"))))
+                    vAnswer.Add(mElement("machtigingenResponse", mElement("relatienummerHouder", mText(vLine, "relatienummerHouder")), mElement("relatienummerGemachtigde", mText(vLine, "relatienummerGemachtigde")),
+                                  mElement("datumIngang", mText(vLine, "datumIngang")), mElement("datumEinde", mText(vLine, "datumEinde")), mElement("typeMachtiging", mText(vLine, "typeMachtiging")),
+                                  mResult(vError, If(vError Is Nothing, Nothing, "Machtiging niet vastgelegd"))))
                 Next
                 Return vAnswer
             Case "beeindigenMachtigingen"
                 Dim vAnswer = New XElement("beeindigenMachtigingenResponse")
-                For Each vLine In L(iRequest, "machtigingEinde")
-                    Dim vAuthorisation = pStore.pAuthorisations.FirstOrDefault(Function(a) a.@holder = V(vLine, "relatienummerHouder") AndAlso a.@authorised = V(vLine, "relatienummerGemachtigde") AndAlso a.@type = V(vLine, "typeMachtiging"))
-                    If vAuthorisation IsNot Nothing Then vAuthorisation.@until = If(V(vLine, "datumEinde"), MinLnvWSStore.mText(Date.Today))
-                    vAnswer.Add(E("machtigingEindeResponse", E("relatienummerHouder", V(vLine, "relatienummerHouder")), E("relatienummerGemachtigde", V(vLine, "relatienummerGemachtigde")),
-                                  E("datumIngang", A(vAuthorisation, "from")), E("datumEinde", A(vAuthorisation, "until")), E("typeMachtiging", V(vLine, "typeMachtiging")),
-                                  R(If(vAuthorisation Is Nothing, "IRD-00232", Nothing), If(vAuthorisation Is Nothing, "Machtiging niet gevonden", Nothing))))
+                For Each vLine In mElements(iRequest, "machtigingEinde")
+                    Dim vAuthorisation = pStore.pAuthorisations.FirstOrDefault(Function(a) a.@holder = mText(vLine, "relatienummerHouder") AndAlso a.@authorised = mText(vLine, "relatienummerGemachtigde") AndAlso a.@type = mText(vLine, "typeMachtiging"))
+                    If vAuthorisation IsNot Nothing Then vAuthorisation.@until = If(mText(vLine, "datumEinde"), MinLnvWSStore.mText(Date.Today))
+                    vAnswer.Add(mElement("machtigingEindeResponse", mElement("relatienummerHouder", mText(vLine, "relatienummerHouder")), mElement("relatienummerGemachtigde", mText(vLine, "relatienummerGemachtigde")),
+                                  mElement("datumIngang", mAttribute(vAuthorisation, "from")), mElement("datumEinde", mAttribute(vAuthorisation, "until")), mElement("typeMachtiging", mText(vLine, "typeMachtiging")),
+                                  mResult(If(vAuthorisation Is Nothing, "IRD-00232", Nothing), If(vAuthorisation Is Nothing, "Machtiging niet gevonden", Nothing))))
                 Next
                 Return vAnswer
         End Select
@@ -70,12 +70,12 @@ Public Class MinLnvWSMerken
     End Sub
 
     Protected Overrides Function mAnswer(iOperation As String, iRequest As XElement) As XElement
-        Dim vFound = pStore.pTagTypes.Where(Function(t) t.@order = V(iRequest, "selTypeBestelling") AndAlso (V(iRequest, "selDierSoort") Is Nothing OrElse t.@species = V(iRequest, "selDierSoort"))).ToList()
-        Dim vAnswer = New XElement("merktypenResponse", R(If(vFound.Any, Nothing, "IRD-00240"), If(vFound.Any, Nothing, "Geen merktypen")))
+        Dim vFound = pStore.pTagTypes.Where(Function(t) t.@order = mText(iRequest, "selTypeBestelling") AndAlso (mText(iRequest, "selDierSoort") Is Nothing OrElse t.@species = mText(iRequest, "selDierSoort"))).ToList()
+        Dim vAnswer = New XElement("merktypenResponse", mResult(If(vFound.Any, Nothing, "IRD-00240"), If(vFound.Any, Nothing, "Geen merktypen")))
         For Each vType In vFound
-            vAnswer.Add(E("merkentype", E("aantalLos", vType.@loose), E("aantalPerCollo", vType.@perpack), E("code", vType.@code), E("dierSoort", vType.@species),
-                          E("codeFabrikant", vType.@factory), E("codeLeverancier", vType.@supplier), E("naamLeverancier", vType.@suppliername),
-                          E("codeSoortMerk", vType.@kind), E("codeVormOormerk", vType.@shape), E("omschrijvingMerktype", vType.@description)))
+            vAnswer.Add(mElement("merkentype", mElement("aantalLos", vType.@loose), mElement("aantalPerCollo", vType.@perpack), mElement("code", vType.@code), mElement("dierSoort", vType.@species),
+                          mElement("codeFabrikant", vType.@factory), mElement("codeLeverancier", vType.@supplier), mElement("naamLeverancier", vType.@suppliername),
+                          mElement("codeSoortMerk", vType.@kind), mElement("codeVormOormerk", vType.@shape), mElement("omschrijvingMerktype", vType.@description)))
         Next
         Return vAnswer
     End Function
@@ -92,8 +92,8 @@ Public Class MinLnvWSReferentie
     Protected Overrides Function mAnswer(iOperation As String, iRequest As XElement) As XElement
         Dim vDomain As XElement = Nothing
         Select Case iOperation
-            Case "raadplegenDomeinen" : pStore.pDomains.TryGetValue(If(V(iRequest, "selDomeincode"), ""), vDomain)
-                Return New XElement("domeinenResponse", E("selDomeincode", V(iRequest, "selDomeincode")), mCodes(vDomain, "domein", "code", "omschrijving"))
+            Case "raadplegenDomeinen" : pStore.pDomains.TryGetValue(If(mText(iRequest, "selDomeincode"), ""), vDomain)
+                Return New XElement("domeinenResponse", mElement("selDomeincode", mText(iRequest, "selDomeincode")), mCodes(vDomain, "domein", "code", "omschrijving"))
             Case "raadplegenDiersoorten" : pStore.pDomains.TryGetValue("diersoorten", vDomain)
                 Return New XElement("diersoortenResponse", mCodes(vDomain, "diersoorten", "code", "naam"))
             Case "raadplegenEULanden" : pStore.pDomains.TryGetValue("eulanden", vDomain)
@@ -106,8 +106,8 @@ Public Class MinLnvWSReferentie
 
     Private Function mCodes(iDomain As XElement, iItem As String, iCode As String, iDescription As String) As IEnumerable(Of XElement)
         If iDomain Is Nothing Then Return {}
-        Return iDomain.Elements("code").Select(Function(c) E(iItem, E(iCode, c.@value), E(iDescription, c.@description), E("datumIngang", c.@from),
-                                                              E("datumEinde", c.@until), If(iItem = "domein" OrElse iItem = "haarkleur", E("dierSoort", c.@species), Nothing))).ToList()
+        Return iDomain.Elements("code").Select(Function(c) mElement(iItem, mElement(iCode, c.@value), mElement(iDescription, c.@description), mElement("datumIngang", c.@from),
+                                                              mElement("datumEinde", c.@until), If(iItem = "domein" OrElse iItem = "haarkleur", mElement("dierSoort", c.@species), Nothing))).ToList()
     End Function
 End Class
 
@@ -122,44 +122,44 @@ Public Class MinLnvWSInfoverstrekking
     Protected Overrides Function mAnswer(iOperation As String, iRequest As XElement) As XElement
         Select Case iOperation
             Case "raadplegenOntvangstadressen"
-                Dim vFound = pStore.pHoldings.Where(Function(h) h.@relation = V(iRequest, "selRelatienummerHouder")).ToList()
+                Dim vFound = pStore.pHoldings.Where(Function(h) h.@relation = mText(iRequest, "selRelatienummerHouder")).ToList()
                 Return New XElement("raadplegenOntvangstadressenResponse",
-                    vFound.Select(Function(h) E("ontvangstAdres", E("relatienummer", h.@relation), E("adresOmschrijving", h.@address), E("postCode", h.@zip),
-                                                E("woonplaats", h.@city), E("adresType", h.@addresstype))),
-                    R(If(vFound.Any, Nothing, "IRD-00250"), If(vFound.Any, Nothing, "Geen adressen")))
+                    vFound.Select(Function(h) mElement("ontvangstAdres", mElement("relatienummer", h.@relation), mElement("adresOmschrijving", h.@address), mElement("postCode", h.@zip),
+                                                mElement("woonplaats", h.@city), mElement("adresType", h.@addresstype))),
+                    mResult(If(vFound.Any, Nothing, "IRD-00250"), If(vFound.Any, Nothing, "Geen adressen")))
             Case "raadplegenInformatieproduct"
                 Return New XElement("raadplegenInformatieproductResponse",
-                    pStore.pProducts.Select(Function(p) E("raadpInfoProd", E("codeProduct", p.@code), E("productOmschrijving", p.@description), E("codeMedium", p.@medium),
-                                                          E("codeWijzeVerzending", p.@shipping), E("voorgeschrevenFrequentie", p.@frequency))), R())
+                    pStore.pProducts.Select(Function(p) mElement("raadpInfoProd", mElement("codeProduct", p.@code), mElement("productOmschrijving", p.@description), mElement("codeMedium", p.@medium),
+                                                          mElement("codeWijzeVerzending", p.@shipping), mElement("voorgeschrevenFrequentie", p.@frequency))), mResult())
             Case "vastleggenAanvraagInformatieproduct"
-                Dim vProduct = pStore.pProducts.FirstOrDefault(Function(p) p.@code = V(iRequest, "codeProduct"))
-                Dim vFrom = MinLnvWSStore.mDate(V(iRequest, "datumIngang")), vUntil = MinLnvWSStore.mDate(V(iRequest, "datumEinde"))
+                Dim vProduct = pStore.pProducts.FirstOrDefault(Function(p) p.@code = mText(iRequest, "codeProduct"))
+                Dim vFrom = MinLnvWSStore.mDate(mText(iRequest, "datumIngang")), vUntil = MinLnvWSStore.mDate(mText(iRequest, "datumEinde"))
                 Dim vError = If(vProduct Is Nothing, "IRD-00260", If(Not vFrom.HasValue OrElse Not vUntil.HasValue OrElse vUntil < vFrom, "IRD-00261", Nothing))
                 Dim vOrder As MinLnvWSStore.Order = Nothing
                 If vError Is Nothing Then
-                    vOrder = New MinLnvWSStore.Order With {.pRequestNumber = pStore.mNextNumber(), .pRelation = V(iRequest, "relatienummerHouder"), .pProduct = vProduct.@code,
-                        .pMail = V(iRequest, "emailAdres"), .pFrequency = V(iRequest, "codeFrequentie"), .pFrom = vFrom.Value, .pUntil = vUntil.Value, .pCreated = Date.Now}
-                    For Each vParameter In L(iRequest, "infoProdParametersRequest")
-                        vOrder.pParameters(V(vParameter, "parameterCode")) = V(vParameter, "parameterWaarde")
+                    vOrder = New MinLnvWSStore.Order With {.pRequestNumber = pStore.mNextNumber(), .pRelation = mText(iRequest, "relatienummerHouder"), .pProduct = vProduct.@code,
+                        .pMail = mText(iRequest, "emailAdres"), .pFrequency = mText(iRequest, "codeFrequentie"), .pFrom = vFrom.Value, .pUntil = vUntil.Value, .pCreated = Date.Now}
+                    For Each vParameter In mElements(iRequest, "infoProdParametersRequest")
+                        vOrder.pParameters(mText(vParameter, "parameterCode")) = mText(vParameter, "parameterWaarde")
                     Next
                     pStore.pOrders.Add(vOrder)
                 End If
                 Return New XElement("vastleggenAanvraagInformatieproductResponse",
-                    L(iRequest, "infoProdParametersRequest").Select(Function(p) E("infoProdParametersResponse", E("parameterCode", V(p, "parameterCode")),
-                                                                                    E("parameterWaarde", V(p, "parameterWaarde")), E("parmSuccesIndicator", "J"))).ToList(),
-                    E("aanvraagnummer", vOrder?.pRequestNumber.ToString()), E("orderVolgnummer", If(vOrder Is Nothing, Nothing, "1")),
-                    R(vError, If(vError Is Nothing, Nothing, "Aanvraag niet vastgelegd")))
+                    mElements(iRequest, "infoProdParametersRequest").Select(Function(p) mElement("infoProdParametersResponse", mElement("parameterCode", mText(p, "parameterCode")),
+                                                                                    mElement("parameterWaarde", mText(p, "parameterWaarde")), mElement("parmSuccesIndicator", "J"))).ToList(),
+                    mElement("aanvraagnummer", vOrder?.pRequestNumber.ToString()), mElement("orderVolgnummer", If(vOrder Is Nothing, Nothing, "1")),
+                    mResult(vError, If(vError Is Nothing, Nothing, "Aanvraag niet vastgelegd")))
             Case "raadplegenAanvraagInformatieproduct"
-                Dim vFrom = MinLnvWSStore.mDate(V(iRequest, "selDatumIngangAanvInfoProd")), vUntil = MinLnvWSStore.mDate(V(iRequest, "selDatumEindeAanvInfoProd"))
-                Dim vFound = pStore.pOrders.Where(Function(o) o.pRelation = V(iRequest, "relatienummerHouder") AndAlso
-                    (V(iRequest, "selInformatieproductCode") Is Nothing OrElse o.pProduct = V(iRequest, "selInformatieproductCode")) AndAlso
+                Dim vFrom = MinLnvWSStore.mDate(mText(iRequest, "selDatumIngangAanvInfoProd")), vUntil = MinLnvWSStore.mDate(mText(iRequest, "selDatumEindeAanvInfoProd"))
+                Dim vFound = pStore.pOrders.Where(Function(o) o.pRelation = mText(iRequest, "relatienummerHouder") AndAlso
+                    (mText(iRequest, "selInformatieproductCode") Is Nothing OrElse o.pProduct = mText(iRequest, "selInformatieproductCode")) AndAlso
                     (Not vFrom.HasValue OrElse o.pUntil >= vFrom.Value) AndAlso (Not vUntil.HasValue OrElse o.pFrom <= vUntil.Value)).ToList()
                 Return New XElement("raadplegenAanvraagInformatieproductResponse",
-                    vFound.Select(Function(o) E("raadpAanvInfoProd", E("aanvraagnummer", o.pRequestNumber), E("informatieproductCode", o.pProduct),
-                                                E("datumAanvraag", MinLnvWSStore.mText(o.pCreated.Date)), E("datumIngangAanvInfoProd", MinLnvWSStore.mText(o.pFrom)),
-                                                E("datumEindeAanvInfoProd", MinLnvWSStore.mText(o.pUntil)), E("emailAdres", o.pMail),
-                                                E("codeFrequentie", o.pFrequency), E("codeStatus", If(o.pUntil < Date.Today, "BE", "AC")))).ToList(),
-                    R(If(vFound.Any, Nothing, "IRD-00262"), If(vFound.Any, Nothing, "Geen aanvragen")))
+                    vFound.Select(Function(o) mElement("raadpAanvInfoProd", mElement("aanvraagnummer", o.pRequestNumber), mElement("informatieproductCode", o.pProduct),
+                                                mElement("datumAanvraag", MinLnvWSStore.mText(o.pCreated.Date)), mElement("datumIngangAanvInfoProd", MinLnvWSStore.mText(o.pFrom)),
+                                                mElement("datumEindeAanvInfoProd", MinLnvWSStore.mText(o.pUntil)), mElement("emailAdres", o.pMail),
+                                                mElement("codeFrequentie", o.pFrequency), mElement("codeStatus", If(o.pUntil < Date.Today, "BE", "AC")))).ToList(),
+                    mResult(If(vFound.Any, Nothing, "IRD-00262"), If(vFound.Any, Nothing, "Geen aanvragen")))
         End Select
         Throw New NotSupportedException(iOperation)
     End Function
@@ -174,12 +174,12 @@ Public Class MinLnvWSMutaties
     End Sub
 
     Protected Overrides Function mAnswer(iOperation As String, iRequest As XElement) As XElement
-        Dim vFrom = MinLnvWSStore.mDate(V(iRequest, "datumTijdBegin")), vUntil = MinLnvWSStore.mDate(V(iRequest, "datumTijdEinde"))
+        Dim vFrom = MinLnvWSStore.mDate(mText(iRequest, "datumTijdBegin")), vUntil = MinLnvWSStore.mDate(mText(iRequest, "datumTijdEinde"))
         Dim vFound = pStore.pOrders.Where(Function(o) (Not vFrom.HasValue OrElse o.pCreated >= vFrom.Value) AndAlso (Not vUntil.HasValue OrElse o.pCreated <= vUntil.Value)).ToList()
         Return New XElement("raadplegenMutatieOrdersResponse",
-            vFound.Select(Function(o) E("mutatieOrder", E("infoProdCode", o.pProduct), E("aanvraagnummer", o.pRequestNumber), E("orderVolgnummer", 1),
-                                        E("aanmaakDatumTijd", o.pCreated.ToString("dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture)),
-                                        E("aantalVermeldingen", pStore.pNotifications.Where(Function(n) n.pRelation = o.pRelation AndAlso n.pEventDate >= o.pFrom AndAlso n.pEventDate <= o.pUntil).Count()))).ToList(),
-            R(If(vFound.Any, Nothing, "IRD-00270"), If(vFound.Any, Nothing, "Geen orders")))
+            vFound.Select(Function(o) mElement("mutatieOrder", mElement("infoProdCode", o.pProduct), mElement("aanvraagnummer", o.pRequestNumber), mElement("orderVolgnummer", 1),
+                                        mElement("aanmaakDatumTijd", o.pCreated.ToString("dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture)),
+                                        mElement("aantalVermeldingen", pStore.pNotifications.Where(Function(n) n.pRelation = o.pRelation AndAlso n.pEventDate >= o.pFrom AndAlso n.pEventDate <= o.pUntil).Count()))).ToList(),
+            mResult(If(vFound.Any, Nothing, "IRD-00270"), If(vFound.Any, Nothing, "Geen orders")))
     End Function
 End Class
