@@ -6,7 +6,7 @@ Imports BrireTix.NServices.NMinLnv.NEnums
 Imports BrireTix.NServices.NMinLnv.NModels
 Imports StandIns
 Imports Xunit
-Imports C = BrireTix.NServices.NCommon.NEnums
+Imports Common = BrireTix.NServices.NCommon.NEnums
 
 ''' <summary>
 ''' S2: the MinLnv *WS classes against the MinLnvWS stand-ins (data/minlnv-ws.xml). Run after the
@@ -74,7 +74,7 @@ Public Class MinLnvWSTests
         Dim vNumber = vMeldingen.mExecuteVastleggenAanvoerMelding("1", New Date(2026, 5, 20), "NL", "600000021", "1", 2345678, EAction.V).pReportNumber
 
         Dim vRecorded = vMeldingen.mRaadplegenMeldingenAlg(EMessageType.AAN, ENotificationStatus.VG, New Date(2026, 5, 1), New Date(2026, 5, 31), Nothing, Nothing)
-        Assert.Equal(C.EResponseState.SUCCESS, vRecorded.pState.pEnum)
+        Assert.Equal(Common.EResponseState.SUCCESS, vRecorded.pState.pEnum)
         Dim vNotification = Assert.Single(vRecorded.pNotifications)
         Assert.Equal(CLng(vNumber), vNotification.pNotificationNumber)
         Assert.Equal(New Date(2026, 5, 20), vNotification.pNotificationDate)
@@ -85,7 +85,7 @@ Public Class MinLnvWSTests
 
         Assert.Equal(EYesNo.J, vMeldingen.mExecuteIntrekkenMelding("3", vNumber).pSuccesIndicator.pEnum)
         Assert.Equal(EYesNo.N, vMeldingen.mExecuteIntrekkenMelding("4", vNumber).pSuccesIndicator.pEnum)
-        Assert.Equal(C.EResponseState.NoData, vMeldingen.mRaadplegenMeldingenAlg(EMessageType.AAN, ENotificationStatus.VG, New Date(2026, 5, 1), New Date(2026, 5, 31), Nothing, Nothing).pState.pEnum)
+        Assert.Equal(Common.EResponseState.NoData, vMeldingen.mRaadplegenMeldingenAlg(EMessageType.AAN, ENotificationStatus.VG, New Date(2026, 5, 1), New Date(2026, 5, 31), Nothing, Nothing).pState.pEnum)
         Dim vWithdrawn = vMeldingen.mRaadplegenMeldingenAlg(EMessageType.AAN, ENotificationStatus.IT, New Date(2026, 5, 1), New Date(2026, 5, 31), Nothing, Nothing)
         Assert.Equal(ENotificationStatus.IT, Assert.Single(vWithdrawn.pNotifications).pNotificationStatus.pEnum)
     End Sub
@@ -99,8 +99,8 @@ Public Class MinLnvWSTests
         Dim vRequest As New SyncMinLnvRequest With {.pAnimalGroup = EAnimalGroup.CATTLE, .pAnimalDetailsYN = True, .pRelationDetailsYN = True,
                                                     .pArrivalOnRelationYN = True, .pRemovalOnRelationYN = True}
         vRequest.pRelation.pRelationUbn = "1234567"
-        vRequest.mAddSyncObject(C.ESyncType.ARRIVAL, New Date(2026, 3, 2), New Date(2026, 4, 28))
-        vRequest.mAddSyncObject(C.ESyncType.REMOVAL, New Date(2026, 3, 2), New Date(2026, 4, 28))
+        vRequest.mAddSyncObject(Common.ESyncType.ARRIVAL, New Date(2026, 3, 2), New Date(2026, 4, 28))
+        vRequest.mAddSyncObject(Common.ESyncType.REMOVAL, New Date(2026, 3, 2), New Date(2026, 4, 28))
         vRequest.pSaveAnimals = Function(g, a)
                                     vSaved.Add(g.pSyncType.ToString() & " " & g.pSource & " " & a.Count())
                                     Return True
@@ -109,11 +109,11 @@ Public Class MinLnvWSTests
         Dim vNotifications = vMeldingen.mSynchroniseRelation(vRequest)
 
         Assert.Equal(2, vNotifications.Count)
-        Dim vArrival = vNotifications.Single(Function(n) n.pSyncType = C.ESyncType.ARRIVAL)
+        Dim vArrival = vNotifications.Single(Function(n) n.pSyncType = Common.ESyncType.ARRIVAL)
         Assert.Equal("529876543", vArrival.pAnimalTagNumber)
         Assert.Equal("4321", vArrival.pAnimalTagWorkNumber)
         Assert.Equal("Veehandel Oost", vArrival.pRelation.pName)
-        Assert.Equal("Slachterij Zuid", vNotifications.Single(Function(n) n.pSyncType = C.ESyncType.REMOVAL).pRelation.pName)
+        Assert.Equal("Slachterij Zuid", vNotifications.Single(Function(n) n.pSyncType = Common.ESyncType.REMOVAL).pRelation.pName)
         Assert.Equal({"ARRIVAL 2345678 1", "REMOVAL 3456789 1"}, vSaved)
     End Sub
 
@@ -122,7 +122,7 @@ Public Class MinLnvWSTests
         Dim vDieren = mService(Of DierenWS)("DierenWS")
         Dim vDetails = vDieren.mRaadplegenDierDetails(EAnimalGroup.CATTLE, ECountry.NL, "512345678", True, True, True, True)
 
-        Assert.Equal(C.EResponseState.OK, vDetails.pState.pEnum)
+        Assert.Equal(Common.EResponseState.OK, vDetails.pState.pEnum)
         Assert.Equal(New Date(2019, 5, 20), vDetails.pAnimalBirthDate.Value)
         Assert.Equal(EGender.V, vDetails.pAnimalGender.pEnum)
         Assert.Equal({"3456789", "1234567"}, vDetails.pAnimalWhereAbouts.Select(Function(w) w.pReportingUnit))
@@ -136,21 +136,21 @@ Public Class MinLnvWSTests
     Public Sub Machtigingen_RelationDetailsAndAuthorisations()
         Dim vMachtigingen = mService(Of MachtigingenWS)("MachtigingenWS")
         Dim vDetails = vMachtigingen.mGetRelationDetails("2345678")
-        Assert.Equal(C.EResponseState.SUCCESS, vDetails.pState.pEnum)
+        Assert.Equal(Common.EResponseState.SUCCESS, vDetails.pState.pEnum)
         Assert.Equal("200300400", Assert.Single(vDetails).pRelationNumber)
-        Assert.Equal(C.EResponseState.WARNING, vMachtigingen.mGetRelationDetails("9999999").pState.pEnum)
+        Assert.Equal(Common.EResponseState.WARNING, vMachtigingen.mGetRelationDetails("9999999").pState.pEnum)
 
         Assert.Equal({"200300400"}, vMachtigingen.mGetAuthorizations("100200300").pAuthorizedRelations.Select(Function(a) a.pNumberHolder))
         Dim vAdd = vMachtigingen.mAddAuthorization(New AuthorizedRelationAddRequest With {.pNumberHolder = "300400500", .pZipcode = "5611EF", .pAddressNumber = "1",
                                                                                           .pAuthorizationType = EAuthorizationType.RDP, .pFromDate = New Date(2026, 1, 1)})
-        Assert.Equal(C.EResponseState.SUCCESS, vAdd.pState.pEnum)
+        Assert.Equal(Common.EResponseState.SUCCESS, vAdd.pState.pEnum)
         Assert.Equal(2, vMachtigingen.mGetAuthorizations("100200300").pAuthorizedRelations.Count)
         Dim vReject = New AuthorizedRelationRejectRequest With {.pNumberHolder = "300400500", .pAuthorizationType = EAuthorizationType.RDP,
                                                                 .pFromDate = New Date(2026, 1, 1), .pUntilDate = Date.Today.AddDays(-1)}
-        Assert.Equal(C.EResponseState.SUCCESS, vMachtigingen.mRejectAuthorization(vReject).pState.pEnum)
+        Assert.Equal(Common.EResponseState.SUCCESS, vMachtigingen.mRejectAuthorization(vReject).pState.pEnum)
         Assert.Single(vMachtigingen.mGetAuthorizations("100200300").pAuthorizedRelations)
         ' A holder whose postcode does not match is refused.
-        Assert.Equal(C.EResponseState.ERROR, vMachtigingen.mAddAuthorization(New AuthorizedRelationAddRequest With {.pNumberHolder = "300400500", .pZipcode = "1000AA",
+        Assert.Equal(Common.EResponseState.ERROR, vMachtigingen.mAddAuthorization(New AuthorizedRelationAddRequest With {.pNumberHolder = "300400500", .pZipcode = "1000AA",
                                                                             .pAuthorizationType = EAuthorizationType.RDP, .pFromDate = Date.Today}).pState.pEnum)
     End Sub
 
@@ -172,7 +172,7 @@ Public Class MinLnvWSTests
         Assert.Contains("MRKHER", vInfo.mRequestInformationProduct().Select(Function(p) p.pCode))
 
         Dim vOrder = vInfo.mOrderInformationProductAnimalTagReorder("info@linde.example", EAddressType.C_1, Nothing, EAnimalGroup.CATTLE, "101", ECountry.NL, "529876543", Date.Today, Date.Today.AddMonths(1))
-        Assert.Equal(C.EResponseState.OK, vOrder.pState.pEnum)
+        Assert.Equal(Common.EResponseState.OK, vOrder.pState.pEnum)
         Assert.Equal({"IRD_CODE_DIERSOORT", "MTE_CODE", "ELD_CODE", "MRK_LEVENSNR"}, vOrder.pParameters.Select(Function(p) p.pCode))
         Dim vOrdered = vInfo.mGetOrderInfoProduct(Date.Today, Nothing, EInfoProduct.MRKHER).Single(Function(o) o.pRequestNumber = vOrder.pRequestNumber)
         Assert.Equal(Date.Today.AddMonths(1), vOrdered.pUntilDate.Value)
@@ -235,15 +235,15 @@ Public Class MinLnvWSTests
         Dim vMeldingen = mService(Of MeldingenWS)("MeldingenWS", Nothing)
         Dim vBefore = mRequests(Of MinLnvWSMeldingen)("raadplegenMeldingenAlg").Count
         Dim vFailed = vMeldingen.mRaadplegenMeldingenAlg(Of AnimalNotification)(EMessageType.AAN, ENotificationStatus.VG, New Date(2026, 1, 1), New Date(2026, 1, 31), Nothing, Nothing, 2)
-        Assert.Equal(C.EResponseState.FAILED, vFailed.pState.pEnum)
+        Assert.Equal(Common.EResponseState.FAILED, vFailed.pState.pEnum)
         Assert.Equal("IRD-00010", vFailed.pProcessingResult.pErrorCode)
         Assert.Equal(vBefore + 3, mRequests(Of MinLnvWSMeldingen)("raadplegenMeldingenAlg").Count)
         Dim vRequest As New SyncMinLnvRequest With {.pAnimalGroup = EAnimalGroup.CATTLE}
-        vRequest.mAddSyncObject(C.ESyncType.DEAD, New Date(2026, 1, 1), New Date(2026, 1, 31))
+        vRequest.mAddSyncObject(Common.ESyncType.DEAD, New Date(2026, 1, 1), New Date(2026, 1, 31))
         Assert.Contains("Synchronisation failed", Assert.Throws(Of Exception)(Function() vMeldingen.mSynchroniseRelation(vRequest)).Message)
 
         Dim vRefused = mService(Of MachtigingenWS)("MachtigingenWS", iPassword:="wrong").mGetRelationDetails("2345678")
-        Assert.Equal(C.EResponseState.FORBIDDEN, vRefused.pState.pEnum)
+        Assert.Equal(Common.EResponseState.FORBIDDEN, vRefused.pState.pEnum)
     End Sub
 
     <Fact>
@@ -251,12 +251,12 @@ Public Class MinLnvWSTests
         Dim vDieren = mService(Of DierenWS)("DierenWS")
         Dim vBefore = mRequests(Of MinLnvWSDieren)("raadplegenDierDetails").Count
         Dim vUnknown = vDieren.mRaadplegenDierDetails(EAnimalGroup.CATTLE, ECountry.NL, "699999999", iMaxTries:=2)
-        Assert.Equal(C.EResponseState.FAILED, vUnknown.pState.pEnum)
+        Assert.Equal(Common.EResponseState.FAILED, vUnknown.pState.pEnum)
         Assert.Equal("IRD-00192", vUnknown.pProcessingResult.pErrorCode)
         Assert.Equal(vBefore + 3, mRequests(Of MinLnvWSDieren)("raadplegenDierDetails").Count)
 
         Dim vInvalid = vDieren.mRaadplegenDierDetails(EAnimalGroup.CATTLE, ECountry.NL, "NL12AB", iMaxTries:=2)
-        Assert.Equal(C.EResponseState.FAILED, vInvalid.pState.pEnum)
+        Assert.Equal(Common.EResponseState.FAILED, vInvalid.pState.pEnum)
         Assert.IsType(Of BrireTix.NServices.NCommon.NExceptions.NotFoundException)(vInvalid.pException)
         Assert.Equal(vBefore + 3, mRequests(Of MinLnvWSDieren)("raadplegenDierDetails").Count)
     End Sub
@@ -270,18 +270,18 @@ Public Class MinLnvWSTests
             Select(Function(r) $"{mValue(r, "gebeurtenisBegindatum")}/{mValue(r, "gebeurtenisEinddatum")} {mValue(r, "periodeBegindatum")}/{mValue(r, "periodeEinddatum")}").ToList()
 
         ' Event dates from..until, the until date included.
-        vRequest.mAddSyncObject(C.ESyncType.ARRIVAL, New Date(2026, 1, 1), New Date(2026, 3, 10))
+        vRequest.mAddSyncObject(Common.ESyncType.ARRIVAL, New Date(2026, 1, 1), New Date(2026, 3, 10))
         vMeldingen.mSynchroniseRelation(vRequest)
         Assert.Equal({"01-01-2026/01-02-2026 /", "01-02-2026/01-03-2026 /", "01-03-2026/10-03-2026 /"}, vWindows())
 
         ' A recording period: its windows, the end excluded; the event dates are passed as they are.
-        vRequest.pTypeOfSynchronisation(C.ESyncType.ARRIVAL).pSyncFromDate = New Date(2026, 1, 15)
-        vRequest.pTypeOfSynchronisation(C.ESyncType.ARRIVAL).pSyncUntilDate = New Date(2026, 3, 10)
+        vRequest.pTypeOfSynchronisation(Common.ESyncType.ARRIVAL).pSyncFromDate = New Date(2026, 1, 15)
+        vRequest.pTypeOfSynchronisation(Common.ESyncType.ARRIVAL).pSyncUntilDate = New Date(2026, 3, 10)
         vMeldingen.mSynchroniseRelation(vRequest)
         Assert.Equal({"01-01-2026/10-03-2026 15-01-2026/15-02-2026", "01-01-2026/10-03-2026 15-02-2026/10-03-2026"}, vWindows().Skip(3))
 
         Dim vNoDates As New SyncMinLnvRequest With {.pAnimalGroup = EAnimalGroup.CATTLE}
-        vNoDates.mAddSyncObject(C.ESyncType.ARRIVAL)
+        vNoDates.mAddSyncObject(Common.ESyncType.ARRIVAL)
         Assert.Throws(Of ArgumentException)(Function() vMeldingen.mSynchroniseRelation(vNoDates))
     End Sub
 End Class
