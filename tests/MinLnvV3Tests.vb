@@ -6,7 +6,7 @@ Imports Xunit
 Imports Common = BrireTix.NServices.NCommon.NEnums
 Imports Enums = BrireTix.NServices.NMinLnv.NEnums
 
-''' <summary>NMinLnv V3 jobs through the entry classes against the stand-ins (MinLnvV3*.vb).</summary>
+''' <summary>NMinLnv V3 operations through the entry classes against the stand-ins (MinLnvV3*.vb).</summary>
 Public Class MinLnvV3Tests
     Private Shared ReadOnly _host As Host = Host.mStart()
     Private Shared _animal As Long = 400000000

@@ -9,7 +9,7 @@ Imports Xunit
 Imports Common = BrireTix.NServices.NCommon.NEnums
 
 ''' <summary>
-''' S2: the MinLnv *WS classes against the MinLnvWS stand-ins (data/minlnv-ws.xml). Run after the
+''' The MinLnv *WS classes against the MinLnvWS stand-ins (data/minlnv-ws.xml). Run after the
 ''' parallel collections: under Mono, once an old RPC proxy is built before the support proxy, the
 ''' config's TraceExtension runs for no ASMX call at all, and the Framework tests need it.
 ''' </summary>
