@@ -100,15 +100,15 @@ Namespace NServices.NAimWS
             ' The certificate is assigned on every call, replacing whatever the client held.
             Dim oResponse As XElement = oService.serviceProcessor(oData.serviceProcessorElement)
 
-            Dim oData1 As batchJobResponse = mFromXElement(Of batchJobResponse)(oResponse)
+            Dim oBatchJobResponse As batchJobResponse = mFromXElement(Of batchJobResponse)(oResponse)
 
             If oResponse IsNot Nothing Then
                 oResult.pRawResponse = oResponse.ToString()
             End If
 
             'Map Response into Result
-            If (oData1.batchError IsNot Nothing AndAlso oData1.batchError.Any) OrElse
-               (Not String.IsNullOrEmpty(oData1.batchTransResponse.AnimalDetailsResponse.amsError)) Then
+            If (oBatchJobResponse.batchError IsNot Nothing AndAlso oBatchJobResponse.batchError.Any) OrElse
+               (Not String.IsNullOrEmpty(oBatchJobResponse.batchTransResponse.AnimalDetailsResponse.amsError)) Then
 
                 'Error
                 oResult.pState = New Codelist(Of EResponseState)(Nothing, EResponseState.FAILED)
@@ -117,23 +117,23 @@ Namespace NServices.NAimWS
                 ' animal-details amsError.
                 oResult.pErrorCode =
                     If _
-                        (oData1.batchError?.FirstOrDefault(),
-                         oData1.batchTransResponse.AnimalDetailsResponse.amsError)
+                        (oBatchJobResponse.batchError?.FirstOrDefault(),
+                         oBatchJobResponse.batchTransResponse.AnimalDetailsResponse.amsError)
 
             Else
 
-                Dim oMoveTagResponse = oData1.batchTransResponse.AnimalDetailsResponse.moveTagResponse
-                Dim oLotDetailsResponse = oData1.batchTransResponse.AnimalDetailsResponse.lotDetailsResponse
+                Dim oMoveTagResponse = oBatchJobResponse.batchTransResponse.AnimalDetailsResponse.moveTagResponse
+                Dim oLotDetailsResponse = oBatchJobResponse.batchTransResponse.AnimalDetailsResponse.lotDetailsResponse
 
                 Dim oMovements As List(Of MovementsData) =
-                        oData1.batchTransResponse.AnimalDetailsResponse.moveTagResponse.movementHistoryResponse.
+                        oBatchJobResponse.batchTransResponse.AnimalDetailsResponse.moveTagResponse.movementHistoryResponse.
                             movementsData
 
                 'Success
                 oResult.pState = New Codelist(Of EResponseState)(Nothing, EResponseState.OK)
 
                 oResult.pBatchTransStatus =
-                    mGetValue(Of EBatchTransStatus)(oData1.batchTransResponse.status)
+                    mGetValue(Of EBatchTransStatus)(oBatchJobResponse.batchTransResponse.status)
 
                 oResult.pAnimalMovements =
                     mGetAnimalMovements(oMovements)
@@ -246,16 +246,16 @@ Namespace NServices.NAimWS
             If oResponse IsNot Nothing Then
                 oResult.pRawResponse = oResponse.ToString()
 
-                Dim oData1 As batchJobResponse = mFromXElement(Of batchJobResponse)(oResponse)
+                Dim oBatchJobResponse As batchJobResponse = mFromXElement(Of batchJobResponse)(oResponse)
 
-                If oData1 IsNot Nothing Then
+                If oBatchJobResponse IsNot Nothing Then
                     '3. Map Response
 
-                    If oData1.batchTransResponse?.status = "A" Then
+                    If oBatchJobResponse.batchTransResponse?.status = "A" Then
                         ' Only a first batch error of "055" or "050" downgrades an accepted batch
                         ' to OK_WITH_ERRORS. Any other first error code on an "A" status still
                         ' counts as OK.
-                        If oData1.batchError.Any AndAlso (oData1.batchError.First = "055" OrElse oData1.batchError.First = "050") Then
+                        If oBatchJobResponse.batchError.Any AndAlso (oBatchJobResponse.batchError.First = "055" OrElse oBatchJobResponse.batchError.First = "050") Then
                             'Success with errors
                             oRegisterAnimalMovementStatus = EResponseState.OK_WITH_ERRORS
                         Else
@@ -264,23 +264,23 @@ Namespace NServices.NAimWS
                         End If
 
                         'Map to result object
-                        oResult = mProcessMovementResponse(oData1, oRegisterAnimalMovementStatus, oResult)
-                        oResult.pErrorCode = oData1.batchError.FirstOrDefault
+                        oResult = mProcessMovementResponse(oBatchJobResponse, oRegisterAnimalMovementStatus, oResult)
+                        oResult.pErrorCode = oBatchJobResponse.batchError.FirstOrDefault
                     End If
 
                     ' This test is the exact complement of the status = "A" test above, so one of
                     ' the two branches always runs. A missing batchTransResponse gives a Nothing
                     ' status, which VB compares as an empty string and therefore lands here as
                     ' FAILED.
-                    If oData1.batchTransResponse?.status <> "A" Then
+                    If oBatchJobResponse.batchTransResponse?.status <> "A" Then
                         'Error
                         oResult.pState = New Codelist(Of EResponseState)(Nothing, EResponseState.FAILED)
-                        oResult.pHeaderStatus = oData1.batchTransResponse?.MovementResponse?.headerStatus
-                        oResult.pInwardMovementRefId = oData1.batchTransResponse?.MovementResponse?.inwardMovementRefId
-                        oResult.pErrorCode = If(oData1.batchError?.FirstOrDefault(), oData1.batchTransResponse?.MovementResponse?.amsError)
+                        oResult.pHeaderStatus = oBatchJobResponse.batchTransResponse?.MovementResponse?.headerStatus
+                        oResult.pInwardMovementRefId = oBatchJobResponse.batchTransResponse?.MovementResponse?.inwardMovementRefId
+                        oResult.pErrorCode = If(oBatchJobResponse.batchError?.FirstOrDefault(), oBatchJobResponse.batchTransResponse?.MovementResponse?.amsError)
 
-                        If oData1.batchTransResponse?.MovementResponse IsNot Nothing Then
-                            oResult.pMoveTagResponse = mMapMoveTagResponse(oData1.batchTransResponse.MovementResponse.moveTagResponse)
+                        If oBatchJobResponse.batchTransResponse?.MovementResponse IsNot Nothing Then
+                            oResult.pMoveTagResponse = mMapMoveTagResponse(oBatchJobResponse.batchTransResponse.MovementResponse.moveTagResponse)
                         End If
                     End If
 
@@ -362,27 +362,27 @@ Namespace NServices.NAimWS
 
             Dim oResponse As XElement = oService.serviceProcessor(oData.serviceProcessorElement)
 
-            Dim oData1 As batchJobResponse = mFromXElement(Of batchJobResponse)(oResponse)
+            Dim oBatchJobResponse As batchJobResponse = mFromXElement(Of batchJobResponse)(oResponse)
 
-            If oData1.batchError IsNot Nothing AndAlso oData1.batchError.Any Then
+            If oBatchJobResponse.batchError IsNot Nothing AndAlso oBatchJobResponse.batchError.Any Then
 
                 'Error
                 oAnimalExportEligible.pHeaderStatus = EMovementPreclearanceStatus.E
                 oAnimalExportEligible.pErrorCode =
-                    oData1.batchError.FirstOrDefault()
+                    oBatchJobResponse.batchError.FirstOrDefault()
 
 
-                oAnimalExportEligible.pAmsErrorCode = mGetMovementPreclearanceError(oData1.batchTransResponse?.MovementPreclearanceResponse)
+                oAnimalExportEligible.pAmsErrorCode = mGetMovementPreclearanceError(oBatchJobResponse.batchTransResponse?.MovementPreclearanceResponse)
             Else
 
 
                 ' The success path requires no amsError on the header and none on the first animal
                 ' entry. Everything else falls into the error branch below, which still reports
                 ' the first batch error and the most specific amsError.
-                If String.IsNullOrEmpty(oData1.batchTransResponse.MovementPreclearanceResponse.amsError) AndAlso
-                    (Not oData1.batchTransResponse.MovementPreclearanceResponse.movementPreclearanceAnimalResponse Is Nothing AndAlso
-                    String.IsNullOrEmpty(oData1.batchTransResponse.MovementPreclearanceResponse.movementPreclearanceAnimalResponse.FirstOrDefault?.amsError)) Then
-                    Dim oMovementPreclearanceResponse = oData1.batchTransResponse.MovementPreclearanceResponse
+                If String.IsNullOrEmpty(oBatchJobResponse.batchTransResponse.MovementPreclearanceResponse.amsError) AndAlso
+                    (Not oBatchJobResponse.batchTransResponse.MovementPreclearanceResponse.movementPreclearanceAnimalResponse Is Nothing AndAlso
+                    String.IsNullOrEmpty(oBatchJobResponse.batchTransResponse.MovementPreclearanceResponse.movementPreclearanceAnimalResponse.FirstOrDefault?.amsError)) Then
+                    Dim oMovementPreclearanceResponse = oBatchJobResponse.batchTransResponse.MovementPreclearanceResponse
                     Dim oMovementPreclearanceAnimalResponse = oMovementPreclearanceResponse.movementPreclearanceAnimalResponse?.FirstOrDefault
 
                     'Movement Preclearance Header
@@ -438,9 +438,9 @@ Namespace NServices.NAimWS
                     'Error
                     oAnimalExportEligible.pHeaderStatus = EMovementPreclearanceStatus.E
                     oAnimalExportEligible.pErrorCode =
-                        oData1.batchError.FirstOrDefault()
+                        oBatchJobResponse.batchError.FirstOrDefault()
 
-                    oAnimalExportEligible.pAmsErrorCode = mGetMovementPreclearanceError(oData1.batchTransResponse.MovementPreclearanceResponse)
+                    oAnimalExportEligible.pAmsErrorCode = mGetMovementPreclearanceError(oBatchJobResponse.batchTransResponse.MovementPreclearanceResponse)
 
                 End If
 
