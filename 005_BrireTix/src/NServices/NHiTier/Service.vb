@@ -517,31 +517,31 @@ Partial Public Class Service
         ' ToString("F") yields the enum name, for example ZUGANG, which selects that message's
         ' block of rows.
         For Each tHitComZeil As HitComZeil In iHitComResponse.pHitComZeilen(tMeldung, Nothing, Nothing)
-            Dim tTnimalNotification As TAnimalNotification = Activator.CreateInstance(Of TAnimalNotification)()
-            tTnimalNotification.pMeldung = mGetCode(Of EMeldung)(iMeldung)
+            Dim tNotification As TAnimalNotification = Activator.CreateInstance(Of TAnimalNotification)()
+            tNotification.pMeldung = mGetCode(Of EMeldung)(iMeldung)
             ' Every notification is tagged RIND here, whatever group was set with mSetAnimalGroup.
-            tTnimalNotification.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(NEnums.EAnimalGroup.RIND)
-            tTnimalNotification.pOhrmarke = tHitComZeil.pValueLong("LOM")
-            tTnimalNotification.pOhrmarkeAlpha = tHitComZeil("LOM_X")
+            tNotification.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(NEnums.EAnimalGroup.RIND)
+            tNotification.pOhrmarke = tHitComZeil.pValueLong("LOM")
+            tNotification.pOhrmarkeAlpha = tHitComZeil("LOM_X")
             ' Movement date and notification date both come from the message type's date field.
-            tTnimalNotification.pMovementDate = tHitComZeil.pValueDate(iMoveFieldName)
-            tTnimalNotification.pBetriebsnummer = tHitComZeil.pValueLong("BNR15")
-            tTnimalNotification.pNotificationDate = tHitComZeil.pValueDate(iMoveFieldName)
+            tNotification.pMovementDate = tHitComZeil.pValueDate(iMoveFieldName)
+            tNotification.pBetriebsnummer = tHitComZeil.pValueLong("BNR15")
+            tNotification.pNotificationDate = tHitComZeil.pValueDate(iMoveFieldName)
 
-            tTnimalNotification.pVorbesizerBetrieb = tHitComZeil.pValueLong("BNR15_VB")
-            tTnimalNotification.pNachbesitzerBetrieb = tHitComZeil.pValueLong("BNR15_NB")
+            tNotification.pVorbesizerBetrieb = tHitComZeil.pValueLong("BNR15_VB")
+            tNotification.pNachbesitzerBetrieb = tHitComZeil.pValueLong("BNR15_NB")
 
-            tTnimalNotification.pMeldeweg = mGetCode(Of EMeldeweg)(tHitComZeil.pValueInteger("MELD_WG"))
-            tTnimalNotification.pMeldebetrieb = tHitComZeil.pValueLong("MELD_BNR")
-            tTnimalNotification.pMeldemitbenutzer = tHitComZeil.pValueLong("MELD_MBN")
-            tTnimalNotification.pTodesart = mGetCode(Of ETodArt)(tHitComZeil.pValueInteger("TOD_ART"))
+            tNotification.pMeldeweg = mGetCode(Of EMeldeweg)(tHitComZeil.pValueInteger("MELD_WG"))
+            tNotification.pMeldebetrieb = tHitComZeil.pValueLong("MELD_BNR")
+            tNotification.pMeldemitbenutzer = tHitComZeil.pValueLong("MELD_MBN")
+            tNotification.pTodesart = mGetCode(Of ETodArt)(tHitComZeil.pValueInteger("TOD_ART"))
 
-            tTnimalNotification.pZielstaat = mGetCode(Of EILand)(tHitComZeil.pValueInteger("LAND_ZIE"))
+            tNotification.pZielstaat = mGetCode(Of EILand)(tHitComZeil.pValueInteger("LAND_ZIE"))
 
-            tTnimalNotification.pReceiveDateTime = tHitComZeil.pValueDateTime("SYS_VON")
-            tTnimalNotification.pStornoDateTime = tHitComZeil.pValueDateTime("SYS_BIS")
-            tTnimalNotification.pStatus = mGetCode(Of EStatus)(tHitComZeil.pValueInteger("SYS_STAT"))
-            tTnimalNotification.pAnimalDetails = mConvertToAnimalDetails(iHitComResponse, tHitComZeil("LOM"))
+            tNotification.pReceiveDateTime = tHitComZeil.pValueDateTime("SYS_VON")
+            tNotification.pStornoDateTime = tHitComZeil.pValueDateTime("SYS_BIS")
+            tNotification.pStatus = mGetCode(Of EStatus)(tHitComZeil.pValueInteger("SYS_STAT"))
+            tNotification.pAnimalDetails = mConvertToAnimalDetails(iHitComResponse, tHitComZeil("LOM"))
 
             ' ZUGANG rows serve both ARRIVAL and IMPORT, and this pair of tests splits them. A row
             ' counts as an import when the animal's TierAnfang has a value outside UN, GE and WA
@@ -549,19 +549,19 @@ Partial Public Class Service
             ' IMPORT keeps only them, so no ZUGANG row lands in both lists.
             If iMeldung = EMeldung.ZUGANG AndAlso
                iSyncType = ESyncType.ARRIVAL AndAlso
-               tTnimalNotification.pAnimalDetails.pTierAnfang.pHasValue AndAlso
-               tTnimalNotification.pAnimalDetails.pAnfangsDatum IsNot Nothing AndAlso
-               Not (New ETierAnfang() {ETierAnfang.UN, ETierAnfang.GE, ETierAnfang.WA}).Contains(tTnimalNotification.pAnimalDetails.pTierAnfang.pEnum.Value) AndAlso
-               tTnimalNotification.pAnimalDetails.pAnfangsDatum = tTnimalNotification.pDateMovement Then
+               tNotification.pAnimalDetails.pTierAnfang.pHasValue AndAlso
+               tNotification.pAnimalDetails.pAnfangsDatum IsNot Nothing AndAlso
+               Not (New ETierAnfang() {ETierAnfang.UN, ETierAnfang.GE, ETierAnfang.WA}).Contains(tNotification.pAnimalDetails.pTierAnfang.pEnum.Value) AndAlso
+               tNotification.pAnimalDetails.pAnfangsDatum = tNotification.pDateMovement Then
 
                 Continue For
             ElseIf iMeldung = EMeldung.ZUGANG AndAlso
                    iSyncType = ESyncType.IMPORT AndAlso
-                   (Not tTnimalNotification.pAnimalDetails.pTierAnfang.pHasValue OrElse Not (tTnimalNotification.pAnimalDetails.pAnfangsDatum IsNot Nothing AndAlso Not (New ETierAnfang() {ETierAnfang.UN, ETierAnfang.GE, ETierAnfang.WA}).Contains(tTnimalNotification.pAnimalDetails.pTierAnfang.pEnum.Value) AndAlso
-                   tTnimalNotification.pAnimalDetails.pAnfangsDatum = tTnimalNotification.pDateMovement)) Then
+                   (Not tNotification.pAnimalDetails.pTierAnfang.pHasValue OrElse Not (tNotification.pAnimalDetails.pAnfangsDatum IsNot Nothing AndAlso Not (New ETierAnfang() {ETierAnfang.UN, ETierAnfang.GE, ETierAnfang.WA}).Contains(tNotification.pAnimalDetails.pTierAnfang.pEnum.Value) AndAlso
+                   tNotification.pAnimalDetails.pAnfangsDatum = tNotification.pDateMovement)) Then
                 Continue For
             End If
-            tAnimalNotifications.Add(tTnimalNotification)
+            tAnimalNotifications.Add(tNotification)
         Next
 
         Return tAnimalNotifications
