@@ -53,7 +53,7 @@ Namespace NServices.NMinLnv
         ''' Raadplegen dier details
         ''' </summary>
         Public Overridable Function mRaadplegenDierDetails(iAnimalGroup As NEnums.EAnimalGroup, iAnimalCountry As ECountry, iDierLevensnumer As String, Optional iWhereAboutsYN As Boolean = True, Optional iExportDignity As Boolean = True, Optional iFlags As Boolean = True, Optional iOffspings As Boolean = False, Optional iMaxTries As Integer = 0) As AnimalDetails
-            Dim iAwnser = New AnimalDetails
+            Dim vAnswer = New AnimalDetails
 
             ' The animal group is handed to the reference loader before any mGetCode lookup in
             ' this call.
@@ -62,17 +62,17 @@ Namespace NServices.NMinLnv
             End If
 
             Try
-                Dim iAnimalRequest = New ref.nl.minlnv.dieren.v3.dierDetailsRequestType
+                Dim vRequest = New ref.nl.minlnv.dieren.v3.dierDetailsRequestType
                 ' The request ID is the current time formatted with the current culture.
-                iAnimalRequest.requestID = DateTime.Now.ToString
-                iAnimalRequest.selDierSoort = iAnimalGroup
-                iAnimalRequest.selDierLandcode = NHelpers.Enum.mGetName(iAnimalCountry)
-                iAnimalRequest.selDierLevensnummer = iDierLevensnumer
-                iAnimalRequest.indVerblijfplaatsen = If(iWhereAboutsYN, "J", "N")
-                iAnimalRequest.indVlaggen = If(iFlags, "J", "N")
-                iAnimalRequest.indNakomelingen = If(iOffspings, "J", "N")
+                vRequest.requestID = DateTime.Now.ToString
+                vRequest.selDierSoort = iAnimalGroup
+                vRequest.selDierLandcode = NHelpers.Enum.mGetName(iAnimalCountry)
+                vRequest.selDierLevensnummer = iDierLevensnumer
+                vRequest.indVerblijfplaatsen = If(iWhereAboutsYN, "J", "N")
+                vRequest.indVlaggen = If(iFlags, "J", "N")
+                vRequest.indNakomelingen = If(iOffspings, "J", "N")
                 ' Export dignity is requested as "EXP" or "AAN", unlike the "J"/"N" flags above.
-                iAnimalRequest.indExportwaardigheid = If(iExportDignity, "EXP", "AAN")
+                vRequest.indExportwaardigheid = If(iExportDignity, "EXP", "AAN")
 
                 'TmpCode om invalide responses vanuit Livenummer te detecteren
                 Try
@@ -81,7 +81,7 @@ Namespace NServices.NMinLnv
                     ' input raises NotFoundException, which ends as FAILED without calling the
                     ' service. The parsed value is unused, and the original string is what gets
                     ' sent.
-                    iTmpLivenummer = Long.Parse(iAnimalRequest.selDierLevensnummer)
+                    iTmpLivenummer = Long.Parse(vRequest.selDierLevensnummer)
                 Catch ex As Exception
                     Throw New NotFoundException("Ongeldige dier, niet gevonden")
                 End Try
@@ -89,150 +89,150 @@ Namespace NServices.NMinLnv
                 ' Holder and reporting unit are sent only when both are set. With one of them
                 ' missing, neither is sent.
                 If Not String.IsNullOrEmpty(_relationNumber) AndAlso Not String.IsNullOrEmpty(_ubnNumber) Then
-                    iAnimalRequest.selRelatienummerHouder = _relationNumber
-                    iAnimalRequest.selMeldingeenheid = _ubnNumber
+                    vRequest.selRelatienummerHouder = _relationNumber
+                    vRequest.selMeldingeenheid = _ubnNumber
                 End If
 
 
-                Dim iResult As ref.nl.minlnv.dieren.v3.dierDetailsResponseType = mGetConnection.raadplegenDierDetails(iAnimalRequest)
+                Dim vResult As ref.nl.minlnv.dieren.v3.dierDetailsResponseType = mGetConnection.raadplegenDierDetails(vRequest)
 
-                iAwnser = New AnimalDetails
+                vAnswer = New AnimalDetails
 
-                iAwnser.pSelRelationNumberHolder = iResult.selRelatienummerHouder
-                iAwnser.pSelReportingUnit = iResult.selMeldingeenheid
-                iAwnser.pSelAnimalCountryCode = mGetCode(Of ECountry)(iResult.selDierLandcode)
-                iAwnser.pSelAnimalTagNumber = iResult.selDierLevensnummer
-                iAwnser.pSelAnimalTagWorkNumber = iResult.selDierWerknummer
-                iAwnser.pSelAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(iResult.selDierSoort)
+                vAnswer.pSelRelationNumberHolder = vResult.selRelatienummerHouder
+                vAnswer.pSelReportingUnit = vResult.selMeldingeenheid
+                vAnswer.pSelAnimalCountryCode = mGetCode(Of ECountry)(vResult.selDierLandcode)
+                vAnswer.pSelAnimalTagNumber = vResult.selDierLevensnummer
+                vAnswer.pSelAnimalTagWorkNumber = vResult.selDierWerknummer
+                vAnswer.pSelAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(vResult.selDierSoort)
 
-                iAwnser.pIndFlags = mGetCode(Of EYesNo)(iResult.indVlaggen)
-                iAwnser.pIndAnimalWereAbouts = mGetCode(Of EYesNo)(iResult.indVerblijfplaatsen)
-                iAwnser.pIndOffSpring = mGetCode(Of EYesNo)(iResult.indNakomelingen)
-                iAwnser.pIndExportDignity = mGetCode(Of EExportDignity)(iResult.indExportwaardigheid)
+                vAnswer.pIndFlags = mGetCode(Of EYesNo)(vResult.indVlaggen)
+                vAnswer.pIndAnimalWereAbouts = mGetCode(Of EYesNo)(vResult.indVerblijfplaatsen)
+                vAnswer.pIndOffSpring = mGetCode(Of EYesNo)(vResult.indNakomelingen)
+                vAnswer.pIndExportDignity = mGetCode(Of EExportDignity)(vResult.indExportwaardigheid)
 
-                iAwnser.pProcessingResult = mGetProcessingResult(iResult.verwerkingsresultaat)
+                vAnswer.pProcessingResult = mGetProcessingResult(vResult.verwerkingsresultaat)
                 ' A reply without success, or without dierDetails, that carries error code
                 ' IRD-00192 becomes FAILED. That is the only service reply the retry below will
                 ' repeat.
-                If (iAwnser.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.Yes OrElse iResult.dierDetails Is Nothing) AndAlso
-                   (iAwnser.pProcessingResult.pErrorCode = "IRD-00192") Then
-                    iAwnser.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
+                If (vAnswer.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.Yes OrElse vResult.dierDetails Is Nothing) AndAlso
+                   (vAnswer.pProcessingResult.pErrorCode = "IRD-00192") Then
+                    vAnswer.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
                 End If
                 ' Any other unsuccessful reply is marked CONNECTION_ERROR and logged with its code
                 ' and message. It is not retried.
-                If (iAwnser.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.Yes OrElse iResult.dierDetails Is Nothing) AndAlso
-             (iAwnser.pProcessingResult.pErrorCode <> "IRD-00192") Then
-                    iAwnser.pState = mGetCode(Of EResponseState)(EResponseState.CONNECTION_ERROR)
-                    Log.mWrite(BRIGHT_Framework_Lib_Log.NEnums.EState.Error, iAwnser.pProcessingResult.pErrorCode & ": " & iAwnser.pProcessingResult.pErrorMessage)
+                If (vAnswer.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.Yes OrElse vResult.dierDetails Is Nothing) AndAlso
+             (vAnswer.pProcessingResult.pErrorCode <> "IRD-00192") Then
+                    vAnswer.pState = mGetCode(Of EResponseState)(EResponseState.CONNECTION_ERROR)
+                    Log.mWrite(BRIGHT_Framework_Lib_Log.NEnums.EState.Error, vAnswer.pProcessingResult.pErrorCode & ": " & vAnswer.pProcessingResult.pErrorMessage)
                 End If
 
                 ' When dierDetails is present, the state is set to OK at the end of this block.
                 ' That overrides FAILED or CONNECTION_ERROR set just above.
-                If Not iResult.dierDetails Is Nothing Then
-                    iAwnser.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(iResult.dierDetails.dierSoort)
-                    iAwnser.pAnimalCategory = mGetCode(Of NEnums.EAnimalCategory)(iResult.dierDetails.dierCategorie)
+                If Not vResult.dierDetails Is Nothing Then
+                    vAnswer.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(vResult.dierDetails.dierSoort)
+                    vAnswer.pAnimalCategory = mGetCode(Of NEnums.EAnimalCategory)(vResult.dierDetails.dierCategorie)
 
-                    iAwnser.pAnimalTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierLandcode)
-                    iAwnser.pAnimalTagNumber = iResult.dierDetails.dierLevensnummer
-                    iAwnser.pAnimalTagWorkNumber = iResult.dierDetails.dierWerknummer
+                    vAnswer.pAnimalTagCountry = mGetCode(Of ECountry)(vResult.dierDetails.dierLandcode)
+                    vAnswer.pAnimalTagNumber = vResult.dierDetails.dierLevensnummer
+                    vAnswer.pAnimalTagWorkNumber = vResult.dierDetails.dierWerknummer
 
-                    iAwnser.pAnimalBirthDate = mConvertDateTime(iResult.dierDetails.geboorteDatum)
-                    iAwnser.pAnimalImportDate = mConvertDateTime(iResult.dierDetails.importDatum)
+                    vAnswer.pAnimalBirthDate = mConvertDateTime(vResult.dierDetails.geboorteDatum)
+                    vAnswer.pAnimalImportDate = mConvertDateTime(vResult.dierDetails.importDatum)
 
-                    iAwnser.pAnimalHairColor = mGetCode(Of EHairColor)(iResult.dierDetails.dierHaarkleur)
-                    iAwnser.pAnimalGender = mGetCode(Of EGender)(iResult.dierDetails.dierGeslacht)
+                    vAnswer.pAnimalHairColor = mGetCode(Of EHairColor)(vResult.dierDetails.dierHaarkleur)
+                    vAnswer.pAnimalGender = mGetCode(Of EGender)(vResult.dierDetails.dierGeslacht)
 
-                    iAwnser.pAnimalOriginalIdentification = iResult.dierDetails.dierOorspronkelijkeIdentificatie
-                    iAwnser.pAnimalOriginCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierHerkomstLandcode)
-                    iAwnser.pAnimalCountryOfOrigin = mGetCode(Of ECountry)(iResult.dierDetails.dierOorsprongLandcode)
+                    vAnswer.pAnimalOriginalIdentification = vResult.dierDetails.dierOorspronkelijkeIdentificatie
+                    vAnswer.pAnimalOriginCountry = mGetCode(Of ECountry)(vResult.dierDetails.dierHerkomstLandcode)
+                    vAnswer.pAnimalCountryOfOrigin = mGetCode(Of ECountry)(vResult.dierDetails.dierOorsprongLandcode)
 
-                    iAwnser.pAnimalPremiumStatus = mGetCode(Of EPremiumApp)(iResult.dierDetails.dierPremiestatus)
+                    vAnswer.pAnimalPremiumStatus = mGetCode(Of EPremiumApp)(vResult.dierDetails.dierPremiestatus)
 
-                    iAwnser.pAnimalEndDate = mConvertDateTime(iResult.dierDetails.dierEinddatum)
-                    iAwnser.pAnimalEndReason = mGetCode(Of EDeadReason)(iResult.dierDetails.dierRedenEinde)
+                    vAnswer.pAnimalEndDate = mConvertDateTime(vResult.dierDetails.dierEinddatum)
+                    vAnswer.pAnimalEndReason = mGetCode(Of EDeadReason)(vResult.dierDetails.dierRedenEinde)
 
-                    iAwnser.pMotherTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.moederLandcode)
-                    iAwnser.pMotherTagNumber = iResult.dierDetails.moederLevensnummer
-                    iAwnser.pMotherTagWorkNumber = iResult.dierDetails.moederWerknummer
+                    vAnswer.pMotherTagCountry = mGetCode(Of ECountry)(vResult.dierDetails.moederLandcode)
+                    vAnswer.pMotherTagNumber = vResult.dierDetails.moederLevensnummer
+                    vAnswer.pMotherTagWorkNumber = vResult.dierDetails.moederWerknummer
 
-                    iAwnser.pMotherBirthDate = mConvertDateTime(iResult.dierDetails.moederGeboorteDatum)
-                    iAwnser.pMotherGender = mGetCode(Of EGender)(iResult.dierDetails.moederGeslacht)
-                    iAwnser.pMotherHairColor = mGetCode(Of EHairColor)(iResult.dierDetails.moederHaarkleur)
+                    vAnswer.pMotherBirthDate = mConvertDateTime(vResult.dierDetails.moederGeboorteDatum)
+                    vAnswer.pMotherGender = mGetCode(Of EGender)(vResult.dierDetails.moederGeslacht)
+                    vAnswer.pMotherHairColor = mGetCode(Of EHairColor)(vResult.dierDetails.moederHaarkleur)
 
-                    iAwnser.pTemporaryTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierTijdelijkLandcode)
-                    iAwnser.pTemporaryTagNumber = iResult.dierDetails.dierTijdelijkLevensnummer
-                    iAwnser.pTemporaryTagWorkNumber = iResult.dierDetails.dierTijdelijkWerknummer
+                    vAnswer.pTemporaryTagCountry = mGetCode(Of ECountry)(vResult.dierDetails.dierTijdelijkLandcode)
+                    vAnswer.pTemporaryTagNumber = vResult.dierDetails.dierTijdelijkLevensnummer
+                    vAnswer.pTemporaryTagWorkNumber = vResult.dierDetails.dierTijdelijkWerknummer
 
-                    iAwnser.pReplacementTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierVervangenLandcode)
-                    iAwnser.pReplacementTagNumber = iResult.dierDetails.dierVervangenLevensnummer
-                    iAwnser.pReplacementTagWorkNumber = iResult.dierDetails.dierVervangenWerknummer
+                    vAnswer.pReplacementTagCountry = mGetCode(Of ECountry)(vResult.dierDetails.dierVervangenLandcode)
+                    vAnswer.pReplacementTagNumber = vResult.dierDetails.dierVervangenLevensnummer
+                    vAnswer.pReplacementTagWorkNumber = vResult.dierDetails.dierVervangenWerknummer
 
-                    iAwnser.pAliasTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierAliasLandcode)
-                    iAwnser.pAliasTagNumber = iResult.dierDetails.dierAliasLevensnummer
-                    iAwnser.pAliasTagWorkNumber = iResult.dierDetails.dierAliasWerknummer
+                    vAnswer.pAliasTagCountry = mGetCode(Of ECountry)(vResult.dierDetails.dierAliasLandcode)
+                    vAnswer.pAliasTagNumber = vResult.dierDetails.dierAliasLevensnummer
+                    vAnswer.pAliasTagWorkNumber = vResult.dierDetails.dierAliasWerknummer
 
                     ' The last-mutation date goes to only one field: the birth mutation date when
                     ' there is no import date, otherwise the import mutation date.
-                    If iResult.dierDetails.importDatum Is Nothing Then
-                        iAwnser.pLastAnimalBirthMutationDate = mConvertDateTime(iResult.dierDetails.datumLaatsteMutatieDierkenmerken)
+                    If vResult.dierDetails.importDatum Is Nothing Then
+                        vAnswer.pLastAnimalBirthMutationDate = mConvertDateTime(vResult.dierDetails.datumLaatsteMutatieDierkenmerken)
                     Else
-                        iAwnser.pLastAnimalImportMutationDate = mConvertDateTime(iResult.dierDetails.datumLaatsteMutatieDierkenmerken)
+                        vAnswer.pLastAnimalImportMutationDate = mConvertDateTime(vResult.dierDetails.datumLaatsteMutatieDierkenmerken)
                     End If
 
 
                     ' An empty list is stored when there are no whereabouts, because
                     ' mExtraExportDignitiesBright enumerates pAnimalWhereAbouts without a null
                     ' check. Flags and offspring stay Nothing when absent.
-                    If Not iResult.dierDetailsVerblijfplaatsen Is Nothing AndAlso iResult.dierDetailsVerblijfplaatsen.Count > 0 Then
-                        iAwnser.pAnimalWhereAbouts = mGetAnimalWhereAbouts(iResult.dierDetailsVerblijfplaatsen)
+                    If Not vResult.dierDetailsVerblijfplaatsen Is Nothing AndAlso vResult.dierDetailsVerblijfplaatsen.Count > 0 Then
+                        vAnswer.pAnimalWhereAbouts = mGetAnimalWhereAbouts(vResult.dierDetailsVerblijfplaatsen)
                     Else
-                        iAwnser.pAnimalWhereAbouts = New List(Of AnimalWhereAbout)
+                        vAnswer.pAnimalWhereAbouts = New List(Of AnimalWhereAbout)
                     End If
 
-                    If Not iResult.dierVlaggen Is Nothing AndAlso iResult.dierVlaggen.Count > 0 Then
-                        iAwnser.pAnimalFlags = mGetAnimalFlags(iResult.dierVlaggen)
+                    If Not vResult.dierVlaggen Is Nothing AndAlso vResult.dierVlaggen.Count > 0 Then
+                        vAnswer.pAnimalFlags = mGetAnimalFlags(vResult.dierVlaggen)
                     End If
 
-                    If Not iResult.dierNakomelingen Is Nothing AndAlso iResult.dierNakomelingen.Count > 0 Then
-                        iAwnser.pOffsprings = mGetOffspings(iResult.dierNakomelingen)
+                    If Not vResult.dierNakomelingen Is Nothing AndAlso vResult.dierNakomelingen.Count > 0 Then
+                        vAnswer.pOffsprings = mGetOffspings(vResult.dierNakomelingen)
                     End If
 
-                    If Not iResult.opmerkingenExportwaardigheid Is Nothing AndAlso iResult.opmerkingenExportwaardigheid.Count > 0 Then 'PR2284
-                        iAwnser.pRemarksExportDignity = mGetRemarksExportDignity(iResult.opmerkingenExportwaardigheid)
+                    If Not vResult.opmerkingenExportwaardigheid Is Nothing AndAlso vResult.opmerkingenExportwaardigheid.Count > 0 Then 'PR2284
+                        vAnswer.pRemarksExportDignity = mGetRemarksExportDignity(vResult.opmerkingenExportwaardigheid)
                     End If
 
                     '20210407 - Fix om de standaard AP waardigheid methodes van MinLNV te omzeilen om het gewenste resultaat te krijgen t.b.v. PR2348
-                    If iAwnser.pRemarksExportDignity Is Nothing Then
+                    If vAnswer.pRemarksExportDignity Is Nothing Then
                         ' Ensures the remark list exists so the extra remarks can be appended even
                         ' when the service sent none.
-                        iAwnser.pRemarksExportDignity = New List(Of RemarkExportDignity)
+                        vAnswer.pRemarksExportDignity = New List(Of RemarkExportDignity)
                     End If
                     ' This must run after the whereabouts, end reason and remark list are filled
                     ' in, since it reads the first two and appends to the third.
-                    mExtraExportDignitiesBright(iAwnser)
+                    mExtraExportDignitiesBright(vAnswer)
                     '20210407 - Einde aanpassing PR2348
 
-                    iAwnser.pState = mGetCode(Of EResponseState)(EResponseState.OK)
+                    vAnswer.pState = mGetCode(Of EResponseState)(EResponseState.OK)
                 End If
 
             Catch ex As NotFoundException 'Verwijzing voor het tijdelijk oplossen van PR2248
                 ' A number that cannot be parsed is not logged. It counts as FAILED, so it is also
                 ' subject to the retry below.
-                iAwnser.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
-                iAwnser.pException = ex
+                vAnswer.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
+                vAnswer.pException = ex
             Catch ex As Exception
                 ' Every other exception, including date parsing errors, is logged and reported as
                 ' CONNECTION_ERROR.
                 mLog(ex)
 
-                iAwnser.pState = mGetCode(Of EResponseState)(EResponseState.CONNECTION_ERROR)
-                iAwnser.pException = ex
+                vAnswer.pState = mGetCode(Of EResponseState)(EResponseState.CONNECTION_ERROR)
+                vAnswer.pException = ex
             End Try
 
             'FixPR3290
             'Raadplegen levert periodiek foutmelding. Na een aantal keer proberen lukt het vervolgens.
             'Deze fout is al enige tijd bekend, maar nog niet gefixt. Zou mooi zijn als we dit zelf even opvangen.
-            If iAwnser.pState.pEnum.Value = EResponseState.FAILED AndAlso
+            If vAnswer.pState.pEnum.Value = EResponseState.FAILED AndAlso
                 iMaxTries > 0 AndAlso
                 _triesRaadplegen < iMaxTries Then
 
@@ -241,18 +241,18 @@ Namespace NServices.NMinLnv
                 ' FAILED, the counter goes 1, 2, 3, so there are 4 calls in all, and the innermost
                 ' call returns the last FAILED answer.
                 _triesRaadplegen += 1
-                iAwnser = mRaadplegenDierDetails(iAnimalGroup, iAnimalCountry, iDierLevensnumer, iWhereAboutsYN, iExportDignity, iFlags, iOffspings, iMaxTries)
+                vAnswer = mRaadplegenDierDetails(iAnimalGroup, iAnimalCountry, iDierLevensnumer, iWhereAboutsYN, iExportDignity, iFlags, iOffspings, iMaxTries)
             End If
             ' The counter returns to 0 once an attempt does not end FAILED, or once it has reached
             ' iMaxTries, so the next lookup starts fresh. With iMaxTries = 0 it stays at 0.
-            If iAwnser.pState.pEnum.Value <> EResponseState.FAILED OrElse
+            If vAnswer.pState.pEnum.Value <> EResponseState.FAILED OrElse
                _triesRaadplegen = iMaxTries Then
                 _triesRaadplegen = 0
             End If
 
 
 
-            Return iAwnser
+            Return vAnswer
         End Function
 
         Public Overrides Function mIsAvailable() As Boolean
