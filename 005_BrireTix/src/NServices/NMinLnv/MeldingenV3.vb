@@ -1,7 +1,7 @@
-Imports ServiceModel = BrireTix.NServices.NMinLnv.NServices
+Imports Clients = BrireTix.NServices.NMinLnv.NServices
 Imports Interfaces = BrireTix.NServices.NMinLnv.NInterfaces
 Imports Models = BrireTix.NServices.NMinLnv.NModels
-Imports ReferenceService = BrireTix.NServices.NCommon
+Imports Common = BrireTix.NServices.NCommon
 
 Namespace NServices.NMinLnv
 
@@ -13,7 +13,7 @@ Namespace NServices.NMinLnv
     ''' and the exception attached.
     ''' </summary>
     Public Class MeldingenV3
-        Inherits ReferenceService.ServiceReference(Of ServiceModel.MeldingenV3)
+        Inherits Common.ServiceReference(Of Clients.MeldingenV3)
         Implements Interfaces.IMeldingen
 
 #Region " Attributes "
@@ -896,7 +896,7 @@ Namespace NServices.NMinLnv
         ''' The token is set on every connection fetch, so the latest mSetToken value goes out with
         ''' each request.
         ''' </summary>
-        Protected Overrides Function mGetConnection() As ServiceModel.MeldingenV3
+        Protected Overrides Function mGetConnection() As Clients.MeldingenV3
 
             ' Establish connection
             Dim service = MyBase.mGetConnection()
@@ -996,12 +996,12 @@ Namespace NServices.NMinLnv
                                                                       Return True
                                                                   End If
                                                               End Function)
-                Dim pWaP As Models.AnimalWhereAbout = Nothing
+                Dim vWhereAbout As Models.AnimalWhereAbout = Nothing
                 If iNextRecord.Any Then
-                    pWaP = iNextRecord.Skip(1).FirstOrDefault
+                    vWhereAbout = iNextRecord.Skip(1).FirstOrDefault
                 End If
-                If pWaP IsNot Nothing Then
-                    arrivalRelationNumber = pWaP.pReportingUnit
+                If vWhereAbout IsNot Nothing Then
+                    arrivalRelationNumber = vWhereAbout.pReportingUnit
                 End If
             End If
             Return arrivalRelationNumber
@@ -1028,12 +1028,12 @@ Namespace NServices.NMinLnv
 
                                                                           End If
                                                                       End Function)
-                Dim pWaP As Models.AnimalWhereAbout = Nothing
+                Dim vWhereAbout As Models.AnimalWhereAbout = Nothing
                 If iNextRecord.Any Then
-                    pWaP = iNextRecord.Skip(1).FirstOrDefault
+                    vWhereAbout = iNextRecord.Skip(1).FirstOrDefault
                 End If
-                If pWaP IsNot Nothing Then
-                    removalRelationNumber = pWaP.pReportingUnit
+                If vWhereAbout IsNot Nothing Then
+                    removalRelationNumber = vWhereAbout.pReportingUnit
                 End If
             End If
             Return removalRelationNumber
