@@ -34,8 +34,8 @@ Namespace NHelpers
     Private Sub mExecute()
       Try
         _result = _method(_paramaters)
-      Catch pException As Exception
-        _exception = pException
+      Catch vException As Exception
+        _exception = vException
       End Try
       _monitor.mRelease(Me)
     End Sub
