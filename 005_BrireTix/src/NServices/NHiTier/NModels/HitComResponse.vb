@@ -82,7 +82,7 @@ Public Class HitComResponse
 
 #End Region
 
-#Region "Properties2"
+#Region "Filtered rows"
 
     ''' <summary>
     ''' Filtering runs lazily on enumeration. Only code-0 lines match, and the message comparison
