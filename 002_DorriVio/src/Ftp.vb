@@ -398,14 +398,14 @@ Public Class Ftp
                 End Using
             End If
 
-            Using vResponse1 As FtpWebResponse = vRequest.GetResponse()
+            Using vFtpResponse As FtpWebResponse = vRequest.GetResponse()
                 ' A 200 CommandOK reply is treated as a failure, so it lands in the catch below
                 ' and can start the passive retry.
-                If vResponse1.StatusCode = FtpStatusCode.CommandOK Then
-                    Throw New Exception("FTP status is " & vResponse1.StatusCode.ToString & ".")
+                If vFtpResponse.StatusCode = FtpStatusCode.CommandOK Then
+                    Throw New Exception("FTP status is " & vFtpResponse.StatusCode.ToString & ".")
                 End If
 
-                Using vResponseStream As Stream = vResponse1.GetResponseStream
+                Using vResponseStream As Stream = vFtpResponse.GetResponseStream
                     If iMethod = EMethod.DOWNLOAD Then RaiseEvent eDownloadStateChange(0, 0, vUrl, False)
 
                     Dim vDownloadState As cTickState
