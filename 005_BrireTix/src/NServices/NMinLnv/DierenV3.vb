@@ -197,11 +197,11 @@ Namespace NServices.NMinLnv
                         vAnswer.pOffsprings = mGetOffspings(vResult.dierNakomelingen)
                     End If
 
-                    If Not vResult.opmerkingenExportwaardigheid Is Nothing AndAlso vResult.opmerkingenExportwaardigheid.Count > 0 Then 'PR2284
+                    If Not vResult.opmerkingenExportwaardigheid Is Nothing AndAlso vResult.opmerkingenExportwaardigheid.Count > 0 Then
                         vAnswer.pRemarksExportDignity = mGetRemarksExportDignity(vResult.opmerkingenExportwaardigheid)
                     End If
 
-                    '20210407 - Fix om de standaard AP waardigheid methodes van MinLNV te omzeilen om het gewenste resultaat te krijgen t.b.v. PR2348
+                    'Fix om de standaard AP waardigheid methodes van MinLNV te omzeilen om het gewenste resultaat te krijgen
                     If vAnswer.pRemarksExportDignity Is Nothing Then
                         ' Ensures the remark list exists so the extra remarks can be appended even
                         ' when the service sent none.
@@ -210,12 +210,11 @@ Namespace NServices.NMinLnv
                     ' This must run after the whereabouts, end reason and remark list are filled
                     ' in, since it reads the first two and appends to the third.
                     mExtraExportDignitiesBright(vAnswer)
-                    '20210407 - Einde aanpassing PR2348
 
                     vAnswer.pState = mGetCode(Of EResponseState)(EResponseState.OK)
                 End If
 
-            Catch ex As NotFoundException 'Verwijzing voor het tijdelijk oplossen van PR2248
+            Catch ex As NotFoundException
                 ' A number that cannot be parsed is not logged. It counts as FAILED, so it is also
                 ' subject to the retry below.
                 vAnswer.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
@@ -229,7 +228,6 @@ Namespace NServices.NMinLnv
                 vAnswer.pException = ex
             End Try
 
-            'FixPR3290
             'Raadplegen levert periodiek foutmelding. Na een aantal keer proberen lukt het vervolgens.
             'Deze fout is al enige tijd bekend, maar nog niet gefixt. Zou mooi zijn als we dit zelf even opvangen.
             If vAnswer.pState.pEnum.Value = EResponseState.FAILED AndAlso
@@ -400,7 +398,6 @@ Namespace NServices.NMinLnv
         End Function
 
         Private Sub mExtraExportDignitiesBright(iAnimalDetails As AnimalDetails)
-            'Aangepast na tickets PR2260 & PR2348
             Dim iIsValid As Boolean = True
             Dim iFoundBusiness As Boolean = False
             Dim iFoundParticipationBusiness As Boolean = False
