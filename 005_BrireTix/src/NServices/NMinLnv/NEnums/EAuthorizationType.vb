@@ -1,6 +1,6 @@
 Namespace NServices.NMinLnv.NEnums
     ''' <summary>
-    ''' Authorisation type (IRD_TYPE_MTG): MLD report notifications, RDP consult; the codes of the stand-in's code file.
+    ''' Authorisation type (IRD_TYPE_MTG): MLD report notifications, RDP consult.
     ''' </summary>
     Public Enum EAuthorizationType
         MLD
