@@ -53,7 +53,7 @@ Namespace NServices.NMinLnv
         ''' Raadplegen dier details
         ''' </summary>
         Public Overridable Function mRaadplegenDierDetails(iAnimalGroup As NEnums.EAnimalGroup, iAnimalCountry As ECountry, iDierLevensnumer As String, Optional iWhereAboutsYN As Boolean = True, Optional iExportDignity As Boolean = True, Optional iFlags As Boolean = True, Optional iOffspings As Boolean = False, Optional iMaxTries As Integer = 0) As AnimalDetails
-            Dim vAnswer = New AnimalDetails
+            Dim iAnswer = New AnimalDetails
 
             ' The animal group is handed to the reference loader before any mGetCode lookup in
             ' this call.
@@ -62,17 +62,17 @@ Namespace NServices.NMinLnv
             End If
 
             Try
-                Dim vRequest = New ref.nl.minlnv.dieren.v3.dierDetailsRequestType
+                Dim iAnimalRequest = New ref.nl.minlnv.dieren.v3.dierDetailsRequestType
                 ' The request ID is the current time formatted with the current culture.
-                vRequest.requestID = DateTime.Now.ToString
-                vRequest.selDierSoort = iAnimalGroup
-                vRequest.selDierLandcode = NHelpers.Enum.mGetName(iAnimalCountry)
-                vRequest.selDierLevensnummer = iDierLevensnumer
-                vRequest.indVerblijfplaatsen = If(iWhereAboutsYN, "J", "N")
-                vRequest.indVlaggen = If(iFlags, "J", "N")
-                vRequest.indNakomelingen = If(iOffspings, "J", "N")
+                iAnimalRequest.requestID = DateTime.Now.ToString
+                iAnimalRequest.selDierSoort = iAnimalGroup
+                iAnimalRequest.selDierLandcode = NHelpers.Enum.mGetName(iAnimalCountry)
+                iAnimalRequest.selDierLevensnummer = iDierLevensnumer
+                iAnimalRequest.indVerblijfplaatsen = If(iWhereAboutsYN, "J", "N")
+                iAnimalRequest.indVlaggen = If(iFlags, "J", "N")
+                iAnimalRequest.indNakomelingen = If(iOffspings, "J", "N")
                 ' Export dignity is requested as "EXP" or "AAN", unlike the "J"/"N" flags above.
-                vRequest.indExportwaardigheid = If(iExportDignity, "EXP", "AAN")
+                iAnimalRequest.indExportwaardigheid = If(iExportDignity, "EXP", "AAN")
 
                 'TmpCode om invalide responses vanuit Livenummer te detecteren
                 Try
@@ -81,7 +81,7 @@ Namespace NServices.NMinLnv
                     ' input raises NotFoundException, which ends as FAILED without calling the
                     ' service. The parsed value is unused, and the original string is what gets
                     ' sent.
-                    iTmpLivenummer = Long.Parse(vRequest.selDierLevensnummer)
+                    iTmpLivenummer = Long.Parse(iAnimalRequest.selDierLevensnummer)
                 Catch ex As Exception
                     Throw New NotFoundException("Ongeldige dier, niet gevonden")
                 End Try
@@ -89,148 +89,148 @@ Namespace NServices.NMinLnv
                 ' Holder and reporting unit are sent only when both are set. With one of them
                 ' missing, neither is sent.
                 If Not String.IsNullOrEmpty(_relationNumber) AndAlso Not String.IsNullOrEmpty(_ubnNumber) Then
-                    vRequest.selRelatienummerHouder = _relationNumber
-                    vRequest.selMeldingeenheid = _ubnNumber
+                    iAnimalRequest.selRelatienummerHouder = _relationNumber
+                    iAnimalRequest.selMeldingeenheid = _ubnNumber
                 End If
 
 
-                Dim vResult As ref.nl.minlnv.dieren.v3.dierDetailsResponseType = mGetConnection.raadplegenDierDetails(vRequest)
+                Dim iResult As ref.nl.minlnv.dieren.v3.dierDetailsResponseType = mGetConnection.raadplegenDierDetails(iAnimalRequest)
 
-                vAnswer = New AnimalDetails
+                iAnswer = New AnimalDetails
 
-                vAnswer.pSelRelationNumberHolder = vResult.selRelatienummerHouder
-                vAnswer.pSelReportingUnit = vResult.selMeldingeenheid
-                vAnswer.pSelAnimalCountryCode = mGetCode(Of ECountry)(vResult.selDierLandcode)
-                vAnswer.pSelAnimalTagNumber = vResult.selDierLevensnummer
-                vAnswer.pSelAnimalTagWorkNumber = vResult.selDierWerknummer
-                vAnswer.pSelAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(vResult.selDierSoort)
+                iAnswer.pSelRelationNumberHolder = iResult.selRelatienummerHouder
+                iAnswer.pSelReportingUnit = iResult.selMeldingeenheid
+                iAnswer.pSelAnimalCountryCode = mGetCode(Of ECountry)(iResult.selDierLandcode)
+                iAnswer.pSelAnimalTagNumber = iResult.selDierLevensnummer
+                iAnswer.pSelAnimalTagWorkNumber = iResult.selDierWerknummer
+                iAnswer.pSelAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(iResult.selDierSoort)
 
-                vAnswer.pIndFlags = mGetCode(Of EYesNo)(vResult.indVlaggen)
-                vAnswer.pIndAnimalWereAbouts = mGetCode(Of EYesNo)(vResult.indVerblijfplaatsen)
-                vAnswer.pIndOffSpring = mGetCode(Of EYesNo)(vResult.indNakomelingen)
-                vAnswer.pIndExportDignity = mGetCode(Of EExportDignity)(vResult.indExportwaardigheid)
+                iAnswer.pIndFlags = mGetCode(Of EYesNo)(iResult.indVlaggen)
+                iAnswer.pIndAnimalWereAbouts = mGetCode(Of EYesNo)(iResult.indVerblijfplaatsen)
+                iAnswer.pIndOffSpring = mGetCode(Of EYesNo)(iResult.indNakomelingen)
+                iAnswer.pIndExportDignity = mGetCode(Of EExportDignity)(iResult.indExportwaardigheid)
 
-                vAnswer.pProcessingResult = mGetProcessingResult(vResult.verwerkingsresultaat)
+                iAnswer.pProcessingResult = mGetProcessingResult(iResult.verwerkingsresultaat)
                 ' A reply without success, or without dierDetails, that carries error code
                 ' IRD-00192 becomes FAILED. That is the only service reply the retry below will
                 ' repeat.
-                If (vAnswer.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.Yes OrElse vResult.dierDetails Is Nothing) AndAlso
-                   (vAnswer.pProcessingResult.pErrorCode = "IRD-00192") Then
-                    vAnswer.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
+                If (iAnswer.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.Yes OrElse iResult.dierDetails Is Nothing) AndAlso
+                   (iAnswer.pProcessingResult.pErrorCode = "IRD-00192") Then
+                    iAnswer.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
                 End If
                 ' Any other unsuccessful reply is marked CONNECTION_ERROR and logged with its code
                 ' and message. It is not retried.
-                If (vAnswer.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.Yes OrElse vResult.dierDetails Is Nothing) AndAlso
-             (vAnswer.pProcessingResult.pErrorCode <> "IRD-00192") Then
-                    vAnswer.pState = mGetCode(Of EResponseState)(EResponseState.CONNECTION_ERROR)
-                    Log.mWrite(BRIGHT_Framework_Lib_Log.NEnums.EState.Error, vAnswer.pProcessingResult.pErrorCode & ": " & vAnswer.pProcessingResult.pErrorMessage)
+                If (iAnswer.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.Yes OrElse iResult.dierDetails Is Nothing) AndAlso
+             (iAnswer.pProcessingResult.pErrorCode <> "IRD-00192") Then
+                    iAnswer.pState = mGetCode(Of EResponseState)(EResponseState.CONNECTION_ERROR)
+                    Log.mWrite(BRIGHT_Framework_Lib_Log.NEnums.EState.Error, iAnswer.pProcessingResult.pErrorCode & ": " & iAnswer.pProcessingResult.pErrorMessage)
                 End If
 
                 ' When dierDetails is present, the state is set to OK at the end of this block.
                 ' That overrides FAILED or CONNECTION_ERROR set just above.
-                If Not vResult.dierDetails Is Nothing Then
-                    vAnswer.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(vResult.dierDetails.dierSoort)
-                    vAnswer.pAnimalCategory = mGetCode(Of NEnums.EAnimalCategory)(vResult.dierDetails.dierCategorie)
+                If Not iResult.dierDetails Is Nothing Then
+                    iAnswer.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(iResult.dierDetails.dierSoort)
+                    iAnswer.pAnimalCategory = mGetCode(Of NEnums.EAnimalCategory)(iResult.dierDetails.dierCategorie)
 
-                    vAnswer.pAnimalTagCountry = mGetCode(Of ECountry)(vResult.dierDetails.dierLandcode)
-                    vAnswer.pAnimalTagNumber = vResult.dierDetails.dierLevensnummer
-                    vAnswer.pAnimalTagWorkNumber = vResult.dierDetails.dierWerknummer
+                    iAnswer.pAnimalTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierLandcode)
+                    iAnswer.pAnimalTagNumber = iResult.dierDetails.dierLevensnummer
+                    iAnswer.pAnimalTagWorkNumber = iResult.dierDetails.dierWerknummer
 
-                    vAnswer.pAnimalBirthDate = mConvertDateTime(vResult.dierDetails.geboorteDatum)
-                    vAnswer.pAnimalImportDate = mConvertDateTime(vResult.dierDetails.importDatum)
+                    iAnswer.pAnimalBirthDate = mConvertDateTime(iResult.dierDetails.geboorteDatum)
+                    iAnswer.pAnimalImportDate = mConvertDateTime(iResult.dierDetails.importDatum)
 
-                    vAnswer.pAnimalHairColor = mGetCode(Of EHairColor)(vResult.dierDetails.dierHaarkleur)
-                    vAnswer.pAnimalGender = mGetCode(Of EGender)(vResult.dierDetails.dierGeslacht)
+                    iAnswer.pAnimalHairColor = mGetCode(Of EHairColor)(iResult.dierDetails.dierHaarkleur)
+                    iAnswer.pAnimalGender = mGetCode(Of EGender)(iResult.dierDetails.dierGeslacht)
 
-                    vAnswer.pAnimalOriginalIdentification = vResult.dierDetails.dierOorspronkelijkeIdentificatie
-                    vAnswer.pAnimalOriginCountry = mGetCode(Of ECountry)(vResult.dierDetails.dierHerkomstLandcode)
-                    vAnswer.pAnimalCountryOfOrigin = mGetCode(Of ECountry)(vResult.dierDetails.dierOorsprongLandcode)
+                    iAnswer.pAnimalOriginalIdentification = iResult.dierDetails.dierOorspronkelijkeIdentificatie
+                    iAnswer.pAnimalOriginCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierHerkomstLandcode)
+                    iAnswer.pAnimalCountryOfOrigin = mGetCode(Of ECountry)(iResult.dierDetails.dierOorsprongLandcode)
 
-                    vAnswer.pAnimalPremiumStatus = mGetCode(Of EPremiumApp)(vResult.dierDetails.dierPremiestatus)
+                    iAnswer.pAnimalPremiumStatus = mGetCode(Of EPremiumApp)(iResult.dierDetails.dierPremiestatus)
 
-                    vAnswer.pAnimalEndDate = mConvertDateTime(vResult.dierDetails.dierEinddatum)
-                    vAnswer.pAnimalEndReason = mGetCode(Of EDeadReason)(vResult.dierDetails.dierRedenEinde)
+                    iAnswer.pAnimalEndDate = mConvertDateTime(iResult.dierDetails.dierEinddatum)
+                    iAnswer.pAnimalEndReason = mGetCode(Of EDeadReason)(iResult.dierDetails.dierRedenEinde)
 
-                    vAnswer.pMotherTagCountry = mGetCode(Of ECountry)(vResult.dierDetails.moederLandcode)
-                    vAnswer.pMotherTagNumber = vResult.dierDetails.moederLevensnummer
-                    vAnswer.pMotherTagWorkNumber = vResult.dierDetails.moederWerknummer
+                    iAnswer.pMotherTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.moederLandcode)
+                    iAnswer.pMotherTagNumber = iResult.dierDetails.moederLevensnummer
+                    iAnswer.pMotherTagWorkNumber = iResult.dierDetails.moederWerknummer
 
-                    vAnswer.pMotherBirthDate = mConvertDateTime(vResult.dierDetails.moederGeboorteDatum)
-                    vAnswer.pMotherGender = mGetCode(Of EGender)(vResult.dierDetails.moederGeslacht)
-                    vAnswer.pMotherHairColor = mGetCode(Of EHairColor)(vResult.dierDetails.moederHaarkleur)
+                    iAnswer.pMotherBirthDate = mConvertDateTime(iResult.dierDetails.moederGeboorteDatum)
+                    iAnswer.pMotherGender = mGetCode(Of EGender)(iResult.dierDetails.moederGeslacht)
+                    iAnswer.pMotherHairColor = mGetCode(Of EHairColor)(iResult.dierDetails.moederHaarkleur)
 
-                    vAnswer.pTemporaryTagCountry = mGetCode(Of ECountry)(vResult.dierDetails.dierTijdelijkLandcode)
-                    vAnswer.pTemporaryTagNumber = vResult.dierDetails.dierTijdelijkLevensnummer
-                    vAnswer.pTemporaryTagWorkNumber = vResult.dierDetails.dierTijdelijkWerknummer
+                    iAnswer.pTemporaryTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierTijdelijkLandcode)
+                    iAnswer.pTemporaryTagNumber = iResult.dierDetails.dierTijdelijkLevensnummer
+                    iAnswer.pTemporaryTagWorkNumber = iResult.dierDetails.dierTijdelijkWerknummer
 
-                    vAnswer.pReplacementTagCountry = mGetCode(Of ECountry)(vResult.dierDetails.dierVervangenLandcode)
-                    vAnswer.pReplacementTagNumber = vResult.dierDetails.dierVervangenLevensnummer
-                    vAnswer.pReplacementTagWorkNumber = vResult.dierDetails.dierVervangenWerknummer
+                    iAnswer.pReplacementTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierVervangenLandcode)
+                    iAnswer.pReplacementTagNumber = iResult.dierDetails.dierVervangenLevensnummer
+                    iAnswer.pReplacementTagWorkNumber = iResult.dierDetails.dierVervangenWerknummer
 
-                    vAnswer.pAliasTagCountry = mGetCode(Of ECountry)(vResult.dierDetails.dierAliasLandcode)
-                    vAnswer.pAliasTagNumber = vResult.dierDetails.dierAliasLevensnummer
-                    vAnswer.pAliasTagWorkNumber = vResult.dierDetails.dierAliasWerknummer
+                    iAnswer.pAliasTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierAliasLandcode)
+                    iAnswer.pAliasTagNumber = iResult.dierDetails.dierAliasLevensnummer
+                    iAnswer.pAliasTagWorkNumber = iResult.dierDetails.dierAliasWerknummer
 
                     ' The last-mutation date goes to only one field: the birth mutation date when
                     ' there is no import date, otherwise the import mutation date.
-                    If vResult.dierDetails.importDatum Is Nothing Then
-                        vAnswer.pLastAnimalBirthMutationDate = mConvertDateTime(vResult.dierDetails.datumLaatsteMutatieDierkenmerken)
+                    If iResult.dierDetails.importDatum Is Nothing Then
+                        iAnswer.pLastAnimalBirthMutationDate = mConvertDateTime(iResult.dierDetails.datumLaatsteMutatieDierkenmerken)
                     Else
-                        vAnswer.pLastAnimalImportMutationDate = mConvertDateTime(vResult.dierDetails.datumLaatsteMutatieDierkenmerken)
+                        iAnswer.pLastAnimalImportMutationDate = mConvertDateTime(iResult.dierDetails.datumLaatsteMutatieDierkenmerken)
                     End If
 
 
                     ' An empty list is stored when there are no whereabouts, because
                     ' mExtraExportDignitiesBright enumerates pAnimalWhereAbouts without a null
                     ' check. Flags and offspring stay Nothing when absent.
-                    If Not vResult.dierDetailsVerblijfplaatsen Is Nothing AndAlso vResult.dierDetailsVerblijfplaatsen.Count > 0 Then
-                        vAnswer.pAnimalWhereAbouts = mGetAnimalWhereAbouts(vResult.dierDetailsVerblijfplaatsen)
+                    If Not iResult.dierDetailsVerblijfplaatsen Is Nothing AndAlso iResult.dierDetailsVerblijfplaatsen.Count > 0 Then
+                        iAnswer.pAnimalWhereAbouts = mGetAnimalWhereAbouts(iResult.dierDetailsVerblijfplaatsen)
                     Else
-                        vAnswer.pAnimalWhereAbouts = New List(Of AnimalWhereAbout)
+                        iAnswer.pAnimalWhereAbouts = New List(Of AnimalWhereAbout)
                     End If
 
-                    If Not vResult.dierVlaggen Is Nothing AndAlso vResult.dierVlaggen.Count > 0 Then
-                        vAnswer.pAnimalFlags = mGetAnimalFlags(vResult.dierVlaggen)
+                    If Not iResult.dierVlaggen Is Nothing AndAlso iResult.dierVlaggen.Count > 0 Then
+                        iAnswer.pAnimalFlags = mGetAnimalFlags(iResult.dierVlaggen)
                     End If
 
-                    If Not vResult.dierNakomelingen Is Nothing AndAlso vResult.dierNakomelingen.Count > 0 Then
-                        vAnswer.pOffsprings = mGetOffspings(vResult.dierNakomelingen)
+                    If Not iResult.dierNakomelingen Is Nothing AndAlso iResult.dierNakomelingen.Count > 0 Then
+                        iAnswer.pOffsprings = mGetOffspings(iResult.dierNakomelingen)
                     End If
 
-                    If Not vResult.opmerkingenExportwaardigheid Is Nothing AndAlso vResult.opmerkingenExportwaardigheid.Count > 0 Then
-                        vAnswer.pRemarksExportDignity = mGetRemarksExportDignity(vResult.opmerkingenExportwaardigheid)
+                    If Not iResult.opmerkingenExportwaardigheid Is Nothing AndAlso iResult.opmerkingenExportwaardigheid.Count > 0 Then
+                        iAnswer.pRemarksExportDignity = mGetRemarksExportDignity(iResult.opmerkingenExportwaardigheid)
                     End If
 
                     'Fix om de standaard AP waardigheid methodes van MinLNV te omzeilen om het gewenste resultaat te krijgen
-                    If vAnswer.pRemarksExportDignity Is Nothing Then
+                    If iAnswer.pRemarksExportDignity Is Nothing Then
                         ' Ensures the remark list exists so the extra remarks can be appended even
                         ' when the service sent none.
-                        vAnswer.pRemarksExportDignity = New List(Of RemarkExportDignity)
+                        iAnswer.pRemarksExportDignity = New List(Of RemarkExportDignity)
                     End If
                     ' This must run after the whereabouts, end reason and remark list are filled
                     ' in, since it reads the first two and appends to the third.
-                    mExtraExportDignitiesBright(vAnswer)
+                    mExtraExportDignitiesBright(iAnswer)
 
-                    vAnswer.pState = mGetCode(Of EResponseState)(EResponseState.OK)
+                    iAnswer.pState = mGetCode(Of EResponseState)(EResponseState.OK)
                 End If
 
             Catch ex As NotFoundException
                 ' A number that cannot be parsed is not logged. It counts as FAILED, so it is also
                 ' subject to the retry below.
-                vAnswer.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
-                vAnswer.pException = ex
+                iAnswer.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
+                iAnswer.pException = ex
             Catch ex As Exception
                 ' Every other exception, including date parsing errors, is logged and reported as
                 ' CONNECTION_ERROR.
                 mLog(ex)
 
-                vAnswer.pState = mGetCode(Of EResponseState)(EResponseState.CONNECTION_ERROR)
-                vAnswer.pException = ex
+                iAnswer.pState = mGetCode(Of EResponseState)(EResponseState.CONNECTION_ERROR)
+                iAnswer.pException = ex
             End Try
 
             'Raadplegen levert periodiek foutmelding. Na een aantal keer proberen lukt het vervolgens.
             'Deze fout is al enige tijd bekend, maar nog niet gefixt. Zou mooi zijn als we dit zelf even opvangen.
-            If vAnswer.pState.pEnum.Value = EResponseState.FAILED AndAlso
+            If iAnswer.pState.pEnum.Value = EResponseState.FAILED AndAlso
                 iMaxTries > 0 AndAlso
                 _triesRaadplegen < iMaxTries Then
 
@@ -239,18 +239,18 @@ Namespace NServices.NMinLnv
                 ' FAILED, the counter goes 1, 2, 3, so there are 4 calls in all, and the innermost
                 ' call returns the last FAILED answer.
                 _triesRaadplegen += 1
-                vAnswer = mRaadplegenDierDetails(iAnimalGroup, iAnimalCountry, iDierLevensnumer, iWhereAboutsYN, iExportDignity, iFlags, iOffspings, iMaxTries)
+                iAnswer = mRaadplegenDierDetails(iAnimalGroup, iAnimalCountry, iDierLevensnumer, iWhereAboutsYN, iExportDignity, iFlags, iOffspings, iMaxTries)
             End If
             ' The counter returns to 0 once an attempt does not end FAILED, or once it has reached
             ' iMaxTries, so the next lookup starts fresh. With iMaxTries = 0 it stays at 0.
-            If vAnswer.pState.pEnum.Value <> EResponseState.FAILED OrElse
+            If iAnswer.pState.pEnum.Value <> EResponseState.FAILED OrElse
                _triesRaadplegen = iMaxTries Then
                 _triesRaadplegen = 0
             End If
 
 
 
-            Return vAnswer
+            Return iAnswer
         End Function
 
         Public Overrides Function mIsAvailable() As Boolean
