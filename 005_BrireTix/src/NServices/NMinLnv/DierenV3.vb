@@ -53,7 +53,7 @@ Namespace NServices.NMinLnv
         ''' Raadplegen dier details
         ''' </summary>
         Public Overridable Function mRaadplegenDierDetails(iAnimalGroup As NEnums.EAnimalGroup, iAnimalCountry As ECountry, iDierLevensnumer As String, Optional iWhereAboutsYN As Boolean = True, Optional iExportDignity As Boolean = True, Optional iFlags As Boolean = True, Optional iOffspings As Boolean = False, Optional iMaxTries As Integer = 0) As AnimalDetails
-            Dim iAwnser = New AnimalDetails
+            Dim iAnswer = New AnimalDetails
 
             ' The animal group is handed to the reference loader before any mGetCode lookup in
             ' this call.
@@ -96,87 +96,87 @@ Namespace NServices.NMinLnv
 
                 Dim iResult As ref.nl.minlnv.dieren.v3.dierDetailsResponseType = mGetConnection.raadplegenDierDetails(iAnimalRequest)
 
-                iAwnser = New AnimalDetails
+                iAnswer = New AnimalDetails
 
-                iAwnser.pSelRelationNumberHolder = iResult.selRelatienummerHouder
-                iAwnser.pSelReportingUnit = iResult.selMeldingeenheid
-                iAwnser.pSelAnimalCountryCode = mGetCode(Of ECountry)(iResult.selDierLandcode)
-                iAwnser.pSelAnimalTagNumber = iResult.selDierLevensnummer
-                iAwnser.pSelAnimalTagWorkNumber = iResult.selDierWerknummer
-                iAwnser.pSelAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(iResult.selDierSoort)
+                iAnswer.pSelRelationNumberHolder = iResult.selRelatienummerHouder
+                iAnswer.pSelReportingUnit = iResult.selMeldingeenheid
+                iAnswer.pSelAnimalCountryCode = mGetCode(Of ECountry)(iResult.selDierLandcode)
+                iAnswer.pSelAnimalTagNumber = iResult.selDierLevensnummer
+                iAnswer.pSelAnimalTagWorkNumber = iResult.selDierWerknummer
+                iAnswer.pSelAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(iResult.selDierSoort)
 
-                iAwnser.pIndFlags = mGetCode(Of EYesNo)(iResult.indVlaggen)
-                iAwnser.pIndAnimalWereAbouts = mGetCode(Of EYesNo)(iResult.indVerblijfplaatsen)
-                iAwnser.pIndOffSpring = mGetCode(Of EYesNo)(iResult.indNakomelingen)
-                iAwnser.pIndExportDignity = mGetCode(Of EExportDignity)(iResult.indExportwaardigheid)
+                iAnswer.pIndFlags = mGetCode(Of EYesNo)(iResult.indVlaggen)
+                iAnswer.pIndAnimalWereAbouts = mGetCode(Of EYesNo)(iResult.indVerblijfplaatsen)
+                iAnswer.pIndOffSpring = mGetCode(Of EYesNo)(iResult.indNakomelingen)
+                iAnswer.pIndExportDignity = mGetCode(Of EExportDignity)(iResult.indExportwaardigheid)
 
-                iAwnser.pProcessingResult = mGetProcessingResult(iResult.verwerkingsresultaat)
+                iAnswer.pProcessingResult = mGetProcessingResult(iResult.verwerkingsresultaat)
                 ' A reply without success, or without dierDetails, that carries error code
                 ' IRD-00192 becomes FAILED. That is the only service reply the retry below will
                 ' repeat.
-                If (iAwnser.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.Yes OrElse iResult.dierDetails Is Nothing) AndAlso
-                   (iAwnser.pProcessingResult.pErrorCode = "IRD-00192") Then
-                    iAwnser.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
+                If (iAnswer.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.Yes OrElse iResult.dierDetails Is Nothing) AndAlso
+                   (iAnswer.pProcessingResult.pErrorCode = "IRD-00192") Then
+                    iAnswer.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
                 End If
                 ' Any other unsuccessful reply is marked CONNECTION_ERROR and logged with its code
                 ' and message. It is not retried.
-                If (iAwnser.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.Yes OrElse iResult.dierDetails Is Nothing) AndAlso
-             (iAwnser.pProcessingResult.pErrorCode <> "IRD-00192") Then
-                    iAwnser.pState = mGetCode(Of EResponseState)(EResponseState.CONNECTION_ERROR)
-                    Log.mWrite(BRIGHT_Framework_Lib_Log.NEnums.EState.Error, iAwnser.pProcessingResult.pErrorCode & ": " & iAwnser.pProcessingResult.pErrorMessage)
+                If (iAnswer.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.Yes OrElse iResult.dierDetails Is Nothing) AndAlso
+             (iAnswer.pProcessingResult.pErrorCode <> "IRD-00192") Then
+                    iAnswer.pState = mGetCode(Of EResponseState)(EResponseState.CONNECTION_ERROR)
+                    Log.mWrite(BRIGHT_Framework_Lib_Log.NEnums.EState.Error, iAnswer.pProcessingResult.pErrorCode & ": " & iAnswer.pProcessingResult.pErrorMessage)
                 End If
 
                 ' When dierDetails is present, the state is set to OK at the end of this block.
                 ' That overrides FAILED or CONNECTION_ERROR set just above.
                 If Not iResult.dierDetails Is Nothing Then
-                    iAwnser.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(iResult.dierDetails.dierSoort)
-                    iAwnser.pAnimalCategory = mGetCode(Of NEnums.EAnimalCategory)(iResult.dierDetails.dierCategorie)
+                    iAnswer.pAnimalGroup = mGetCode(Of NEnums.EAnimalGroup)(iResult.dierDetails.dierSoort)
+                    iAnswer.pAnimalCategory = mGetCode(Of NEnums.EAnimalCategory)(iResult.dierDetails.dierCategorie)
 
-                    iAwnser.pAnimalTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierLandcode)
-                    iAwnser.pAnimalTagNumber = iResult.dierDetails.dierLevensnummer
-                    iAwnser.pAnimalTagWorkNumber = iResult.dierDetails.dierWerknummer
+                    iAnswer.pAnimalTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierLandcode)
+                    iAnswer.pAnimalTagNumber = iResult.dierDetails.dierLevensnummer
+                    iAnswer.pAnimalTagWorkNumber = iResult.dierDetails.dierWerknummer
 
-                    iAwnser.pAnimalBirthDate = mConvertDateTime(iResult.dierDetails.geboorteDatum)
-                    iAwnser.pAnimalImportDate = mConvertDateTime(iResult.dierDetails.importDatum)
+                    iAnswer.pAnimalBirthDate = mConvertDateTime(iResult.dierDetails.geboorteDatum)
+                    iAnswer.pAnimalImportDate = mConvertDateTime(iResult.dierDetails.importDatum)
 
-                    iAwnser.pAnimalHairColor = mGetCode(Of EHairColor)(iResult.dierDetails.dierHaarkleur)
-                    iAwnser.pAnimalGender = mGetCode(Of EGender)(iResult.dierDetails.dierGeslacht)
+                    iAnswer.pAnimalHairColor = mGetCode(Of EHairColor)(iResult.dierDetails.dierHaarkleur)
+                    iAnswer.pAnimalGender = mGetCode(Of EGender)(iResult.dierDetails.dierGeslacht)
 
-                    iAwnser.pAnimalOriginalIdentification = iResult.dierDetails.dierOorspronkelijkeIdentificatie
-                    iAwnser.pAnimalOriginCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierHerkomstLandcode)
-                    iAwnser.pAnimalCountryOfOrigin = mGetCode(Of ECountry)(iResult.dierDetails.dierOorsprongLandcode)
+                    iAnswer.pAnimalOriginalIdentification = iResult.dierDetails.dierOorspronkelijkeIdentificatie
+                    iAnswer.pAnimalOriginCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierHerkomstLandcode)
+                    iAnswer.pAnimalCountryOfOrigin = mGetCode(Of ECountry)(iResult.dierDetails.dierOorsprongLandcode)
 
-                    iAwnser.pAnimalPremiumStatus = mGetCode(Of EPremiumApp)(iResult.dierDetails.dierPremiestatus)
+                    iAnswer.pAnimalPremiumStatus = mGetCode(Of EPremiumApp)(iResult.dierDetails.dierPremiestatus)
 
-                    iAwnser.pAnimalEndDate = mConvertDateTime(iResult.dierDetails.dierEinddatum)
-                    iAwnser.pAnimalEndReason = mGetCode(Of EDeadReason)(iResult.dierDetails.dierRedenEinde)
+                    iAnswer.pAnimalEndDate = mConvertDateTime(iResult.dierDetails.dierEinddatum)
+                    iAnswer.pAnimalEndReason = mGetCode(Of EDeadReason)(iResult.dierDetails.dierRedenEinde)
 
-                    iAwnser.pMotherTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.moederLandcode)
-                    iAwnser.pMotherTagNumber = iResult.dierDetails.moederLevensnummer
-                    iAwnser.pMotherTagWorkNumber = iResult.dierDetails.moederWerknummer
+                    iAnswer.pMotherTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.moederLandcode)
+                    iAnswer.pMotherTagNumber = iResult.dierDetails.moederLevensnummer
+                    iAnswer.pMotherTagWorkNumber = iResult.dierDetails.moederWerknummer
 
-                    iAwnser.pMotherBirthDate = mConvertDateTime(iResult.dierDetails.moederGeboorteDatum)
-                    iAwnser.pMotherGender = mGetCode(Of EGender)(iResult.dierDetails.moederGeslacht)
-                    iAwnser.pMotherHairColor = mGetCode(Of EHairColor)(iResult.dierDetails.moederHaarkleur)
+                    iAnswer.pMotherBirthDate = mConvertDateTime(iResult.dierDetails.moederGeboorteDatum)
+                    iAnswer.pMotherGender = mGetCode(Of EGender)(iResult.dierDetails.moederGeslacht)
+                    iAnswer.pMotherHairColor = mGetCode(Of EHairColor)(iResult.dierDetails.moederHaarkleur)
 
-                    iAwnser.pTemporaryTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierTijdelijkLandcode)
-                    iAwnser.pTemporaryTagNumber = iResult.dierDetails.dierTijdelijkLevensnummer
-                    iAwnser.pTemporaryTagWorkNumber = iResult.dierDetails.dierTijdelijkWerknummer
+                    iAnswer.pTemporaryTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierTijdelijkLandcode)
+                    iAnswer.pTemporaryTagNumber = iResult.dierDetails.dierTijdelijkLevensnummer
+                    iAnswer.pTemporaryTagWorkNumber = iResult.dierDetails.dierTijdelijkWerknummer
 
-                    iAwnser.pReplacementTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierVervangenLandcode)
-                    iAwnser.pReplacementTagNumber = iResult.dierDetails.dierVervangenLevensnummer
-                    iAwnser.pReplacementTagWorkNumber = iResult.dierDetails.dierVervangenWerknummer
+                    iAnswer.pReplacementTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierVervangenLandcode)
+                    iAnswer.pReplacementTagNumber = iResult.dierDetails.dierVervangenLevensnummer
+                    iAnswer.pReplacementTagWorkNumber = iResult.dierDetails.dierVervangenWerknummer
 
-                    iAwnser.pAliasTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierAliasLandcode)
-                    iAwnser.pAliasTagNumber = iResult.dierDetails.dierAliasLevensnummer
-                    iAwnser.pAliasTagWorkNumber = iResult.dierDetails.dierAliasWerknummer
+                    iAnswer.pAliasTagCountry = mGetCode(Of ECountry)(iResult.dierDetails.dierAliasLandcode)
+                    iAnswer.pAliasTagNumber = iResult.dierDetails.dierAliasLevensnummer
+                    iAnswer.pAliasTagWorkNumber = iResult.dierDetails.dierAliasWerknummer
 
                     ' The last-mutation date goes to only one field: the birth mutation date when
                     ' there is no import date, otherwise the import mutation date.
                     If iResult.dierDetails.importDatum Is Nothing Then
-                        iAwnser.pLastAnimalBirthMutationDate = mConvertDateTime(iResult.dierDetails.datumLaatsteMutatieDierkenmerken)
+                        iAnswer.pLastAnimalBirthMutationDate = mConvertDateTime(iResult.dierDetails.datumLaatsteMutatieDierkenmerken)
                     Else
-                        iAwnser.pLastAnimalImportMutationDate = mConvertDateTime(iResult.dierDetails.datumLaatsteMutatieDierkenmerken)
+                        iAnswer.pLastAnimalImportMutationDate = mConvertDateTime(iResult.dierDetails.datumLaatsteMutatieDierkenmerken)
                     End If
 
 
@@ -184,55 +184,53 @@ Namespace NServices.NMinLnv
                     ' mExtraExportDignitiesBright enumerates pAnimalWhereAbouts without a null
                     ' check. Flags and offspring stay Nothing when absent.
                     If Not iResult.dierDetailsVerblijfplaatsen Is Nothing AndAlso iResult.dierDetailsVerblijfplaatsen.Count > 0 Then
-                        iAwnser.pAnimalWhereAbouts = mGetAnimalWhereAbouts(iResult.dierDetailsVerblijfplaatsen)
+                        iAnswer.pAnimalWhereAbouts = mGetAnimalWhereAbouts(iResult.dierDetailsVerblijfplaatsen)
                     Else
-                        iAwnser.pAnimalWhereAbouts = New List(Of AnimalWhereAbout)
+                        iAnswer.pAnimalWhereAbouts = New List(Of AnimalWhereAbout)
                     End If
 
                     If Not iResult.dierVlaggen Is Nothing AndAlso iResult.dierVlaggen.Count > 0 Then
-                        iAwnser.pAnimalFlags = mGetAnimalFlags(iResult.dierVlaggen)
+                        iAnswer.pAnimalFlags = mGetAnimalFlags(iResult.dierVlaggen)
                     End If
 
                     If Not iResult.dierNakomelingen Is Nothing AndAlso iResult.dierNakomelingen.Count > 0 Then
-                        iAwnser.pOffsprings = mGetOffspings(iResult.dierNakomelingen)
+                        iAnswer.pOffsprings = mGetOffspings(iResult.dierNakomelingen)
                     End If
 
-                    If Not iResult.opmerkingenExportwaardigheid Is Nothing AndAlso iResult.opmerkingenExportwaardigheid.Count > 0 Then 'PR2284
-                        iAwnser.pRemarksExportDignity = mGetRemarksExportDignity(iResult.opmerkingenExportwaardigheid)
+                    If Not iResult.opmerkingenExportwaardigheid Is Nothing AndAlso iResult.opmerkingenExportwaardigheid.Count > 0 Then
+                        iAnswer.pRemarksExportDignity = mGetRemarksExportDignity(iResult.opmerkingenExportwaardigheid)
                     End If
 
-                    '20210407 - Fix om de standaard AP waardigheid methodes van MinLNV te omzeilen om het gewenste resultaat te krijgen t.b.v. PR2348
-                    If iAwnser.pRemarksExportDignity Is Nothing Then
+                    'Fix om de standaard AP waardigheid methodes van MinLNV te omzeilen om het gewenste resultaat te krijgen
+                    If iAnswer.pRemarksExportDignity Is Nothing Then
                         ' Ensures the remark list exists so the extra remarks can be appended even
                         ' when the service sent none.
-                        iAwnser.pRemarksExportDignity = New List(Of RemarkExportDignity)
+                        iAnswer.pRemarksExportDignity = New List(Of RemarkExportDignity)
                     End If
                     ' This must run after the whereabouts, end reason and remark list are filled
                     ' in, since it reads the first two and appends to the third.
-                    mExtraExportDignitiesBright(iAwnser)
-                    '20210407 - Einde aanpassing PR2348
+                    mExtraExportDignitiesBright(iAnswer)
 
-                    iAwnser.pState = mGetCode(Of EResponseState)(EResponseState.OK)
+                    iAnswer.pState = mGetCode(Of EResponseState)(EResponseState.OK)
                 End If
 
-            Catch ex As NotFoundException 'Verwijzing voor het tijdelijk oplossen van PR2248
+            Catch ex As NotFoundException
                 ' A number that cannot be parsed is not logged. It counts as FAILED, so it is also
                 ' subject to the retry below.
-                iAwnser.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
-                iAwnser.pException = ex
+                iAnswer.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
+                iAnswer.pException = ex
             Catch ex As Exception
                 ' Every other exception, including date parsing errors, is logged and reported as
                 ' CONNECTION_ERROR.
                 mLog(ex)
 
-                iAwnser.pState = mGetCode(Of EResponseState)(EResponseState.CONNECTION_ERROR)
-                iAwnser.pException = ex
+                iAnswer.pState = mGetCode(Of EResponseState)(EResponseState.CONNECTION_ERROR)
+                iAnswer.pException = ex
             End Try
 
-            'FixPR3290
             'Raadplegen levert periodiek foutmelding. Na een aantal keer proberen lukt het vervolgens.
             'Deze fout is al enige tijd bekend, maar nog niet gefixt. Zou mooi zijn als we dit zelf even opvangen.
-            If iAwnser.pState.pEnum.Value = EResponseState.FAILED AndAlso
+            If iAnswer.pState.pEnum.Value = EResponseState.FAILED AndAlso
                 iMaxTries > 0 AndAlso
                 _triesRaadplegen < iMaxTries Then
 
@@ -241,18 +239,18 @@ Namespace NServices.NMinLnv
                 ' FAILED, the counter goes 1, 2, 3, so there are 4 calls in all, and the innermost
                 ' call returns the last FAILED answer.
                 _triesRaadplegen += 1
-                iAwnser = mRaadplegenDierDetails(iAnimalGroup, iAnimalCountry, iDierLevensnumer, iWhereAboutsYN, iExportDignity, iFlags, iOffspings, iMaxTries)
+                iAnswer = mRaadplegenDierDetails(iAnimalGroup, iAnimalCountry, iDierLevensnumer, iWhereAboutsYN, iExportDignity, iFlags, iOffspings, iMaxTries)
             End If
             ' The counter returns to 0 once an attempt does not end FAILED, or once it has reached
             ' iMaxTries, so the next lookup starts fresh. With iMaxTries = 0 it stays at 0.
-            If iAwnser.pState.pEnum.Value <> EResponseState.FAILED OrElse
+            If iAnswer.pState.pEnum.Value <> EResponseState.FAILED OrElse
                _triesRaadplegen = iMaxTries Then
                 _triesRaadplegen = 0
             End If
 
 
 
-            Return iAwnser
+            Return iAnswer
         End Function
 
         Public Overrides Function mIsAvailable() As Boolean
@@ -400,7 +398,6 @@ Namespace NServices.NMinLnv
         End Function
 
         Private Sub mExtraExportDignitiesBright(iAnimalDetails As AnimalDetails)
-            'Aangepast na tickets PR2260 & PR2348
             Dim iIsValid As Boolean = True
             Dim iFoundBusiness As Boolean = False
             Dim iFoundParticipationBusiness As Boolean = False
