@@ -718,19 +718,19 @@ Namespace NServices.NSanitrace
             ' each pair exclude each other, so at most one branch per pair runs for a
             ' notification.
             If iAnimalNotification.pSyncType = ESyncType.ARRIVAL AndAlso If(iSyncRequest.pArrivalOnRelationYN, False) Then
-                xAnimalNotificationGroup = xAnimalNotificationGroupsOnNotification.Where(Function(q) CStr(q.pSource) = CStr(xRelationNumber)).FirstOrDefault()
+                xAnimalNotificationGroup = xAnimalNotificationGroupsOnNotification.Where(Function(q) q.pSource = xRelationNumber).FirstOrDefault()
             End If
             If iAnimalNotification.pSyncType = ESyncType.REMOVAL AndAlso If(iSyncRequest.pRemovalOnRelationYN, True) Then
-                xAnimalNotificationGroup = xAnimalNotificationGroupsOnNotification.Where(Function(q) CStr(q.pSource) = CStr(xRelationNumber)).FirstOrDefault()
+                xAnimalNotificationGroup = xAnimalNotificationGroupsOnNotification.Where(Function(q) q.pSource = xRelationNumber).FirstOrDefault()
             End If
             If iAnimalNotification.pSyncType = ESyncType.EXPORT AndAlso If(iSyncRequest.pRemovalOnRelationYN, False) Then
-                xAnimalNotificationGroup = xAnimalNotificationGroupsOnNotification.Where(Function(q) CStr(q.pSource) = CStr(xRelationNumber)).FirstOrDefault()
+                xAnimalNotificationGroup = xAnimalNotificationGroupsOnNotification.Where(Function(q) q.pSource = xRelationNumber).FirstOrDefault()
             End If
 
             ' IMPORT groups are always split by the country prefix of the animal tag. That country
             ' code is what pSource holds for them.
             If iAnimalNotification.pSyncType = ESyncType.IMPORT Then
-                xAnimalNotificationGroup = xAnimalNotificationGroupsOnNotification.Where(Function(q) CStr(q.pSource) = CStr(iAnimalNotification.pAnimalTagCountry.pCode)).FirstOrDefault()
+                xAnimalNotificationGroup = xAnimalNotificationGroupsOnNotification.Where(Function(q) q.pSource = iAnimalNotification.pAnimalTagCountry.pCode).FirstOrDefault()
             End If
 
             ' BIRTH and DEAD match none of the branches above, so each such notification gets a

@@ -6,12 +6,12 @@ Namespace NServices.NCommon.NModels
 
 #Region "Operators"
     Public Overloads Shared Operator =(ByVal iRelation1 As Relation, ByVal iRelation2 As Relation) As Boolean
-      If CType(iRelation1, Object) Is Nothing Then Return CType(iRelation2, Object) Is Nothing
+      If iRelation1 Is Nothing Then Return iRelation2 Is Nothing
       Return iRelation1.Equals(iRelation2)
     End Operator
 
     Public Overloads Shared Operator <>(ByVal iRelation1 As Relation, ByVal iRelation2 As Relation) As Boolean
-      If CType(iRelation1, Object) Is Nothing Then Return CType(iRelation2, Object) IsNot Nothing
+      If iRelation1 Is Nothing Then Return iRelation2 IsNot Nothing
       Return (Not iRelation1.Equals(iRelation2))
     End Operator
 #End Region

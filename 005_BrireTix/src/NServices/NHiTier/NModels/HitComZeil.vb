@@ -362,7 +362,7 @@ strAntwortParseObject_exit:
             On Error GoTo strAntwortParseText_err
             Dim fn() = iString.Split(";"c)
             ' Sized to the field count so indexes line up with lThisFeldname for pValue.
-            ReDim lThisAntwordFelder(CInt(fn.Length - 1))
+            ReDim lThisAntwordFelder(fn.Length - 1)
             Dim idx As Integer = 0
             For Each feld In iString.Split(";"c)
                 lThisAntwordFelder(idx) = strHexUnquote(feld)
