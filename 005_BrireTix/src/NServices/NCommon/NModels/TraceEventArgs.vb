@@ -105,8 +105,7 @@ Namespace NServices.NCommon.NModels
     End Property
     Public ReadOnly Property pPercentage As UInt16
       Get
-        Dim result = CUShort(mGetPercentage)
-        Return result
+        Return CUShort(mGetPercentage)
       End Get
     End Property
   End Class
