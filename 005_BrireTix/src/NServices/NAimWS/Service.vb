@@ -734,12 +734,12 @@ Namespace NServices.NAimWS
             ' taken from oAIMCountry.pCode. The three checks run in order, and the first one that
             ' sets oCountry wins.
             If oCountry Is Nothing AndAlso
-               oAIMCountry.pEnum = 826 Then
+               oAIMCountry.pEnum = EILand.GB Then
                 oCountry = mGetCode(Of ECountry)("UK")
             End If
 
             If oCountry Is Nothing AndAlso
-               oAIMCountry.pEnum = 300 Then
+               oAIMCountry.pEnum = EILand.GR Then
                 oCountry = mGetCode(Of ECountry)("EL")
             End If
 
