@@ -152,7 +152,7 @@ Namespace NServices.NMinLnv
                 ' AndAlso binds tighter than OrElse, so a missing dierDetails marks the reply as
                 ' failed whatever the success indicator says. A missing success indicator with
                 ' details present is not treated as an error.
-                If mRaadplegenDierDetails.pProcessingResult.pSuccesIndicator.pEnum IsNot Nothing AndAlso mRaadplegenDierDetails.pProcessingResult.pSuccesIndicator.pEnum <> 10 OrElse response.dierDetails Is Nothing Then
+                If mRaadplegenDierDetails.pProcessingResult.pSuccesIndicator.pEnum IsNot Nothing AndAlso mRaadplegenDierDetails.pProcessingResult.pSuccesIndicator.pEnum <> EYesNo.J OrElse response.dierDetails Is Nothing Then
                     ' IRD-00192 is marked FAILED, so it is retried. Any other error code is marked
                     ' ERROR and logged.
                     If mRaadplegenDierDetails.pProcessingResult.pErrorCode = "IRD-00192" Then

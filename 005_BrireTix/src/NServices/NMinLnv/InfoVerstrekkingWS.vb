@@ -289,16 +289,16 @@ Public Class InfoVerstrekkingWS
 
             oOrderResponse.pProcessingResult = mGetProcessingResult(response.verwerkingsresultaat)
 
-            If oOrderResponse.pProcessingResult.pSuccesIndicator.pEnum = 10 Then 'Ok
+            If oOrderResponse.pProcessingResult.pSuccesIndicator.pEnum = EYesNo.J Then 'Ok
                 'order has been accepted
                 If Not String.IsNullOrEmpty(response.aanvraagnummer) Then oOrderResponse.pRequestNumber = Long.Parse(response.aanvraagnummer)
                 If Not String.IsNullOrEmpty(response.orderVolgnummer) Then oOrderResponse.pOrderSerialNumber = Long.Parse(response.orderVolgnummer)
-                oOrderResponse.pState = mGetCode(Of EResponseState)(10)
+                oOrderResponse.pState = mGetCode(Of EResponseState)(EResponseState.OK)
             End If
 
-            If oOrderResponse.pProcessingResult.pSuccesIndicator.pEnum = 20 Then 'Nok
+            If oOrderResponse.pProcessingResult.pSuccesIndicator.pEnum = EYesNo.N Then 'Nok
                 'change state order to rejection
-                oOrderResponse.pState = mGetCode(Of EResponseState)(30)
+                oOrderResponse.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
             End If
 
             ' Parameters and remarks stay Nothing when the service returns none.
@@ -340,7 +340,7 @@ Public Class InfoVerstrekkingWS
         Catch ex As Exception
             mLog(ex)
             'Set upon error as failure
-            oOrderResponse.pState = mGetCode(Of EResponseState)(30)
+            oOrderResponse.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
             oOrderResponse.pException = ex
         End Try
 
