@@ -44,7 +44,7 @@ Namespace NServices.NVki
 			' get a non-Nothing value.
 			If lVkiArray.Count = 0 Then
 				lVki = New VkiStatus()
-				lVki.pSource = mGetCode(Of EVkiSource)(20)
+				lVki.pSource = mGetCode(Of EVkiSource)(EVkiSource.InfoGeit)
 				lVki.pState = New Codelist(Of EResponseState)(Nothing, EResponseState.FAILED)
 			End If
 
@@ -87,7 +87,7 @@ Namespace NServices.NVki
 
 		Private Function mProcessResult(iVki As VKI) As VkiStatus
 			Dim lVki = New VkiStatus()
-			lVki.pSource = mGetCode(Of EVkiSource)(20)
+			lVki.pSource = mGetCode(Of EVkiSource)(EVkiSource.InfoGeit)
 
 			lVki.pErrorItems = New List(Of NModels.ErrorItem)()
 			For Each lSourceItem In iVki.ErrorItems
@@ -101,7 +101,7 @@ Namespace NServices.NVki
 			Next
 			lVki.pHasErrorsYN = iVki.HasErrors
 			If lVki.pHasErrorsYN Then
-				lVki.pState = mGetCode(Of EResponseState)(30)
+				lVki.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
 				BRIGHT_Framework_Lib_Log.Log.mWrite(BRIGHT_Framework_Lib_Log.NEnums.EState.Warning, String.Join(",", (From error_item In lVki.pErrorItems Select error_item.pErrorCode & ": " & error_item.pErrorText & "(" & error_item.pItemdata & ")").ToArray()))
 			End If
 
@@ -117,7 +117,7 @@ Namespace NServices.NVki
 			' Code 10 is the default state only when no error state was set above, so this must
 			' stay after the error check.
 			If lVki.pState Is Nothing Then
-				lVki.pState = mGetCode(Of EResponseState)(10)
+				lVki.pState = mGetCode(Of EResponseState)(EResponseState.OK)
 			End If
 
 			Return lVki

@@ -37,7 +37,7 @@ Namespace NServices.NVki
             If Linq.Enumerable.Count(Of ref.nl.skv.inforund.VKI)(lResponse) = 0 Then
                 ' Set default response state
                 lVkiStatus = New VkiStatus()
-                lVkiStatus.pSource = mGetCode(Of EVkiSource)(10)
+                lVkiStatus.pSource = mGetCode(Of EVkiSource)(EVkiSource.InfoRund)
                 lVkiStatus.pState = New NCommon.NModels.Codelist(Of EResponseState)(Nothing, EResponseState.FAILED)
             End If
 
@@ -85,7 +85,7 @@ Namespace NServices.NVki
 
         Private Function mProcessResult(ByVal iVki As ref.nl.skv.inforund.VKI) As VkiStatus
             Dim lVkiStatus As New VkiStatus()
-            lVkiStatus.pSource = mGetCode(Of EVkiSource)(10)
+            lVkiStatus.pSource = mGetCode(Of EVkiSource)(EVkiSource.InfoRund)
 
             'errors
             lVkiStatus.pErrorItems = New List(Of ErrorItem)
@@ -102,7 +102,7 @@ Namespace NServices.NVki
             lVkiStatus.pHasErrorsYN = iVki.HasErrors
             If lVkiStatus.pHasErrorsYN Then
                 ' Setting the state here keeps the OK default below from overwriting it.
-                lVkiStatus.pState = mGetCode(Of EResponseState)(30)
+                lVkiStatus.pState = mGetCode(Of EResponseState)(EResponseState.FAILED)
                 Log.mWrite(EState.ERROR, String.Join(",", lVkiStatus.pErrorItems.Select(Function(q) q.pErrorCode & ": " & q.pErrorText & "(" & q.pItemdata & ")").ToArray))
             End If
 
@@ -116,7 +116,7 @@ Namespace NServices.NVki
 
             'default is OK !
             If lVkiStatus.pState Is Nothing Then
-                lVkiStatus.pState = mGetCode(Of EResponseState)(10)
+                lVkiStatus.pState = mGetCode(Of EResponseState)(EResponseState.OK)
             End If
 
             Return lVkiStatus

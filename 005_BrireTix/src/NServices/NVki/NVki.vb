@@ -245,20 +245,20 @@ Namespace NServices.NVki
             If vResult Is Nothing Then
                 ' Status "303" is reported as NOTFOUND with pIsKnownYN False instead of FAILED.
                 If String.Equals(vResponse?.serviceMessage?.serviceStatus, "303") Then
-                    vResult = New VkiStatus() With {.pSource = mGetCode(Of EVkiSource)(40), .pState = New Codelist(Of EResponseState)(Nothing, EResponseState.NOTFOUND), .pIsKnownYN = False}
+                    vResult = New VkiStatus() With {.pSource = mGetCode(Of EVkiSource)(EVkiSource.CRV), .pState = New Codelist(Of EResponseState)(Nothing, EResponseState.NOTFOUND), .pIsKnownYN = False}
                 End If
             End If
             ' Any other outcome, such as a null response, another status or an empty list, becomes
             ' FAILED. Exceptions from the call are not caught here.
             If vResult Is Nothing Then
-                vResult = New VkiStatus() With {.pSource = mGetCode(Of EVkiSource)(40), .pState = New Codelist(Of EResponseState)(Nothing, EResponseState.FAILED)}
+                vResult = New VkiStatus() With {.pSource = mGetCode(Of EVkiSource)(EVkiSource.CRV), .pState = New Codelist(Of EResponseState)(Nothing, EResponseState.FAILED)}
             End If
             Return vResult
         End Function
         Private Function mProcessResult(ByVal iAnimalChainAvailable As all4crv.animalChainValueAvailable) As VkiStatus
             Dim vResult As New VkiStatus
 
-            vResult.pSource = mGetCode(Of EVkiSource)(40)
+            vResult.pSource = mGetCode(Of EVkiSource)(EVkiSource.CRV)
             ' Only the exact value "T" counts as known. "F", Nothing or any other value gives
             ' False.
             vResult.pIsKnownYN = iAnimalChainAvailable.chainValueAvailable.chainAvailable = "T"
@@ -280,8 +280,8 @@ Namespace NServices.NVki
             End If
             ' The version is copied whether or not the animal is known.
             vResult.pVersion = iAnimalChainAvailable.chainValueAvailable.chainVersion
-            If iAnimalChainAvailable.chainValueAvailable.chainAvailable = "F" AndAlso Not vResult.pDateSignature.HasValue AndAlso String.IsNullOrEmpty(vResult.pVersion) Then vResult.pState = mGetCode(Of EResponseState)(40)
-            If vResult.pState Is Nothing Then vResult.pState = mGetCode(Of EResponseState)(10)
+            If iAnimalChainAvailable.chainValueAvailable.chainAvailable = "F" AndAlso Not vResult.pDateSignature.HasValue AndAlso String.IsNullOrEmpty(vResult.pVersion) Then vResult.pState = mGetCode(Of EResponseState)(EResponseState.NoData)
+            If vResult.pState Is Nothing Then vResult.pState = mGetCode(Of EResponseState)(EResponseState.OK)
 
             Return vResult
         End Function
