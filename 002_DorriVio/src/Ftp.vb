@@ -81,7 +81,7 @@ Public Class Ftp
                 vItem.pFolder = iFolder
                 ' The listing is read as fixed columns: date at 0, time at 12, "<DIR>" at 26, size
                 ' at 31 for 9 characters, name from 41.
-                vItem.pType = CType(IIf(vLine.Substring(26, 5) = "<DIR>", 1, 0), EListItemType)
+                vItem.pType = If(vLine.Substring(26, 5) = "<DIR>", EListItemType.FOLDER, EListItemType.FILE)
                 ' Folders have no numeric size column, so their pSize stays Nothing.
                 If IsNumeric(vLine.Substring(31, 9)) Then vItem.pSize = CType(vLine.Substring(31, 9), ULong)
 
@@ -124,11 +124,7 @@ Public Class Ftp
     End Sub
 
     Public Function mDownload(iFtpFile As String) As Byte()
-        Dim vResponse As Byte() = Nothing
-
-        vResponse = mExecute(EMethod.DOWNLOAD, iFtpFile)
-
-        Return vResponse
+        Return mExecute(EMethod.DOWNLOAD, iFtpFile)
     End Function
 
     Public Function mUpload(iFtpFile As String, iLocalFile As Byte()) As Boolean
