@@ -153,7 +153,7 @@ Public Class InfoVerstrekkingWS
 
         Dim response = ws.raadplegenAanvraagInformatieproduct(iRequest)
 
-        If response.raadpAanvInfoProd IsNot Nothing Then
+        If response.raadpAanvInfoProd Is Nothing Then Return oOrderInfoProducts
         If response.raadpAanvInfoProd.Count > 0 Then
             oOrderInfoProducts = New List(Of OrderInfoProduct)
         End If
@@ -181,7 +181,6 @@ Public Class InfoVerstrekkingWS
 
             oOrderInfoProducts.Add(oOrderInfoProduct)
         Next
-        End If
 
         Return oOrderInfoProducts
     End Function

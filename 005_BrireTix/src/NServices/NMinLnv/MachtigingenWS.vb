@@ -316,8 +316,7 @@ Public Class MachtigingenWS
     Dim lResponse As Boolean = False
     Try
       Dim lDetails As RelationDetailList = mGetRelationDetails("6275248")
-      If lDetails Is Nothing Then Throw New Exception("Service response invalid")
-      If lDetails.pState.pEnum = EResponseState.ERROR OrElse lDetails.pState.pEnum = EResponseState.FORBIDDEN Then Throw New Exception("Service response invalid")
+      If lDetails Is Nothing OrElse lDetails.pState.pEnum = EResponseState.ERROR OrElse lDetails.pState.pEnum = EResponseState.FORBIDDEN Then Throw New Exception("Service response invalid")
       lResponse = True
     Catch ex As Exception
     End Try
