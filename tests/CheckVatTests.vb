@@ -34,4 +34,14 @@ Public Class CheckVatTests
 
         Assert.True(vService.mIsAvailable())
     End Sub
+
+    <Fact>
+    Public Sub IsAvailableWhenTheServiceAnswersTheProbeInvalidButNotWhenItIsUnreachable()
+        ' The stand-in answers the probe number valid=false, as its register does not hold it.
+        Dim vService = mService()
+        Assert.True(vService.mIsAvailable())
+
+        vService.mSetUrl(_host.pBaseUrl & "/moved")
+        Assert.False(vService.mIsAvailable())
+    End Sub
 End Class

@@ -45,11 +45,11 @@ Public Class FrameworkTests
         vService.mSetProxy(Nothing, Nothing)
         vService.mSetUrl(CheckVatTests.pHost.mUrl(Of StandIns.CheckVat)())
         Assert.Same(vService, vClient.mGetService())
-        Assert.True(vClient.mGetService().mCheckVat("NL", "TESTVATNUMBER").pValid)
+        Assert.True(vClient.mGetService().mCheckVat("BE", "0123456749").pValid)
         Assert.Equal(SecurityProtocolType.Tls12, ServicePointManager.SecurityProtocol)
 
         vService.mSetUrl(CheckVatTests.pHost.pBaseUrl & "/moved")
-        Assert.False(vClient.mGetService().mCheckVat("NL", "TESTVATNUMBER").pValid)
+        Assert.False(vClient.mGetService().mCheckVat("BE", "0123456749").pValid)
     End Sub
 
     <Fact>
@@ -57,12 +57,12 @@ Public Class FrameworkTests
         Settings.pSoapLogFolder = Path.Combine(Path.GetTempPath(), "soaplog-" & Guid.NewGuid().ToString("N"))
         Settings.pSoapLogEnabled = True
         Try
-            Assert.Equal("Stand-in probe", CheckVatTests.mService().mCheckVat("NL", "TESTVATNUMBER").pName)
+            Assert.Equal("Voorbeeld NV", CheckVatTests.mService().mCheckVat("BE", "0123456749").pName)
         Finally
             Settings.pSoapLogEnabled = False
         End Try
-        Assert.Contains("TESTVATNUMBER", File.ReadAllText(Directory.GetFiles(Settings.pSoapLogFolder, "* - checkVat-RQ.xml").Single()))
-        Assert.Contains("Stand-in probe", File.ReadAllText(Directory.GetFiles(Settings.pSoapLogFolder, "* - checkVat-RS.xml").Single()))
+        Assert.Contains("0123456749", File.ReadAllText(Directory.GetFiles(Settings.pSoapLogFolder, "* - checkVat-RQ.xml").Single()))
+        Assert.Contains("Voorbeeld NV", File.ReadAllText(Directory.GetFiles(Settings.pSoapLogFolder, "* - checkVat-RS.xml").Single()))
     End Sub
 
     <Fact>

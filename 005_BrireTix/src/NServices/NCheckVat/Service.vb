@@ -9,8 +9,8 @@ Namespace NServices.NCheckVat
 
 #Region "Methods"
         ''' <summary>
-        ''' Probes the service with a fixed test number. It returns True only when that probe
-        ''' reports the number valid; an invalid result or any exception gives False.
+        ''' Probes the service with a fixed, well-formed test number. Any answer, valid or not, gives
+        ''' True; a fault or any other exception gives False.
         ''' </summary>
         Public Overrides Function mIsAvailable() As Boolean
             mIsAvailable = False
@@ -18,11 +18,10 @@ Namespace NServices.NCheckVat
             Try
                 mGetConnection()
 
-                Dim lValid As CheckVatResponse = mCheckVat("NL", "TESTVATNUMBER")
-
-                ' mCheckVat is overridable, so an override may return Nothing.
-                If lValid Is Nothing Then Return mIsAvailable
-                If lValid.pValid Then Return True
+                ' mCheckVat answers a failed call as pValid False, so the probe calls the client
+                ' itself: only a normal answer returns here.
+                mGetConnection().checkVat("NL", "123456782B01", False, Nothing, Nothing)
+                Return True
 
             Catch ex As Exception
             End Try
