@@ -96,6 +96,14 @@ Public Class MinLnvV3Tests
     End Sub
 
     <Fact>
+    Public Sub MachtigingenAuthorisationUnitsReportAFailedCall()
+        Dim vUnits = mNew(Of MachtigingenV3)("MachtigingenV3", iToken:="expired").mGetAllAuthorizationUnits()
+        Assert.Empty(vUnits)
+        Assert.Equal(Common.EResponseState.Faulted, vUnits.pState?.pEnum)
+        Assert.NotNull(vUnits.pException)
+    End Sub
+
+    <Fact>
     Public Sub MachtigingenListsAddsAndEndsAuthorisations()
         Dim vMachtigingen = mNew(Of MachtigingenV3)("MachtigingenV3", "900900901", "")
         ' Added without an end date, so it is in force until it is ended.

@@ -312,7 +312,9 @@ Namespace NServices.NMinLnv
                     Next
                 End If
             Catch iException As Exception
-
+                mLog(iException)
+                iRelationDetailList.pState = mGetCode(Of EResponseState)(EResponseState.Faulted)
+                iRelationDetailList.pException = iException
             End Try
 
             Return iRelationDetailList
