@@ -93,6 +93,8 @@ Public Class MinLnvV3Tests
         Assert.Equal(Common.EResponseState.SUCCESS, vDetails.pState.pEnum)
         Assert.Equal("Slachterij Zuid", vDetails.Single().pName)
         Assert.Equal(3, vMachtigingen.mGetAllAuthorizationUnits().Count)
+        ' Its codelist loader is the reference service next to the authorisation service.
+        Assert.True(CType(vMachtigingen.pCodelistLoader, ReferentieV3).mIsAvailable())
     End Sub
 
     <Fact>
@@ -143,6 +145,8 @@ Public Class MinLnvV3Tests
         Dim vOrder = mNew(Of InfoVerstrekkingV3)("InfoverstrekkingV3", "200300400").mOrderInformationProductAnimalTagReorder("a@example.nl", CType(0, Enums.EAddressType), Nothing, Enums.EAnimalGroup.CATTLE, "101", Enums.ECountry.NL, "1", Date.Today, Date.Today)
         Dim vOrders = mNew(Of MutatiesV3)("MutatiesV3").mGetOrders(Date.Now.AddMinutes(-5), Date.Now.AddMinutes(5))
         Assert.Contains(vOrders.mutatieOrder, Function(o) o.aanvraagnummer = vOrder.pRequestNumber.ToString())
+        ' Its codelist loader is the reference service next to the mutation service.
+        Assert.True(CType(mNew(Of MutatiesV3)("MutatiesV3").pCodelistLoader, ReferentieV3).mIsAvailable())
     End Sub
 
     <Fact>
