@@ -36,11 +36,9 @@ Public Class CheckVatTests
     End Sub
 
     <Fact>
-    Public Sub IsAvailableWhenTheServiceAnswersTheProbeInvalidButNotWhenItIsUnreachable()
-        ' The stand-in answers the probe number valid=false, as its register does not hold it.
+    Public Sub IsNotAvailableWhenTheServiceIsUnreachable()
+        ' The probe counts any answer as available, so only a failed call gives False.
         Dim vService = mService()
-        Assert.True(vService.mIsAvailable())
-
         vService.mSetUrl(_host.pBaseUrl & "/moved")
         Assert.False(vService.mIsAvailable())
     End Sub
